@@ -1,0 +1,61 @@
+Partial Class SalesInvoiceUserControl
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents PanelInvoiceHeader As Panel
+    Friend WithEvents Label2 As Label
+    Friend WithEvents CHK_ADD_QUANTITY_IF_EXISTS As Bunifu.UI.WinForms.BunifuCheckBox
+    Friend WithEvents BTN_PREV As Bunifu.UI.WinForms.BunifuButton.BunifuIconButton
+    Friend WithEvents BTN_NEXT As Bunifu.UI.WinForms.BunifuButton.BunifuIconButton
+    Friend WithEvents BTN_GET_PRODUCT As Label
+    Friend WithEvents GRP_SALE_TYPE As Guna.UI2.WinForms.Guna2GroupBox
+    Friend WithEvents RADIO_ALT As Guna.UI2.WinForms.Guna2RadioButton
+    Friend WithEvents RADIO_WHOLESALE As Guna.UI2.WinForms.Guna2RadioButton
+    Friend WithEvents RADIO_RETAIL As Guna.UI2.WinForms.Guna2RadioButton
+    Friend WithEvents Label18 As Label
+    Friend WithEvents Label16 As Label
+    Friend WithEvents COMBO_ACCOUNT As Bunifu.UI.WinForms.BunifuDropdown
+    Friend WithEvents LAB_BALANCE As Label
+
+    Friend WithEvents TXT_CUSTOMER_BALANCE As Guna.UI2.WinForms.Guna2TextBox
+    Friend WithEvents BTN_NEW_INVOICE As Bunifu.UI.WinForms.BunifuButton.BunifuIconButton
+    Friend WithEvents TXT_SEARCH_NAME As Guna.UI2.WinForms.Guna2TextBox
+    Friend WithEvents Label8 As Label
+    Friend WithEvents TXT_SEARCH_BARCODE As Guna.UI2.WinForms.Guna2TextBox
+    Friend WithEvents Label5 As Label
+    Friend WithEvents COMBO_PAYMENT_TYPE_CODE As Bunifu.UI.WinForms.BunifuDropdown
+    Friend WithEvents Label1 As Label
+    Friend WithEvents DATE_CREATED_AT As Guna.UI2.WinForms.Guna2DateTimePicker
+    Friend WithEvents Label4 As Label
+    Friend WithEvents TXT_NOTES As Guna.UI2.WinForms.Guna2TextBox
+    Friend WithEvents Label21 As Label
+    Friend WithEvents Label3 As Label
+    Friend WithEvents COMBO_CUSTOMER_CODE As Bunifu.UI.WinForms.BunifuDropdown
+    Friend WithEvents TXT_SEARCH_INVOICE_ID As Guna.UI2.WinForms.Guna2TextBox
+    Friend WithEvents NUM_INSTALLMENT_MONTHS As Guna.UI2.WinForms.Guna2NumericUpDown
+    Friend WithEvents Label7 As Label
+    Friend WithEvents TXT_INVOICE_ID As Guna.UI2.WinForms.Guna2TextBox
+    Friend WithEvents PanelHeader As Panel
+    Friend WithEvents BunifuElipse1 As Bunifu.Framework.UI.BunifuElipse
+    Friend WithEvents DataGridResult As Guna.UI2.WinForms.Guna2DataGridView
+    Friend WithEvents PANAL_INSTALLMENT As Panel
+    Friend WithEvents Label19 As Label
+    Friend WithEvents DATE_FIRST_DUE_DATE As Guna.UI2.WinForms.Guna2DateTimePicker
+    Friend WithEvents Label9 As Label
+    Friend WithEvents PanelInvoiceSummary As Panel
+    Friend WithEvents Label15 As Label
+    Friend WithEvents TXT_REMAINING_AMOUNT As Guna.UI2.WinForms.Guna2TextBox
+    Friend WithEvents Label14 As Label
+    Friend WithEvents TXT_PAID_AMOUNT As Guna.UI2.WinForms.Guna2TextBox
+    Friend WithEvents Label13 As Label
+    Friend WithEvents TXT_TOTAL_AFTER_DISCOUNT As Guna.UI2.WinForms.Guna2TextBox
+    Friend WithEvents Label12 As Label
+    Friend WithEvents TXT_DISCOUNT_AMOUNT As Guna.UI2.WinForms.Guna2TextBox
+    Friend WithEvents Label11 As Label
+    Friend WithEvents TXT_DISCOUNT_PERCENTAGE As Guna.UI2.WinForms.Guna2TextBox
+    Friend WithEvents Label10 As Label
+    Friend WithEvents TXT_TOTAL_BEFORE_DISCOUNT As Guna.UI2.WinForms.Guna2TextBox
+    Friend WithEvents BTN_SAVE As Guna.UI2.WinForms.Guna2GradientButton
+    Friend WithEvents BTN_UPDATE As Guna.UI2.WinForms.Guna2GradientButton
+    Friend WithEvents BTN_CANCEL As Bunifu.UI.WinForms.BunifuButton.BunifuIconButton
+    Friend WithEvents BTN_DELETE As Bunifu.UI.WinForms.BunifuButton.BunifuIconButton
+End Class

@@ -1,0 +1,53 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Guna2TabControl1 As Guna.UI2.WinForms.Guna2TabControl
+    Friend WithEvents TabPage1 As TabPage
+    Friend WithEvents TabPage2 As TabPage
+    Friend WithEvents Header As Panel
+    Friend WithEvents LAB_USER As Label
+    Friend WithEvents LAB_APP_NAME As Label
+    Friend WithEvents BunifuElipse1 As Bunifu.Framework.UI.BunifuElipse
+    Friend WithEvents Guna2DragControl1 As Guna.UI2.WinForms.Guna2DragControl
+    Friend WithEvents TabPage3 As TabPage
+    Friend WithEvents TabPage4 As TabPage
+    Friend WithEvents Guna2CustomGradientPanel1 As Guna.UI2.WinForms.Guna2CustomGradientPanel
+    Friend WithEvents BTN_SETTING As Guna.UI2.WinForms.Guna2Button
+    Friend WithEvents BTN_EXPENSE As Guna.UI2.WinForms.Guna2Button
+    Friend WithEvents BTN_TRANSACTION As Guna.UI2.WinForms.Guna2Button
+    Friend WithEvents BTN_DASHBOARD As Guna.UI2.WinForms.Guna2Button
+    Friend WithEvents Guna2Button5 As Guna.UI2.WinForms.Guna2Button
+    Friend WithEvents indicatorPanel As PictureBox
+    Friend WithEvents Guna2GradientPanel2 As Guna.UI2.WinForms.Guna2GradientPanel
+    Friend WithEvents LAB_TITLE As Label
+    Friend WithEvents BTN_QUARY_TRANSACTION As Guna.UI2.WinForms.Guna2Button
+    Friend WithEvents BTN_ADD_TRANSACTION As Guna.UI2.WinForms.Guna2Button
+    Friend WithEvents BTN_QUARY_EXPENS As Guna.UI2.WinForms.Guna2Button
+    Friend WithEvents BTN_ADD_EXPENS As Guna.UI2.WinForms.Guna2Button
+    Friend WithEvents BTN_ADD_EXPENS_TYPE As Guna.UI2.WinForms.Guna2Button
+    Friend WithEvents BTN_ADD_CUSTOMER As Guna.UI2.WinForms.Guna2Button
+    Friend WithEvents BTN_ADD_ACCOUNT_TYPE As Guna.UI2.WinForms.Guna2Button
+    Friend WithEvents BTN_ADD_ACCOUNT As Guna.UI2.WinForms.Guna2Button
+    Friend WithEvents BTN_USERS As Guna.UI2.WinForms.Guna2Button
+    Friend WithEvents ToggleSwitch As Bunifu.UI.WinForms.BunifuToggleSwitch2
+    Friend WithEvents END_DATE As Guna.UI2.WinForms.Guna2DateTimePicker
+    Friend WithEvents Label8 As Label
+    Friend WithEvents Label7 As Label
+    Friend WithEvents START_DATE As Guna.UI2.WinForms.Guna2DateTimePicker
+    Friend WithEvents BTN_VIEW As Guna.UI2.WinForms.Guna2GradientButton
+    Friend WithEvents Guna2ControlBox1 As Guna.UI2.WinForms.Guna2ControlBox
+    Friend WithEvents Guna2ControlBox2 As Guna.UI2.WinForms.Guna2ControlBox
+    Friend WithEvents Guna2ControlBox3 As Guna.UI2.WinForms.Guna2ControlBox
+    Friend WithEvents BTN_CHEAK_UPDATE As Guna.UI2.WinForms.Guna2Button
+    Friend WithEvents ProgressIndicatorUpdate As Guna.UI2.WinForms.Guna2ProgressIndicator
+    Friend WithEvents BTN_BACKUP As Guna.UI2.WinForms.Guna2Button
+    Friend WithEvents LOADER As Bunifu.UI.WinForms.BunifuLoader
+    Friend WithEvents TabPage5 As TabPage
+    Friend WithEvents BTN_QUARY_SUPPLIER As Guna.UI2.WinForms.Guna2Button
+    Friend WithEvents BTN_ADD_SUPPLIER As Guna.UI2.WinForms.Guna2Button
+    Friend WithEvents BTN_SUPPLIER As Guna.UI2.WinForms.Guna2Button
+    Friend WithEvents BTN_SUPPLIER_MONEY As Guna.UI2.WinForms.Guna2Button
+    Friend WithEvents BTN_CUSTOMER As Guna.UI2.WinForms.Guna2Button
+    Friend WithEvents BTN_SESSION As Guna.UI2.WinForms.Guna2Button
+    Friend WithEvents BTN_MOVE As Guna.UI2.WinForms.Guna2Button
+End Class

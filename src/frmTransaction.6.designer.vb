@@ -1,0 +1,4 @@
+Partial Class frmTransaction
+    Inherits System.Windows.Forms.Form
+
+End Class

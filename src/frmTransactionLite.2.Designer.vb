@@ -1,0 +1,53 @@
+Partial Class frmTransactionLite
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents BTN_SEARCH_ACCOUNT As Bunifu.UI.WinForms.BunifuButton.BunifuIconButton
+    Friend WithEvents TXT_DIFF_SAHB_VISA As Guna.UI2.WinForms.Guna2TextBox
+    Friend WithEvents TXT_DIFF_SAHB_CASH As Guna.UI2.WinForms.Guna2TextBox
+    Friend WithEvents BTN_CLEAN_ACCOUNT_2 As Bunifu.UI.WinForms.BunifuButton.BunifuIconButton
+    Friend WithEvents BTN_CLEAN_ACCOUNT_1 As Bunifu.UI.WinForms.BunifuButton.BunifuIconButton
+    Friend WithEvents ToggleSwitch As Bunifu.UI.WinForms.BunifuToggleSwitch2
+    Friend WithEvents PANEL_FOTTER As Guna.UI2.WinForms.Guna2Panel
+    Friend WithEvents TXT_TOTAL_IN As Guna.UI2.WinForms.Guna2TextBox
+    Friend WithEvents TXT_TOTAL_OUT As Guna.UI2.WinForms.Guna2TextBox
+    Friend WithEvents TXT_TOTAL_IN_DRAWER As Guna.UI2.WinForms.Guna2TextBox
+    Friend WithEvents TXT_TOTAL_PROFIT As Guna.UI2.WinForms.Guna2TextBox
+    Friend WithEvents BunifuSnackbar1 As Bunifu.UI.WinForms.BunifuSnackbar
+    Friend WithEvents Guna2ControlBox2 As Guna.UI2.WinForms.Guna2ControlBox
+    Friend WithEvents BTN_SEARCH As Bunifu.UI.WinForms.BunifuButton.BunifuIconButton
+    Friend WithEvents TXT_ACCOUNT_OUT_FEE As Guna.UI2.WinForms.Guna2TextBox
+    Friend WithEvents Guna2ControlBox1 As Guna.UI2.WinForms.Guna2ControlBox
+    Friend WithEvents BTN_GARD As Bunifu.UI.WinForms.BunifuButton.BunifuIconButton
+    Friend WithEvents Label2 As Label
+    Friend WithEvents BTN_CHANGE_PROFIT As Bunifu.UI.WinForms.BunifuButton.BunifuIconButton
+    Friend WithEvents TXT_MONTHLY_LIMIT_ACCOUNT_OUT As Guna.UI2.WinForms.Guna2TextBox
+    Friend WithEvents LAB_MONTHLY_LIMIT_ACCOUNT_OUT As Label
+    Friend WithEvents BTN_SHOW_TRANSACTION_QUARY As Bunifu.UI.WinForms.BunifuButton.BunifuIconButton
+    Friend WithEvents Guna2ControlBox3 As Guna.UI2.WinForms.Guna2ControlBox
+    Friend WithEvents TXT_AMOUNT_GET As Guna.UI2.WinForms.Guna2TextBox
+    Friend WithEvents Label14 As Label
+    Friend WithEvents BTN_CANCEL As Bunifu.UI.WinForms.BunifuButton.BunifuIconButton
+    Friend WithEvents BTN_UPDATE As Guna.UI2.WinForms.Guna2CircleButton
+    Friend WithEvents BTN_OPEN_CALCULATOR As Bunifu.UI.WinForms.BunifuButton.BunifuIconButton
+    Friend WithEvents BTN_CHANGE_DISCOUNT As Bunifu.UI.WinForms.BunifuButton.BunifuIconButton
+    Friend WithEvents Label7 As Label
+    Friend WithEvents BTN_SAVE_TRANSACTION_BOTH As Guna.UI2.WinForms.Guna2GradientButton
+    Friend WithEvents DataGridResult As Guna.UI2.WinForms.Guna2DataGridView
+    Friend WithEvents MENU_DELETE As ToolStripMenuItem
+    Friend WithEvents MENU_HISTORY_TRANSACTIONS As ToolStripMenuItem
+    Friend WithEvents ContextMenuStrip As Guna.UI2.WinForms.Guna2ContextMenuStrip
+    Friend WithEvents MENU_VIEW_TRANSACTION As ToolStripMenuItem
+    Friend WithEvents TXT_DISCOUNT As Guna.UI2.WinForms.Guna2TextBox
+    Friend WithEvents PanelHeader As Panel
+    Friend WithEvents LAB_DISCOUNT_TITLE As Label
+    Friend WithEvents Label13 As Label
+    Friend WithEvents Label12 As Label
+    Friend WithEvents TXT_OUT_SAHB_VISA As Guna.UI2.WinForms.Guna2TextBox
+    Friend WithEvents TXT_OUT_SAHB_CASH As Guna.UI2.WinForms.Guna2TextBox
+    Friend WithEvents TXT_IN_SAHB_VISA As Guna.UI2.WinForms.Guna2TextBox
+    Friend WithEvents Label11 As Label
+    Friend WithEvents TXT_IN_SAHB_CASH As Guna.UI2.WinForms.Guna2TextBox
+    Friend WithEvents Label9 As Label
+    Friend WithEvents BTN_SWAP_ACCOUNTS As Bunifu.UI.WinForms.BunifuButton.BunifuIconButton
+    Friend WithEvents TXT_CURRENT_BALANCE_ACCOUNT_OUT As Guna.UI2.WinForms.Guna2TextBox
+End Class
