@@ -88,12 +88,12 @@ Public Class AccountRepository
     End Sub
 
     ''' <summary>
-    ''' The transaction rows go first so that no TRANSACTION_DATA row is left pointing at a removed
+    ''' The transaction rows go first so that no TRANSACTIONS row is left pointing at a removed
     ''' account code. Both deletes share one transaction: on any error the rollback undoes both, and
     ''' only a message is shown.
     ''' </summary>
     Public Sub DeleteAccount(accountId As Integer)
-        Dim deleteTransactionsQuery As String = "DELETE FROM TRANSACTION_DATA WHERE ACCOUNT_CODE = @AccountID"
+        Dim deleteTransactionsQuery As String = "DELETE FROM TRANSACTIONS WHERE ACCOUNT_IN_CODE = @AccountID OR ACCOUNT_OUT_CODE = @AccountID"
         Dim deleteAccountQuery As String = "DELETE FROM ACCOUNT_CODE WHERE ACCOUNT_CODE = @AccountID"
 
         Using conn As SqlConnection = DatabaseManager.GetNewConnection()

@@ -161,7 +161,7 @@ ORDER BY main.IS_ACTIVE DESC, main.CUSTOMER_NAME ASC;
 
 
     Public Function DeleteCustomerAndTransactions(customerCode As Integer) As Boolean
-        Dim deleteTransactionsQuery As String = "DELETE FROM TRANSACTION_DATA WHERE CUSTOMER_CODE = @CustomerCode"
+        Dim deleteTransactionsQuery As String = "DELETE FROM TRANSACTIONS WHERE CUSTOMER_CODE = @CustomerCode"
         Dim deleteCustomerQuery As String = "DELETE FROM CUSTOMER_CODE WHERE CUSTOMER_CODE = @CustomerCode"
 
         Using connection As SqlConnection = DatabaseManager.GetNewConnection()

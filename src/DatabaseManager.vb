@@ -73,6 +73,23 @@ Public Class DatabaseManager
         Return cmd.ExecuteReader(CommandBehavior.CloseConnection)
     End Function
 
+    ' The same helpers for callers that pass their parameters one by one.
+    Public Shared Function ExecuteScalar(query As String, ParamArray parameters As SqlParameter()) As Object
+        Return ExecuteScalar(query, CType(parameters, IEnumerable(Of SqlParameter)))
+    End Function
+
+    Public Shared Function ExecuteDataTable(query As String, ParamArray parameters As SqlParameter()) As DataTable
+        Return ExecuteDataTable(query, CType(parameters, IEnumerable(Of SqlParameter)))
+    End Function
+
+    Public Shared Function ExecuteSingleRow(query As String, ParamArray parameters As SqlParameter()) As DataRow
+        Return ExecuteSingleRow(query, CType(parameters, IEnumerable(Of SqlParameter)))
+    End Function
+
+    Public Shared Function ExecuteNonQuery(query As String, ParamArray parameters As SqlParameter()) As Integer
+        Return ExecuteNonQuery(query, CType(parameters, IEnumerable(Of SqlParameter)))
+    End Function
+
 
     Public Shared Function CreateParam(name As String, value As Object) As SqlParameter
         ' Nothing becomes DBNull.Value, because SqlClient treats a parameter whose value is

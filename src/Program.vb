@@ -6,7 +6,7 @@ Module Program
         AddHandler Application.ThreadException, AddressOf Application_ThreadException
 
         ' Run the application
-        Application.Run(New frmMain())
+        Application.Run(frmLogin)
     End Sub
 
     ' Handle the exception when an error occurs

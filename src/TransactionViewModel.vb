@@ -237,4 +237,8 @@ Public Class TransactionViewModel
             Return False
         End If
     End Function
+
+    Public Sub SendText(phone As String, message As String)
+        WhatsAppManager.SendText(phone, message)
+    End Sub
 End Class

@@ -33,7 +33,7 @@ Partial Public Class UC_SaleAndReturnInvoice
     ''' </summary>
     Private isUpdating As Boolean = False
     Private isCustomerBalanceLoading As Boolean = False
-    Private isOpeningForNew As Boolean = True ' يتم التحكم فيه من الخارج
+    Friend isOpeningForNew As Boolean = True ' يتم التحكم فيه من الخارج
     ''' <summary>
     ''' The invoice type is set on both the control and viewModel. Assigning InvoiceType after
     ''' construction does not reach viewModel.

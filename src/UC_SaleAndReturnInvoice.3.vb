@@ -670,7 +670,13 @@ Partial Public Class UC_SaleAndReturnInvoice
 #Region "Delete"
 
     Private Sub BTN_DELETE_Click(sender As Object, e As EventArgs) Handles BTN_DELETE.Click
-
+        ' A new invoice not yet saved has no header, so there is nothing to delete.
+        If viewModel.LoadInvoiceHeader(currentInvoiceId) Is Nothing Then Return
+        If MessageBox.Show($"هل أنت متأكد من حذف الفاتورة رقم {currentInvoiceId}؟", "تأكيد الحذف",
+                           MessageBoxButtons.YesNo, MessageBoxIcon.Warning) <> DialogResult.Yes Then Return
+        viewModel.DeleteInvoice(currentInvoiceId)
+        ResetForm(True)
+        MessageHelper.ShowSuccess("تم حذف الفاتورة بنجاح.", "عملية ناجحه")
     End Sub
 
 

@@ -9,7 +9,7 @@ Partial Public Class frmConfigurationApp
     Inherits System.Windows.Forms.Form
 
 
-    Private Sub frmConfigurationApp_Load(sender As Object, e As EventArgs)
+    Private Sub frmConfigurationApp_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' _isReady stays False while every control is filled. RenderPreview then runs once, after
         ' the barcode template values are all in place.
         _isReady = False

@@ -3,13 +3,6 @@ Imports Bunifu.UI.WinForms
 Partial Public Class frmGetCustomer
     Inherits System.Windows.Forms.Form
 
-    Partial Private Class CustomerRow
-        Public Property CustomerCode As String
-        Public Property Phone As String
-        Public Property Name As String
-        Public Property Balance As Decimal
-    End Class
-
     ''' <summary>
     ''' Sends the current customer list as one report to the typed number. Only an empty box is
     ''' rejected; spaces pass the check.

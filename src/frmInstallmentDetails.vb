@@ -21,7 +21,7 @@ Public Class frmInstallmentDetails
 
     Sub New(planId As Integer, planInfo As InstallmentModel)
         InitializeComponent()
-        Utils.FormHelper.ApplyStandardStyle(Me, "عرض الأقساط")
+        FormHelper.ApplyStandardStyle(Me, "عرض الأقساط")
         _planId = planId
         _planInfo = planInfo
     End Sub

@@ -5,7 +5,6 @@ Imports System.Linq
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
-    Const CorrectPassword As String = "<PASSWORD>"
     ''' <summary>
     ''' Opens the database manager only when the entered text matches CorrectPassword; any other
     ''' input shows an error and opens nothing.

@@ -134,7 +134,7 @@ Partial Public Class frmProducts
             End If
             Dim OpeningBalances = ReadOpeningBalances(CInt(prdcode), CInt(selectUnitCode), baseQty)
 
-            For Each val In OpeningBalances
+            For Each val As ProductTransactionModel In OpeningBalances
                 productTransactionViewModel.AddTransaction(val)
             Next
 

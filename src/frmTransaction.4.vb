@@ -441,11 +441,11 @@ Partial Public Class frmTransaction
     End Sub
     Private Function GetTransactionTypeText(ByVal transactionTypeValue As Integer) As String
         Select Case transactionTypeValue
-            Case TransactionType.IN
+            Case TransactionTypeEnum.IN_COMING
                 Return "عملية داخلة"
-            Case TransactionType.OUT
+            Case TransactionTypeEnum.OUT_GOING
                 Return "عملية خارجة"
-            Case TransactionType.TRANSFAIR
+            Case TransactionTypeEnum.TA7WEEL_FAWRY
                 Return "تحويل داخلي"
             ' Values outside the three known types get the "unknown" label instead of failing.
             Case Else

@@ -156,9 +156,9 @@ Public Class frmTransactionMover
         End Using
     End Sub
 
-    ' دالة لحذف الحساب من الجدول ACCOUNTS
+    ' دالة لحذف الحساب من الجدول ACCOUNT_CODE
     Private Sub DeleteAccount(accountCode As Integer)
-        Using cmd As New SqlCommand("DELETE FROM ACCOUNTS WHERE ACCOUNT_CODE = @Code", conn)
+        Using cmd As New SqlCommand("DELETE FROM ACCOUNT_CODE WHERE ACCOUNT_CODE = @Code", conn)
             cmd.Parameters.AddWithValue("@Code", accountCode)
             cmd.ExecuteNonQuery()
         End Using

@@ -38,6 +38,13 @@ Public Enum TransactionTypeEnum
     IN_COMING = 1
     OUT_GOING = 2
     TA7WEEL_FAWRY = 3
+    ' Names the product-module screens use for the same codes.
+    Deposit = IN_COMING
+    Revenue = IN_COMING
+    TAKEN = IN_COMING
+    Refund = OUT_GOING
+    Expense = OUT_GOING
+    PAID = OUT_GOING
 End Enum
 
 Public Enum TransactionSourceEnum
@@ -51,6 +58,12 @@ Public Enum TransactionSourceEnum
     SENA3A = 8
     MASROOFAT = 9
     OPENING = 10
+    ' Names the product-module screens use for the same codes.
+    SaleInvoice = BE3_NAKDY
+    SaleReturnInvoice = MORTAGA3_BE3
+    PurchaseInvoice = SHERA2_NAKDY
+    PurchaseReturnInvoice = MORTAGA3_SHERA2
+    Expense = MASROOFAT
 End Enum
 
 ''' <summary>
@@ -118,6 +131,7 @@ Public Enum SaleTypeEnum
     RETAIL = 1
     WHOLESALE = 2
     ALT_PRICE = 3
+    ALT = ALT_PRICE
 End Enum
 
 Public Enum BarcodeType
@@ -140,4 +154,12 @@ Public Enum PricePos
     None = 0
     AboveBarcode = 1
     BelowBarcode = 2
+End Enum
+
+''' <summary>
+''' ACTION_TYPE of a TRANSACTIONS_HISTORY row.
+''' </summary>
+Public Enum TransactionLogAction
+    Insert = 1
+    UPDATE = 2
 End Enum
