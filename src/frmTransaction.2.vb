@@ -374,7 +374,7 @@ Partial Public Class frmTransaction
         Dim dt As New DenominationDataSet.DenominationDataTable()
         Dim values() As Integer = {200, 100, 50, 20, 10, 5, 1}
 
-        Dim countInDenominations = Function(list As List(Of DenominationModel), value As Integer, dir As Integer) list.Where(Function(x) x.Quantity = value AndAlso x.DirectionId = dir).Sum(Function(x) x.Quantity)
+        Dim countInDenominations = Function(list As List(Of DenominationModel), value As Integer, dir As Integer) list.Where(Function(x) x.Denomination = value AndAlso x.DirectionId = dir).Sum(Function(x) x.Quantity)
 
 
         ' --- حساب قيم الإيداع وإضافة صف واحد ---

@@ -60,6 +60,8 @@ Public Class TdsConnection
         Catch ex As IOException
         Catch ex As SocketException
         Catch ex As ObjectDisposedException
+        Catch ex As Exception
+            Console.WriteLine($"spid {spid}: {ex}")
         Finally
             If session IsNot Nothing Then
                 Try
@@ -120,8 +122,10 @@ Public Class TdsConnection
         End If
         Try
             session = New SqlSession(database)
-        Catch ex As SqlServerError
-            w.WriteError(ex.Number, ex.State, ex.Severity, ex.Message, ServerName)
+        Catch ex As Exception
+            Dim err = TryCast(ex, SqlServerError)
+            If err Is Nothing Then Console.WriteLine($"spid {spid}: {ex}")
+            w.WriteError(If(err Is Nothing, 4060, err.Number), If(err Is Nothing, CByte(1), err.State), If(err Is Nothing, CByte(11), err.Severity), ex.Message, ServerName)
             w.WriteDone(TdsWriter.TokenDone, TdsWriter.DoneError, 0, 0)
             Send(w)
             Return
@@ -139,12 +143,16 @@ Public Class TdsConnection
 
     ' SQL batch (1), RPC (3) or transaction-manager request (14).
     Private Sub Request(msg As TdsMessage)
+        Dim w As New TdsWriter()
         Dim body As New TdsWriter()
         Dim rolledBack = False
         Dim r As New TdsReader(msg.Data)
         Try
             If session Is Nothing Then Throw New SqlServerError(18456, "Login required.", 1) With {.Severity = 14}
-            If (msg.Status And TdsPackets.StatusResetConnection) <> 0 Then session.ResetConnection()
+            If (msg.Status And TdsPackets.StatusResetConnection) <> 0 Then
+                session.ResetConnection()
+                WriteEnvChanges(w, True)
+            End If
             r.SkipAllHeaders()
             Select Case msg.Type
                 Case &H1
@@ -171,7 +179,6 @@ Public Class TdsConnection
             body.WriteError(number, state, severity, ex.Message, ServerName)
             body.WriteDone(If(msg.Type = &H3, TdsWriter.TokenDoneProc, TdsWriter.TokenDone), TdsWriter.DoneError, 0, 0)
         End Try
-        Dim w As New TdsWriter()
         WriteEnvChanges(w, rolledBack)
         w.WriteBytes(body.ToArray())
         Send(w)

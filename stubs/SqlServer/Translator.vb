@@ -119,8 +119,7 @@ Public Module Translator
         "analyse", "analyze", "array", "asymmetric", "both", "do", "false", "true", "limit", "offset", "only",
         "placing", "returning", "symmetric", "variadic", "window", "lateral", "leading", "trailing", "localtime",
         "localtimestamp", "verbose", "ilike", "similar", "notnull", "freeze", "concurrently", "overlaps",
-        "current_role", "current_catalog", "collation", "authorization", "binary", "cross", "outer", "inner",
-        "natural", "tablesample"}
+        "current_role", "current_catalog"}
 
     ' ================= tokenizer =================
     Private Function IsWordStart(c As Char) As Boolean
@@ -359,20 +358,20 @@ Public Module Translator
     End Function
 
     Public Class BatchParser
-        Private ReadOnly T As List(Of Tok)
+        Private ReadOnly Src As List(Of Tok)
         Private P As Integer
 
         Public Sub New(toks As List(Of Tok))
-            T = toks
+            Src = toks
         End Sub
 
         Private Function At(i As Integer) As Tok
-            If i < T.Count Then Return T(i)
+            If i < Src.Count Then Return Src(i)
             Return Nothing
         End Function
 
         Private Sub SkipSemis()
-            While P < T.Count AndAlso T(P).Kind = TokKind.Semi
+            While P < Src.Count AndAlso Src(P).Kind = TokKind.Semi
                 P += 1
             End While
         End Sub
@@ -381,7 +380,7 @@ Public Module Translator
             Dim list As New List(Of StmtNode)
             While True
                 SkipSemis()
-                If P >= T.Count Then Exit While
+                If P >= Src.Count Then Exit While
                 list.Add(ParseStatement())
             End While
             Return list
@@ -391,8 +390,8 @@ Public Module Translator
             Dim list As New List(Of StmtNode)
             While True
                 SkipSemis()
-                If P >= T.Count Then Throw New SqlServerError(102, "Incorrect syntax near the end of the batch: END expected.")
-                If T(P).IsWord("END") Then
+                If P >= Src.Count Then Throw New SqlServerError(102, "Incorrect syntax near the end of the batch: END expected.")
+                If Src(P).IsWord("END") Then
                     P += 1
                     If kind IsNot Nothing AndAlso At(P) IsNot Nothing AndAlso At(P).IsWord(kind) Then P += 1
                     Return list
@@ -417,7 +416,7 @@ Public Module Translator
 
         Public Function ParseStatement() As StmtNode
             SkipSemis()
-            Dim t = T(P)
+            Dim t = Src(P)
             Dim nx = At(P + 1)
             If t.IsWord("BEGIN") Then
                 If nx IsNot Nothing AndAlso nx.IsWord("TRY") Then
@@ -461,15 +460,15 @@ Public Module Translator
                 While True
                     Dim v As New DeclareVar()
                     If At(P) Is Nothing OrElse At(P).Kind <> TokKind.Var Then Throw New SqlServerError(102, "Incorrect syntax near DECLARE.")
-                    v.Name = T(P).Text
+                    v.Name = Src(P).Text
                     P += 1
                     If At(P) IsNot Nothing AndAlso At(P).IsWord("AS") Then P += 1
                     v.TypeToks = New List(Of Tok)
-                    v.TypeToks.Add(T(P))
+                    v.TypeToks.Add(Src(P))
                     P += 1
                     If At(P) IsNot Nothing AndAlso At(P).Kind = TokKind.LParen Then
-                        Dim c = MatchParen(T, P)
-                        v.TypeToks.AddRange(T.GetRange(P, c - P + 1))
+                        Dim c = MatchParen(Src, P)
+                        v.TypeToks.AddRange(Src.GetRange(P, c - P + 1))
                         P = c + 1
                     End If
                     If At(P) IsNot Nothing AndAlso At(P).IsOp("=") Then
@@ -487,7 +486,7 @@ Public Module Translator
             End If
             If t.IsWord("SET") AndAlso nx IsNot Nothing AndAlso nx.Kind = TokKind.Var Then
                 P += 2
-                Dim op = T(P)
+                Dim op = Src(P)
                 P += 1
                 Dim expr = Scan(P, "SET", False)
                 If op.Text <> "=" Then
@@ -555,8 +554,8 @@ Public Module Translator
             Dim mainKw As String = If(first = "WITH", "", first)
             Dim sawValues = False
             Dim i = pos
-            While i < T.Count
-                Dim tk = T(i)
+            While i < Src.Count
+                Dim tk = Src(i)
                 If tk.Kind = TokKind.LParen Then
                     depth += 1
                 ElseIf tk.Kind = TokKind.RParen Then
@@ -580,15 +579,15 @@ Public Module Translator
                 End If
                 i += 1
             End While
-            Dim r = T.GetRange(start, i - start)
+            Dim r = Src.GetRange(start, i - start)
             pos = i
             Return r
         End Function
 
         Private Function IsStart(i As Integer, first As String, mainKw As String, sawValues As Boolean) As Boolean
-            Dim tk = T(i)
+            Dim tk = Src(i)
             If tk.Kind <> TokKind.Ident OrElse tk.Quoted Then Return False
-            Dim prev = If(i > 0, T(i - 1), Nothing)
+            Dim prev = If(i > 0, Src(i - 1), Nothing)
             Dim nx = At(i + 1)
             If prev IsNot Nothing AndAlso prev.Kind = TokKind.Dot Then Return False
             If nx IsNot Nothing AndAlso nx.Kind = TokKind.Dot Then Return False
@@ -978,9 +977,17 @@ Public Module Translator
                 Dim itemEndPositions As New List(Of Integer)
                 While j < toks.Count
                     Dim u = toks(j)
-                    If u.Kind = TokKind.LParen Then d += 1
-                    If u.Kind = TokKind.RParen Then d -= 1
-                    If d < 0 Then Exit While
+                    If u.Kind = TokKind.LParen Then
+                        d += 1
+                        j += 1
+                        Continue While
+                    End If
+                    If u.Kind = TokKind.RParen Then
+                        d -= 1
+                        If d < 0 Then Exit While
+                        j += 1
+                        Continue While
+                    End If
                     If d = 0 Then
                         If u.Kind = TokKind.Semi OrElse u.IsWord("UNION", "EXCEPT", "INTERSECT", "OFFSET", "FETCH", "FOR", "OPTION", "ROWS", "RANGE") OrElse
                            (u.Kind = TokKind.Raw AndAlso u.Text = "LIMIT") OrElse u.Kind = TokKind.RParen Then Exit While
@@ -1109,6 +1116,94 @@ Public Module Translator
         End If
         toks = ProcessLevel(toks)
         Return Render(toks)
+    End Function
+
+    ' ================= UNION branches with bare NULL columns =================
+    ' PostgreSQL types a NULL column of the first UNION branches as text before it sees the typed
+    ' branch that follows; SQL Server takes the type from any branch. The engine calls this after
+    ' such an error: each branch is probed for its column types, and bare NULLs get a typed CAST.
+    Public Function FixUnionNulls(pgSql As String, probe As Func(Of String, List(Of String))) As String
+        Return Render(FixUnionLevel(Tokenize(pgSql), probe))
+    End Function
+
+    Private Function FixUnionLevel(toks As List(Of Tok), probe As Func(Of String, List(Of String))) As List(Of Tok)
+        Dim flat As New List(Of Tok)
+        Dim i = 0
+        While i < toks.Count
+            If toks(i).Kind = TokKind.LParen Then
+                Dim c = MatchParen(toks, i)
+                flat.Add(toks(i))
+                flat.AddRange(FixUnionLevel(toks.GetRange(i + 1, c - i - 1), probe))
+                flat.Add(toks(c))
+                i = c + 1
+            Else
+                flat.Add(toks(i))
+                i += 1
+            End If
+        End While
+        Dim idx = Depth0Indices(flat)
+        Dim setOps = idx.Where(Function(k) flat(k).IsWord("UNION", "EXCEPT", "INTERSECT")).ToList()
+        If setOps.Count = 0 Then Return flat
+        Dim firstSel = idx.FirstOrDefault(Function(k) flat(k).IsWord("SELECT"))
+        Dim prefix = flat.GetRange(0, firstSel)
+        ' branch ranges [start, end)
+        Dim ranges As New List(Of Integer())
+        Dim start = firstSel
+        For Each op In setOps
+            ranges.Add({start, op})
+            start = op + 1
+            If start < flat.Count AndAlso flat(start).IsWord("ALL", "DISTINCT") Then start += 1
+        Next
+        ranges.Add({start, flat.Count})
+        ' select-list items of each branch: list of (startIdx, endIdx) of tokens
+        Dim items As New List(Of List(Of Integer()))
+        For Each r In ranges
+            Dim list As New List(Of Integer())
+            If flat(r(0)).IsWord("SELECT") Then
+                Dim s0 = r(0) + 1
+                If flat(s0).IsWord("DISTINCT", "ALL") Then s0 += 1
+                Dim d = 0
+                Dim itemStart = s0
+                For k = s0 To r(1) - 1
+                    If flat(k).Kind = TokKind.LParen Then d += 1
+                    If flat(k).Kind = TokKind.RParen Then d -= 1
+                    If d = 0 AndAlso (flat(k).Kind = TokKind.Comma OrElse flat(k).IsWord("FROM", "WHERE", "GROUP", "ORDER") OrElse (flat(k).Kind = TokKind.Raw AndAlso flat(k).Text = "LIMIT")) Then
+                        list.Add({itemStart, k})
+                        itemStart = k + 1
+                        If flat(k).Kind <> TokKind.Comma Then Exit For
+                    End If
+                    If k = r(1) - 1 Then list.Add({itemStart, r(1)})
+                Next
+            End If
+            items.Add(list)
+        Next
+        Dim isBareNull = Function(it As Integer()) flat(it(0)).IsWord("NULL") AndAlso (it(1) - it(0) = 1 OrElse flat(it(0) + 1).IsWord("AS") OrElse (it(1) - it(0) = 2 AndAlso flat(it(0) + 1).Kind = TokKind.Ident))
+        If Not items.Any(Function(l) l.Any(Function(it) isBareNull(it))) Then Return flat
+        Dim cte = If(prefix.Count > 0 AndAlso prefix(0).IsWord("WITH"), Render(prefix) & " ", "")
+        Dim types As New List(Of List(Of String))
+        For b = 0 To ranges.Count - 1
+            Dim t As List(Of String) = Nothing
+            Try
+                t = probe(cte & "SELECT * FROM (" & Render(flat.GetRange(ranges(b)(0), ranges(b)(1) - ranges(b)(0))) & ") tsql_probe LIMIT 0")
+            Catch
+            End Try
+            types.Add(t)
+        Next
+        Dim replacements As New Dictionary(Of Integer, String)
+        For b = 0 To ranges.Count - 1
+            For pos = 0 To items(b).Count - 1
+                If Not isBareNull(items(b)(pos)) Then Continue For
+                For other = 0 To ranges.Count - 1
+                    If types(other) Is Nothing OrElse pos >= types(other).Count OrElse pos >= items(other).Count OrElse isBareNull(items(other)(pos)) Then Continue For
+                    replacements(items(b)(pos)(0)) = "CAST(NULL AS " & types(other)(pos) & ")"
+                    Exit For
+                Next
+            Next
+        Next
+        For Each kv In replacements
+            flat(kv.Key) = RawTok(kv.Value)
+        Next
+        Return flat
     End Function
 
     ''' Translates a scalar expression (IF condition, DECLARE initialiser).

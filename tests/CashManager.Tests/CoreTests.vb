@@ -1,3 +1,4 @@
+<Collection("App")>
 Public Class CoreTests
 
     <Fact>

@@ -2,6 +2,7 @@ Imports System.Diagnostics
 Imports System.IO
 Imports Microsoft.Reporting.WinForms
 
+<Collection("App")>
 Public Class ReportsTests
     ''' <summary>Where the stand-in printer (cups-pdf, set up by .ci/cups.sh) writes its jobs.</summary>
     Private Shared ReadOnly PrintedDir As String = If(Environment.GetEnvironmentVariable("CUPS_PDF_OUT"), "/var/spool/cups-pdf/out")

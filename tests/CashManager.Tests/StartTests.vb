@@ -1,5 +1,6 @@
 Imports System.Threading
 
+<Collection("App")>
 Public Class StartTests
     <Fact>
     Public Sub ProgramStartOpensTheLoginFormWithItsVersion()

@@ -98,3 +98,18 @@ Public Module Ui
     Public Const AdminName As String = "admin"
     Public Const AdminPassword As String = "admin"
 End Module
+
+''' <summary>
+''' Every test class joins this collection, so the program's server setting points at the SQL Server
+''' stand-in before any test reaches the database.
+''' </summary>
+<CollectionDefinition("App")>
+Public Class AppCollection
+    Implements ICollectionFixture(Of AppFixture)
+End Class
+
+Public Class AppFixture
+    Public Sub New()
+        Global.CashManager.My.MySettings.Default.ServerName = "127.0.0.1,1433"
+    End Sub
+End Class
