@@ -133,7 +133,7 @@ Public Class SqlCorpusTests
     Private Shared Function Sample(name As String) As Object
         Dim n = name.ToLowerInvariant().TrimStart("@"c)
         If Regex.IsMatch(n, "barcode|name|note|phone|title|desc|password|json|path|model|val$|search|^r$") Then Return "1"
-        If Regex.IsMatch(n, "account|customer|supplier|store|product|invoice|plan|code|id$|by$|user|type$|count$|direction|year|qty$") Then Return 1
+        If Regex.IsMatch(n, "^to$|^from$|account|customer|supplier|store|product|invoice|plan|code|id$|by$|user|type$|count$|direction|year|qty$") Then Return 1
         If Regex.IsMatch(n, "amount|price|limit|profit|fee|ratio|percent|balance|quantity|discount|total|margin|value") Then Return 1.5D
         If Regex.IsMatch(n, "^is|active|external|virtual|repeated|merge") Then Return True
         If Regex.IsMatch(n, "date|_at$|at$|from|^to|start|end|time|day|now") Then Return New DateTime(2024, 1, 15, 10, 30, 0)

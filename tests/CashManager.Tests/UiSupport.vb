@@ -110,6 +110,6 @@ End Class
 
 Public Class AppFixture
     Public Sub New()
-        Global.CashManager.My.MySettings.Default.ServerName = "127.0.0.1,1433"
+        Global.CashManager.My.MySettings.Default.ServerName = If(Environment.GetEnvironmentVariable("CM_SERVER"), "127.0.0.1,1433")
     End Sub
 End Class
