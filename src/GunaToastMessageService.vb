@@ -129,7 +129,8 @@ Public Class GunaToastMessageService
         ' Visible stays true during the fade-out, so ShowWindow only runs after the toast was
         ' hidden.
         If Not toastForm.Visible Then
-            ShowWindow(toastForm.Handle, SW_SHOWNOACTIVATE) 'نعرض الفورم بدون تفعيله ليمنع انتقال التركيز
+            ' Mono has no user32 ShowWindow, so there the form is shown through WinForms.
+            If Type.GetType("Mono.Runtime") IsNot Nothing Then toastForm.Show() Else ShowWindow(toastForm.Handle, SW_SHOWNOACTIVATE) 'نعرض الفورم بدون تفعيله ليمنع انتقال التركيز
         End If
 
         fadeTimer.Start()

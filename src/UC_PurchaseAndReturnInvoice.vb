@@ -511,7 +511,7 @@ Public Class UC_PurchaseAndReturnInvoice
 
     Private Function BuildTransactionModel(invoiceId As Integer, paidAmount As Decimal, notes As String, accountCode As Integer) As TransactionModel
         Dim isReturn = Me.InvoiceType = InvoiceTypeEnum.PurchaseReturn
-        Dim transactionType = If(isReturn, TransactionTypeEnum.Expense, TransactionTypeEnum.Revenue)
+        Dim transactionType = If(isReturn, TransactionTypeEnum.Revenue, TransactionTypeEnum.Expense)
         Dim sourceType = If(isReturn, TransactionSourceEnum.PurchaseReturnInvoice, TransactionSourceEnum.PurchaseInvoice)
 
         ' The cash transaction's party is always the external supplier code loaded at startup, not

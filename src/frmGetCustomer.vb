@@ -33,7 +33,7 @@ Partial Public Class frmGetCustomer
     Private selectedIsExternal As Boolean
     Private selectedIsActive As Boolean
     Private customerData As DataTable
-    Private transactionViewModel As TransactionViewModel
+    Private transactionViewModel As New TransactionViewModel
 
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()>

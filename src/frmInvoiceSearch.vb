@@ -29,7 +29,8 @@ Public Class frmInvoiceSearch
         ' This runs after the load-time dates are set, so the pickers end up at the current
         ' moment. The range combo is initialised last.
         ClearInputs()
-        DataGridHelper.ApplyDefaultStyle(DataGridResult, DataGridViewAutoSizeColumnsMode.Fill)
+        ' The first search makes the columns RenameGridColumns names, so they are generated until then.
+        DataGridHelper.ApplyDefaultStyle(DataGridResult, DataGridViewAutoSizeColumnsMode.Fill, Nothing, Nothing, Nothing, Nothing, 35, True)
         DataGridStylingHelper.ApplyStyling(DataGridResult, GetStyleOptions())
 
         DateRangeComboHelper.InitCombo(COMBO_DATE_RANGE, START_DATE, END_DATE)

@@ -20,8 +20,8 @@ Partial Public Class frmProducts
         Next
     End Sub
     ''' <summary>
-    ''' Save reads this text back as the new PRODUCT_CODE, so it must be refilled after every clear
-    ''' of the panel.
+    ''' The code shown for a new product (ReadModelFromUI parses it), so it must be refilled after
+    ''' every clear of the panel.
     ''' </summary>
     Private Sub LoadNextCode()
         Dim nextCode = viewModel.GetNextProductCode()
@@ -123,7 +123,9 @@ Partial Public Class frmProducts
             Dim result As ProductModel = ReadModelFromUI()
             ' Add new product
             viewModel.AddNewProduct(result)
-            Dim prdcode As String = TXT_PRODUCT_CODE.Text()
+            ' The identity gives the new product the highest code; the shown code is stale once the
+            ' last product was deleted, as the identity does not reuse codes.
+            Dim prdcode As String = viewModel.GetNextProductCode() - 1
             Dim selectUnitCode = COMBO_UNIT_CODE.SelectedValue
             ' If the unit row is not found, or its BASE_QUANTITY is null, baseQty stays 1. For
             ' example, a unit with BASE_QUANTITY 12 writes 12 into every opening transaction.

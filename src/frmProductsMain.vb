@@ -88,8 +88,10 @@ Public Class frmProductsMain
 
 #Region "Navigation"
 
+    ' frmProducts and frmProductTransactions bind their grids again in Load after turning column
+    ' generation off, so each opening gets a fresh form.
     Private Sub BTN_PRODUCTS_Click(sender As Object, e As EventArgs) Handles BTN_PRODUCTS.Click
-        frmProducts.ShowDialog()
+        Call New frmProducts().ShowDialog()
     End Sub
 
     Private Sub BTN_INVOICES_Click(sender As Object, e As EventArgs) Handles BTN_INVOICES.Click
@@ -101,7 +103,7 @@ Public Class frmProductsMain
     End Sub
 
     Private Sub BTN_PRODUCT_TRANSACTIONS_Click(sender As Object, e As EventArgs) Handles BTN_PRODUCT_TRANSACTIONS.Click
-        frmProductTransactions.ShowDialog()
+        Call New frmProductTransactions().ShowDialog()
     End Sub
 
     Private Sub BTN_FINANCIAL_TRANSACTION_Click(sender As Object, e As EventArgs) Handles BTN_FINANCIAL_TRANSACTION.Click

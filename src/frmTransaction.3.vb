@@ -115,6 +115,7 @@ Partial Public Class frmTransaction
                 Dim printReport As New Microsoft.Reporting.WinForms.LocalReport()
                 If My.Settings.CHK_TRANSACTION_DENOMINATIONS_VISIBLE Then
                     printReport.ReportPath = reportPathWithFeaat
+                    printReport.DataSources.Add(New ReportDataSource("DenominationDataSet", denomTable))
                 Else
                     printReport.ReportPath = reportPath
                 End If

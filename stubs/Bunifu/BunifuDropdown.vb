@@ -29,6 +29,43 @@ Namespace Bunifu.UI.WinForms
             Right
         End Enum
 
+        ' WinForms finds a bound item by the value converted to the value column's type (the pickers
+        ' hand codes back as text); Mono compares the value as given, so a code as text selects nothing.
+        Public Shadows Property SelectedValue As Object
+            Get
+                Return MyBase.SelectedValue
+            End Get
+            Set(value As Object)
+                Dim code As Integer
+                If TypeOf value Is String AndAlso Items.Count > 0 AndAlso ValueMember <> "" AndAlso Integer.TryParse(CStr(value), code) Then
+                    If TypeOf FilterItemOnProperty(Items(0), ValueMember) Is Integer Then value = code
+                End If
+                MyBase.SelectedValue = value
+            End Set
+        End Property
+
+        ' WinForms leaves the bound list where it is when the selection is cleared; Mono moves the list
+        ' to its first row, which selects that row again. The second clear holds, and the passing
+        ' selection of the first row raises nothing.
+        Private clearing As Boolean
+
+        Public Shadows Property SelectedIndex As Integer
+            Get
+                Return MyBase.SelectedIndex
+            End Get
+            Set(value As Integer)
+                clearing = value = -1
+                MyBase.SelectedIndex = value
+                If clearing AndAlso MyBase.SelectedIndex <> -1 Then MyBase.SelectedIndex = -1
+                clearing = False
+            End Set
+        End Property
+
+        Protected Overrides Sub OnSelectedIndexChanged(e As EventArgs)
+            If clearing AndAlso MyBase.SelectedIndex <> -1 Then Return
+            MyBase.OnSelectedIndexChanged(e)
+        End Sub
+
         Public Property BorderColor As Color
         Public Property BorderRadius As Integer
         Public Property Color As Color

@@ -99,5 +99,15 @@ Namespace Guna.UI2.WinForms
         Inherits NumericUpDown
 
         Public Property BorderRadius As Integer
+
+        ' Like the picker: see-through colours are left out (UC_SaleAndReturnInvoice's designer).
+        Public Overrides Property BackColor As Color
+            Get
+                Return MyBase.BackColor
+            End Get
+            Set(value As Color)
+                If value.A = 255 Then MyBase.BackColor = value
+            End Set
+        End Property
     End Class
 End Namespace

@@ -87,6 +87,11 @@ Namespace Guna.UI2.WinForms
     Public Class Guna2ProgressBar
         Inherits ProgressBar
 
+        ' The designers give it a transparent BackColor (StatisticCard).
+        Public Sub New()
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True)
+        End Sub
+
         Public Property BorderRadius As Integer
         Public Property ProgressColor As Color
         Public Property ProgressColor2 As Color

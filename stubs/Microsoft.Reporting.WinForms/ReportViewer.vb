@@ -1,5 +1,5 @@
 ' Stand-in for the Microsoft.Reporting.WinForms.ReportViewer control (Microsoft Report Viewer): in local mode it
-' renders its LocalReport and shows the pages one under the other.
+' renders its LocalReport and shows the pages one under the other; its toolbar's Print button prints them.
 Imports System.Drawing
 Imports System.Windows.Forms
 
@@ -19,9 +19,33 @@ Namespace Microsoft.Reporting.WinForms
 
         Private ReadOnly _pages As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .AutoScroll = True, .FlowDirection = FlowDirection.TopDown, .WrapContents = False, .BackColor = Color.Gray}
 
+        Private ReadOnly _toolbar As New ToolStrip With {.Dock = DockStyle.Top}
+
         Public Sub New()
             Controls.Add(_pages)
+            _toolbar.Items.Add("Print", Nothing, Sub() PrintDialog())
+            Controls.Add(_toolbar)
         End Sub
+
+        ' The print dialog picks the printer; each rendered page is drawn over the whole sheet.
+        Public Function PrintDialog() As DialogResult
+            Dim pages = LocalReport.RenderPages(Nothing)
+            Using document As New Global.System.Drawing.Printing.PrintDocument With {.DocumentName = Global.System.IO.Path.GetFileNameWithoutExtension(LocalReport.ReportPath)},
+                  dialog As New Global.System.Windows.Forms.PrintDialog With {.Document = document}
+                Dim result = dialog.ShowDialog(Me)
+                If result <> DialogResult.OK Then Return result
+                Dim index = 0
+                AddHandler document.PrintPage, Sub(sender, e)
+                                                   Using image = PageWriters.DrawPage(pages(index), 150)
+                                                       e.Graphics.DrawImage(image, e.PageBounds)
+                                                   End Using
+                                                   index += 1
+                                                   e.HasMorePages = index < pages.Count
+                                               End Sub
+                document.Print()
+                Return result
+            End Using
+        End Function
 
         Public Property ProcessingMode As ProcessingMode
         Public ReadOnly Property ServerReport As New ServerReport()

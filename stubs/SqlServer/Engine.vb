@@ -333,6 +333,9 @@ Public Class SqlSession
     ' ================= public API =================
     Public Function ExecuteBatch(sql As String, params As IList(Of SqlParam)) As List(Of SqlResult)
         _vars = New Dictionary(Of String, VarValue)(StringComparer.OrdinalIgnoreCase)
+        ' each batch (and each sp_executesql) is its own scope for variables, SCOPE_IDENTITY and THROW
+        _ctx.ScopeIdentity = Nothing
+        _ctx.LastError = Nothing
         If params IsNot Nothing Then
             For Each p In params
                 _vars(p.Name.Trim()) = New VarValue With {.Value = p.Value, .TsqlType = If(p.TypeName, ""), .IsParam = True}

@@ -1123,7 +1123,9 @@ Public Module Translator
     ' branch that follows; SQL Server takes the type from any branch. The engine calls this after
     ' such an error: each branch is probed for its column types, and bare NULLs get a typed CAST.
     Public Function FixUnionNulls(pgSql As String, probe As Func(Of String, List(Of String))) As String
-        Return Render(FixUnionLevel(Tokenize(pgSql), probe))
+        ' the text is PostgreSQL already: its keywords (LIMIT, LATERAL, RETURNING) stay as written
+        Dim toks = Tokenize(pgSql).Select(Function(t) If(t.Kind = TokKind.Ident AndAlso Not t.Quoted AndAlso PgReserved.Contains(t.Text), RawTok(t.Text), t)).ToList()
+        Return Render(FixUnionLevel(toks, probe))
     End Function
 
     Private Function FixUnionLevel(toks As List(Of Tok), probe As Func(Of String, List(Of String))) As List(Of Tok)
@@ -1157,8 +1159,11 @@ Public Module Translator
         ranges.Add({start, flat.Count})
         ' select-list items of each branch: list of (startIdx, endIdx) of tokens
         Dim items As New List(Of List(Of Integer()))
-        For Each r In ranges
+        For Each rr In ranges
             Dim list As New List(Of Integer())
+            Dim r = rr
+            ' a branch in parentheses (TOP becomes LIMIT there): its select list is inside
+            If flat(r(0)).Kind = TokKind.LParen AndAlso MatchParen(flat, r(0)) = r(1) - 1 Then r = {r(0) + 1, r(1) - 1}
             If flat(r(0)).IsWord("SELECT") Then
                 Dim s0 = r(0) + 1
                 If flat(s0).IsWord("DISTINCT", "ALL") Then s0 += 1

@@ -1,5 +1,6 @@
 Imports System.Data.SqlClient
 Imports System.IO
+Imports System.Runtime.CompilerServices
 Imports System.Text.RegularExpressions
 
 ''' <summary>
@@ -37,6 +38,14 @@ Public Class SqlCorpusTests
         End Using
         Assert.True(statements.Count > 150, statements.Count & " statements found")
         Assert.True(failures.Count = 0, String.Join(vbLf, failures))
+    End Sub
+
+    <Fact>
+    Public Sub VersionRunnerUpdatesTheDatabaseBuiltFromTheSchema()
+        ' A connection string with no version recorded on this machine, so every package runs.
+        Dim connStr = DatabaseManager.GetNewConnection().ConnectionString & "Application Name=" & Guid.NewGuid().ToString("N") & ";"
+        Call New VersionRunner(connStr, "CashManager").Run("99.0.0")
+        Assert.Equal("2.1.7.2", New LocalStateStore("CashManager").GetLastApplied(connStr))
     End Sub
 
     <Fact>
@@ -82,11 +91,8 @@ Public Class SqlCorpusTests
     ''' String literals of src/*.vb that hold a whole statement: not joined to other text with &amp;,
     ''' no interpolation, balanced parentheses. Keyed by file:line.
     ''' </summary>
-    Private Shared Function WholeStatements() As Dictionary(Of String, String)
-        Dim dir = AppDomain.CurrentDomain.BaseDirectory
-        While Not File.Exists(Path.Combine(dir, "src", "CashManager.vbproj"))
-            dir = Path.GetDirectoryName(dir.TrimEnd(Path.DirectorySeparatorChar))
-        End While
+    Private Shared Function WholeStatements(<CallerFilePath> Optional thisFile As String = "") As Dictionary(Of String, String)
+        Dim dir = Path.GetFullPath(Path.Combine(Path.GetDirectoryName(thisFile), "..", ".."))
         Dim result As New Dictionary(Of String, String)
         For Each file In Directory.GetFiles(Path.Combine(dir, "src"), "*.vb")
             Dim text = IO.File.ReadAllText(file)

@@ -33,17 +33,28 @@ Public Module Ui
         ready.WaitOne()
     End Sub
 
-    ''' <summary>Runs the action on the UI thread; its exception reaches the test.</summary>
+    Private abandon As Boolean
+
+    ''' <summary>
+    ''' Runs the action on the UI thread; its exception reaches the test. A run that doesn't return
+    ''' within three minutes has its open dialogs cancelled and fails, so no test hangs the suite.
+    ''' </summary>
     Public Sub Run(action As Action)
         EnsureStarted()
         Dim failure As Exception = Nothing
-        host.Invoke(Sub()
-                        Try
-                            action()
-                        Catch ex As Exception
-                            failure = ex
-                        End Try
-                    End Sub)
+        Dim pending = host.BeginInvoke(Sub()
+                                           Try
+                                               action()
+                                           Catch ex As Exception
+                                               failure = ex
+                                           End Try
+                                       End Sub)
+        If Not pending.AsyncWaitHandle.WaitOne(TimeSpan.FromMinutes(3)) Then
+            abandon = True
+            pending.AsyncWaitHandle.WaitOne(TimeSpan.FromSeconds(30))
+            abandon = False
+            Throw New TimeoutException("The UI did not return within three minutes; its dialogs were cancelled.")
+        End If
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
     End Sub
 
@@ -59,13 +70,18 @@ Public Module Ui
     Private Sub watch_Tick(sender As Object, e As EventArgs) Handles watch.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If Not f.Modal OrElse f Is host Then Continue For
+            If abandon Then
+                f.DialogResult = DialogResult.Cancel
+                f.Close()
+                Continue For
+            End If
             If f.GetType().Name = "MessageBoxForm" Then
                 Dim field = f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
                 SyncLock Messages
                     Messages.Add(If(field IsNot Nothing, CStr(field.GetValue(f)), f.Text))
                 End SyncLock
                 Dim answer = If(Answers.Count > 0, Answers.Dequeue(), DialogResult.OK)
-                f.DialogResult = If(answer = DialogResult.OK AndAlso HasButton(f, DialogResult.Yes), DialogResult.Yes, answer)
+                f.DialogResult = If(answer = DialogResult.OK AndAlso AsksYesNo(f), DialogResult.Yes, answer)
                 f.Close()
             ElseIf OnDialog IsNot Nothing Then
                 OnDialog(f)
@@ -73,8 +89,10 @@ Public Module Ui
         Next
     End Sub
 
-    Private Function HasButton(f As Form, result As DialogResult) As Boolean
-        Return f.Controls.OfType(Of Button).Any(Function(b) b.DialogResult = result)
+    Private Function AsksYesNo(f As Form) As Boolean
+        Dim field = f.GetType().GetField("msgbox_buttons", BindingFlags.Instance Or BindingFlags.NonPublic)
+        Dim buttons = If(field Is Nothing, MessageBoxButtons.OK, CType(field.GetValue(f), MessageBoxButtons))
+        Return buttons = MessageBoxButtons.YesNo OrElse buttons = MessageBoxButtons.YesNoCancel
     End Function
 
     ''' <summary>The last message box text, or "".</summary>

@@ -1,0 +1,370 @@
+Imports System.Reflection
+
+<Collection("App")>
+Public Class InvoiceTests
+
+    ''' <summary>A product with opening stock in the main store, made as frmProducts makes it.</summary>
+    Private Shared Function MakeProduct(tag As String, qty As Decimal) As ProductModel
+        Dim vm As New ProductViewModel()
+        Dim p As New ProductModel With {.PRODUCT_CODE = vm.GetNextProductCode(), .BARCODE = "B" & tag, .PRODUCT_NAME = "Item " & tag,
+            .UNIT_CODE = 1, .BUY_PRICE = 8D, .RETAIL_PRICE = 12D, .WHOLESALE_PRICE = 10D, .ALT_PRICE = 11D, .MIN_QTY = 1, .MAX_QTY = 1000,
+            .YEAR = Date.Now.Year, .MODEL = "", .DESCRIPTION = "", .IS_ACTIVE = True, .STORE_CODE = 1}
+        vm.AddNewProduct(p)
+        Call New ProductTransactionViewModel().AddTransaction(New ProductTransactionModel With {.PRODUCT_CODE = p.PRODUCT_CODE, .REASON_CODE = 1,
+            .UNIT_CODE = 1, .STORE_CODE = 1, .BASE_QUANTITY = 1D, .QUANTITY = qty, .CREATED_AT = DateTime.Now, .NOTES = "رصيد افتتاحي تلقائي"})
+        Return p
+    End Function
+
+    Private Shared Function MakeCustomer(tag As String) As Integer
+        Dim c As New CustomerModel With {.CustomerName = "Cust " & tag, .CustomerPhoneNumber = "", .notes = "", .isActive = True}
+        Assert.True(New CustomerViewModel().AddNewCustomer(c).IsSuccess)
+        Return c.CustomerCode
+    End Function
+
+    Private Shared Function MakeAccount(tag As String) As Integer
+        Dim type As New AccountTypeModel With {.AccountTypeName = "Type " & tag, .ProfitTypeCode = 1}
+        Assert.True(New AccountTypeViewModel().AddNewAccountType(type).IsSuccess)
+        Return New AccountViewModel().AddAccount(New Account With {.accountName = "Acc " & tag, .accountTypeCode = type.AccountTypeCode, .isCashAccount = True, .isActive = True, .renewDate = "2026-01-01", .notes = ""})
+    End Function
+
+    ''' <summary>Opens a new invoice window as frmProductsMain does (its lists hold the parties made so far); returns the tab's control.</summary>
+    Private Shared Function OpenTab(Of T As Control)(index As Integer) As T
+        frmInvoiceHost.Instance?.Close()
+        frmInvoiceHost.Open()
+        Dim host = frmInvoiceHost.Instance
+        host.Guna2TabControl1.SelectedIndex = index
+        Return DirectCast(host.Guna2TabControl1.TabPages(index).Controls(0), T)
+    End Function
+
+    Private Shared Sub Press(target As Object, handler As String, key As Keys)
+        target.GetType().GetMethod(handler, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, {Nothing, New KeyEventArgs(key)})
+    End Sub
+
+    ''' <summary>Each modal form that opens gets the next step, which fills it; the form is closed after its step.</summary>
+    Private Shared Function Dialogs(ParamArray steps As Action(Of Form)()) As List(Of Exception)
+        Dim seen As New List(Of Form), failures As New List(Of Exception)
+        Ui.OnDialog = Sub(f)
+                          If seen.Contains(f) OrElse seen.Count >= steps.Length Then Return
+                          seen.Add(f)
+                          Dim work = steps(seen.Count - 1)
+                          ' Run from the form's own loop, not the watch tick, so the dialogs it opens are seen too.
+                          f.BeginInvoke(Sub()
+                                            Try
+                                                work(f)
+                                            Catch ex As Exception
+                                                failures.Add(ex)
+                                            Finally
+                                                f.Close()
+                                            End Try
+                                        End Sub)
+                      End Sub
+        Return failures
+    End Function
+
+    Private Shared Sub Raise(target As Object, handler As String, args As EventArgs)
+        target.GetType().GetMethod(handler, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, {Nothing, args})
+    End Sub
+
+    Private Shared Function Scalar(sql As String) As Object
+        Return DatabaseManager.ExecuteScalar(sql, New List(Of SqlClient.SqlParameter))
+    End Function
+
+    <Fact>
+    Public Sub CreditSaleWithDiscountBooksInvoiceStockAndCustomerBalance()
+        Ui.LogInAsAdmin()
+        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim p = MakeProduct(tag, 5D)
+        Dim customer As Integer, account As Integer, id As Integer
+        Ui.Run(Sub()
+                   customer = MakeCustomer(tag)
+                   account = MakeAccount(tag)
+                   Dim uc = OpenTab(Of UC_SaleAndReturnInvoice)(0)
+                   uc.COMBO_CUSTOMER_CODE.SelectedValue = customer
+                   uc.COMBO_ACCOUNT.SelectedValue = account
+                   uc.COMBO_PAYMENT_TYPE_CODE.SelectedValue = CInt(PaymentTypeEnum.AGEL)
+                   uc.RADIO_RETAIL.Checked = True
+                   uc.TXT_SEARCH_BARCODE.Text = p.BARCODE
+                   Press(uc, "TXT_SEARCH_BARCODE_KeyDown", Keys.Enter)
+                   uc.DataGridResult.Rows(0).Cells("QUANTITY").Value = 3D
+                   uc.TXT_DISCOUNT_PERCENTAGE.Text = "10"
+                   uc.TXT_PAID_AMOUNT.Text = "20"
+                   Assert.Equal("32.40", uc.TXT_TOTAL_AFTER_DISCOUNT.Text)
+                   Assert.Equal("12.40", uc.TXT_REMAINING_AMOUNT.Text)
+                   id = CInt(uc.TXT_INVOICE_ID.Text)
+                   uc.BTN_SAVE.PerformClick()
+               End Sub)
+        Assert.Equal("تم حفظ الفاتورة بنجاح.", Ui.LastMessage())
+        Assert.Equal(2D, New ProductViewModel().GetStockQuantity(CStr(p.PRODUCT_CODE), 1))
+        Assert.Equal(-12.4D, New FinancialTransactionViewModel().GetCustomerBalance(customer))
+        Assert.Equal(20D, Convert.ToDecimal(Scalar("SELECT AMOUNT FROM TRANSACTIONS WHERE REF_ID = " & id & " AND SOURCE_CODE = 2")))
+        Assert.Equal(2, Convert.ToInt32(Scalar("SELECT PAYMENT_TYPE_CODE FROM PRODUCT_INVOICES WHERE INVOICE_ID = " & id)))
+    End Sub
+
+    <Fact>
+    Public Sub InstalmentSaleThenCollectingAnInstalmentFromThePlansScreen()
+        Ui.LogInAsAdmin()
+        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim p = MakeProduct(tag, 10D)
+        Dim customer As Integer, account As Integer, id As Integer
+        Ui.Run(Sub()
+                   customer = MakeCustomer(tag)
+                   account = MakeAccount(tag)
+                   Dim uc = OpenTab(Of UC_SaleAndReturnInvoice)(0)
+                   uc.COMBO_CUSTOMER_CODE.SelectedValue = customer
+                   uc.COMBO_ACCOUNT.SelectedValue = account
+                   uc.COMBO_PAYMENT_TYPE_CODE.SelectedValue = CInt(PaymentTypeEnum.TAKSEET)
+                   Assert.True(uc.PANAL_INSTALLMENT.Visible)
+                   uc.TXT_SEARCH_NAME.Text = p.PRODUCT_NAME
+                   Press(uc, "TXT_SEARCH_NAME_KeyDown", Keys.Enter)
+                   uc.DataGridResult.Rows(0).Cells("QUANTITY").Value = 4D
+                   uc.TXT_PAID_AMOUNT.Text = "10"
+                   uc.NUM_INSTALLMENT_MONTHS.Value = 3
+                   uc.DATE_FIRST_DUE_DATE.Value = New Date(2027, 1, 15)
+                   id = CInt(uc.TXT_INVOICE_ID.Text)
+                   uc.BTN_SAVE.PerformClick()
+               End Sub)
+        Dim planId = Convert.ToInt32(Scalar("SELECT INSTALLMENT_PLAN_ID FROM PRODUCT_SALES_INSTALLMENT_PLANS WHERE INVOICE_ID = " & id))
+        Dim due = New InstallmentViewModel().GetInstallments(planId)
+        Assert.Equal({10D, 10D, 10D}, due.AsEnumerable().Select(Function(r) r.Field(Of Decimal)("AMOUNT")).ToArray())
+        Assert.Equal(New Date(2027, 3, 15), CDate(due.Rows(2)("DUE_DATE")).Date)
+        Assert.Equal(10D, Convert.ToDecimal(Scalar("SELECT AMOUNT FROM TRANSACTIONS WHERE REF_ID = " & id & " AND SOURCE_CODE = 4")))
+
+        Dim failures = Dialogs(Sub(plans)
+                                   Dim screen = DirectCast(plans, frmInstallmentPlans), grid = screen.DataGridResult
+                                   screen.COMBO_CUSTOMER_CODE.SelectedValue = customer
+                                   screen.BTN_SEARCH.PerformClick()
+                                   Assert.Equal(1, grid.Rows.Count)
+                                   Dim row = grid.Rows.Cast(Of DataGridViewRow).First(Function(r) CInt(r.Cells("INVOICE_ID").Value) = id)
+                                   Raise(plans, "DataGridResult_CellDoubleClick", New DataGridViewCellEventArgs(0, row.Index))
+                               End Sub,
+                               Sub(details)
+                                   Dim grid = DirectCast(details, frmInstallmentDetails).DataGridResult
+                                   Raise(details, "DataGridResult_CellContentClick", New DataGridViewCellEventArgs(grid.Columns("BTN_PAY").Index, 0))
+                               End Sub,
+                               Sub(pay)
+                                   Dim dlg = DirectCast(pay, frmPayInstallmentDialog)
+                                   dlg.BTN_CONFIRM.PerformClick()
+                                   Assert.Equal("يرجى اختيار الحساب.", Ui.LastMessage())
+                                   dlg.COMBO_ACCOUNT_CODE.SelectedValue = account
+                                   dlg.TXT_NOTE.Text = "first " & tag
+                                   dlg.BTN_CONFIRM.PerformClick()
+                               End Sub)
+        Ui.Run(Sub()
+                   Global.CashManager.My.MyProject.Forms.frmProductsMain.Show()
+                   Global.CashManager.My.MyProject.Forms.frmProductsMain.BTN_INSTALLMENT_PLANS.PerformClick()
+               End Sub)
+        Ui.OnDialog = Nothing
+        Assert.Empty(failures)
+        Assert.Equal("تم تسجيل دفع القسط بنجاح.", Ui.LastMessage())
+        Dim plan = New InstallmentViewModel().GetPlan(planId)
+        Assert.Equal(20D, plan.Field(Of Decimal)("PAID_AMOUNT"))
+        Assert.True(CBool(New InstallmentViewModel().GetInstallments(planId).Rows(0)("IS_PAID")))
+    End Sub
+
+    <Fact>
+    Public Sub PurchaseOnCreditRaisesStockAndPrintsTheReceipt()
+        Ui.LogInAsAdmin()
+        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim p = MakeProduct(tag, 1D)
+        Dim account As Integer, id As Integer, supplier As New SupplierModel With {.SupplierName = "Supp " & tag, .SupplierPhone = ""}
+        Dim before = IO.Directory.GetFiles("/var/spool/cups-pdf/out").Length
+        Ui.Run(Sub()
+                   account = MakeAccount(tag)
+                   Dim suppliers As New SupplierViewModel()
+                   suppliers.LoadSuppliers()
+                   Assert.True(suppliers.AddSupplier(supplier).IsSuccess)
+                   Dim uc = OpenTab(Of UC_PurchaseAndReturnInvoice)(1)
+                   uc.TXT_SEARCH_BARCODE.Text = "NO-SUCH-" & tag
+                   Press(uc, "TXT_SEARCH_BARCODE_KeyDown", Keys.Enter)
+                   Assert.Equal("لم يتم العثور على أي منتج يطابق بيانات البحث.", Ui.LastMessage())
+                   uc.COMBO_SUPPLIER_CODE.SelectedValue = supplier.SupplierCode
+                   uc.COMBO_ACCOUNT.SelectedValue = account
+                   uc.COMBO_PAYMENT_TYPE_CODE.SelectedValue = CInt(PaymentTypeEnum.AGEL)
+                   uc.TXT_SEARCH_BARCODE.Text = p.BARCODE
+                   Press(uc, "TXT_SEARCH_BARCODE_KeyDown", Keys.Enter)
+                   uc.DataGridResult.Rows(0).Cells("QUANTITY").Value = 6D
+                   uc.TXT_PAID_AMOUNT.Text = "30"
+                   Assert.Equal("48.00", uc.TXT_TOTAL_AFTER_DISCOUNT.Text)
+                   id = CInt(uc.TXT_INVOICE_ID.Text)
+                   uc.BTN_SAVE.PerformClick()
+               End Sub)
+        ' The receipt prints; the paper cut after it needs winspool.Drv, which Mono lacks, and its
+        ' error ends the save before the label prompt (see the report on J94).
+        Assert.Equal(7D, New ProductViewModel().GetStockQuantity(CStr(p.PRODUCT_CODE), 1))
+        Assert.Equal(30D, Convert.ToDecimal(Scalar("SELECT AMOUNT FROM TRANSACTIONS WHERE REF_ID = " & id & " AND SOURCE_CODE = 6 AND ACCOUNT_OUT_CODE = " & account)))
+        Assert.Equal(-18D, New SupplierTransactionViewModel().GetSupplierBalance(supplier.SupplierCode))
+        Assert.True(WaitForPdf(before))
+    End Sub
+
+    Private Shared Function WaitForPdf(before As Integer) As Boolean
+        For i = 1 To 50
+            If IO.Directory.GetFiles("/var/spool/cups-pdf/out").Length > before Then Return True
+            Threading.Thread.Sleep(200)
+        Next
+        Return False
+    End Function
+
+    <Fact>
+    Public Sub SalesAndPurchaseReturnsMoveStockBackAndBookTheMoney()
+        Ui.LogInAsAdmin()
+        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim p = MakeProduct(tag, 5D)
+        Dim account As Integer, sale As Integer, purchase As Integer
+        Ui.Run(Sub()
+                   account = MakeAccount(tag)
+                   Dim uc = OpenTab(Of UC_SaleAndReturnInvoice)(2)
+                   uc.COMBO_ACCOUNT.SelectedValue = account
+                   uc.TXT_SEARCH_BARCODE.Text = p.BARCODE
+                   Press(uc, "TXT_SEARCH_BARCODE_KeyDown", Keys.Enter)
+                   uc.DataGridResult.Rows(0).Cells("QUANTITY").Value = 2D
+                   sale = CInt(uc.TXT_INVOICE_ID.Text)
+                   uc.BTN_SAVE.PerformClick()
+                   Assert.Equal("تم حفظ الفاتورة بنجاح.", Ui.LastMessage())
+                   Dim back = OpenTab(Of UC_PurchaseAndReturnInvoice)(3)
+                   back.COMBO_ACCOUNT.SelectedValue = account
+                   back.TXT_SEARCH_BARCODE.Text = p.BARCODE
+                   Press(back, "TXT_SEARCH_BARCODE_KeyDown", Keys.Enter)
+                   purchase = CInt(back.TXT_INVOICE_ID.Text)
+                   back.BTN_SAVE.PerformClick()
+               End Sub)
+        Assert.Equal(6D, New ProductViewModel().GetStockQuantity(CStr(p.PRODUCT_CODE), 1))
+        Assert.Equal(20D, Convert.ToDecimal(Scalar("SELECT AMOUNT FROM TRANSACTIONS WHERE REF_ID = " & sale & " AND SOURCE_CODE = 5 AND ACCOUNT_OUT_CODE = " & account)))
+        Assert.Equal(8D, Convert.ToDecimal(Scalar("SELECT AMOUNT FROM TRANSACTIONS WHERE REF_ID = " & purchase & " AND SOURCE_CODE = 7 AND ACCOUNT_IN_CODE = " & account)))
+    End Sub
+
+    <Fact>
+    Public Sub InvoiceLinesFromBarcodePickerStockCapAndDelete()
+        Ui.LogInAsAdmin()
+        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim a = MakeProduct(tag & "a", 3D), b = MakeProduct(tag & "b", 2D)
+        Dim failures = Dialogs(Sub(f)
+                                   Dim picker = DirectCast(f, frmGetProduct)
+                                   picker.TXT_SEARCH.Text = b.PRODUCT_NAME
+                                   Raise(picker, "DataGridResult_CellDoubleClick", New DataGridViewCellEventArgs(0, 0))
+                               End Sub)
+        Ui.Run(Sub()
+                   Dim uc = OpenTab(Of UC_SaleAndReturnInvoice)(0)
+                   uc.TXT_SEARCH_BARCODE.Text = a.BARCODE
+                   Press(uc, "TXT_SEARCH_BARCODE_KeyDown", Keys.Enter)
+                   Raise(uc, "BTN_GET_PRODUCT_Click", EventArgs.Empty)
+                   Assert.Equal({a.PRODUCT_NAME, b.PRODUCT_NAME}, uc.DataGridResult.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("PRODUCT_NAME").Value)).ToArray())
+                   uc.DataGridResult.Rows(0).Cells("QUANTITY").Value = 5D
+                   Assert.StartsWith("الكمية المطلوبة (5) أكبر من المتوفرة (3)", Ui.LastMessage())
+                   Assert.Equal(3D, CDec(uc.DataGridResult.Rows(0).Cells("QUANTITY").Value))
+                   Assert.Equal("40.00", uc.TXT_TOTAL_BEFORE_DISCOUNT.Text)
+                   Raise(uc, "DataGridResult_CellContentClick", New DataGridViewCellEventArgs(uc.DataGridResult.Columns("DELETE").Index, 1))
+                   Assert.Equal("30.00", uc.TXT_PAID_AMOUNT.Text)
+                   uc.BTN_NEW_INVOICE.PerformClick()
+                   Dim id = uc.TXT_INVOICE_ID.Text
+                   uc.BTN_SAVE.PerformClick()
+                   Assert.Equal(id, CStr(New InvoiceViewModel().GetNextInvoiceId()))
+               End Sub)
+        Ui.OnDialog = Nothing
+        Assert.Empty(failures)
+    End Sub
+
+    <Fact>
+    Public Sub SearchOpensASavedSaleToEditWithItsBalanceAndPreviousPrices()
+        Ui.LogInAsAdmin()
+        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim p = MakeProduct(tag, 5D)
+        Dim customer As Integer, account As Integer, id As Integer, prices As DataTable = Nothing
+        Dim failures = Dialogs(Sub(f) prices = DirectCast(DirectCast(f, frmPreviousPrices).DataGridResult.DataSource, DataTable))
+        Ui.Run(Sub()
+                   customer = MakeCustomer(tag)
+                   account = MakeAccount(tag)
+                   Dim uc = OpenTab(Of UC_SaleAndReturnInvoice)(0)
+                   uc.COMBO_CUSTOMER_CODE.SelectedValue = customer
+                   uc.COMBO_ACCOUNT.SelectedValue = account
+                   uc.COMBO_PAYMENT_TYPE_CODE.SelectedValue = CInt(PaymentTypeEnum.AGEL)
+                   uc.TXT_SEARCH_BARCODE.Text = p.BARCODE
+                   Press(uc, "TXT_SEARCH_BARCODE_KeyDown", Keys.Enter)
+                   uc.DataGridResult.Rows(0).Cells("QUANTITY").Value = 3D
+                   id = CInt(uc.TXT_INVOICE_ID.Text)
+                   uc.BTN_SAVE.PerformClick()
+
+                   Global.CashManager.My.MyProject.Forms.frmProductsMain.Show()
+                   Global.CashManager.My.MyProject.Forms.frmProductsMain.BTN_INVOICE_SEARCH.PerformClick()
+                   Dim search = Application.OpenForms.OfType(Of frmInvoiceSearch).Single()
+                   search.COMBO_CUSTOMER_CODE.SelectedValue = customer
+                   search.BTN_SEARCH.PerformClick()
+                   Assert.Equal(1, search.DataGridResult.Rows.Count)
+                   Raise(search, "DataGridResult_CellDoubleClick", New DataGridViewCellEventArgs(0, 0))
+                   search.Close()
+                   Assert.Equal(CStr(id), uc.TXT_INVOICE_ID.Text)
+                   Assert.Equal("-30", uc.TXT_CUSTOMER_BALANCE.Text)
+                   uc.DataGridResult.Rows(0).Cells("QUANTITY").Value = 1D
+                   uc.BTN_SAVE.PerformClick()
+                   Assert.Equal("تم تعديل الفاتورة بنجاح.", Ui.LastMessage())
+
+                   Dim prev = uc.TXT_INVOICE_ID.Text
+                   uc.BTN_PREV.PerformClick()
+                   Assert.Equal(CStr(id), uc.TXT_INVOICE_ID.Text)
+                   Raise(uc, "DataGridResult_CellMouseClick", New DataGridViewCellMouseEventArgs(0, 0, 1, 1, New MouseEventArgs(MouseButtons.Right, 1, 1, 1, 0)))
+                   uc.MENU_VIEW_HISTORY_PRICE.PerformClick()
+               End Sub)
+        Ui.OnDialog = Nothing
+        Assert.Empty(failures)
+        Assert.Equal(10D, prices.Rows(0).Field(Of Decimal)("UNIT_PRICE"))
+        Assert.Equal(4D, New ProductViewModel().GetStockQuantity(CStr(p.PRODUCT_CODE), 1))
+        Assert.Equal(-10D, New FinancialTransactionViewModel().GetCustomerBalance(customer))
+    End Sub
+
+    <Fact>
+    Public Sub BarcodeLabelsForAnOldPurchaseGoToThePrinter()
+        Ui.LogInAsAdmin()
+        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim p = MakeProduct(tag, 1D)
+        Dim before = IO.Directory.GetFiles("/var/spool/cups-pdf/out").Length
+        Dim failures = Dialogs(Sub(f) DirectCast(f, frmPrintBarcodes).btnPrint.PerformClick())
+        Ui.Run(Sub()
+                   Dim uc = OpenTab(Of UC_PurchaseAndReturnInvoice)(1)
+                   Raise(uc, "BTN_PRINT_BARCODES_OLD_INVOICE_Click", EventArgs.Empty)
+                   Assert.Equal("لا توجد عناصر قابلة للطباعة.", Ui.LastMessage())
+                   uc.TXT_SEARCH_BARCODE.Text = p.BARCODE
+                   Press(uc, "TXT_SEARCH_BARCODE_KeyDown", Keys.Enter)
+                   uc.DataGridResult.Rows(0).Cells("QUANTITY").Value = 2D
+                   Raise(uc, "BTN_PRINT_BARCODES_OLD_INVOICE_Click", EventArgs.Empty)
+               End Sub)
+        Ui.OnDialog = Nothing
+        Assert.Empty(failures)
+        Assert.Equal("تم إرسال 2 ملصق للطباعة.", Ui.LastMessage())
+        Assert.True(WaitForPdf(before))
+    End Sub
+
+    <Fact>
+    Public Sub MoneyFromACustomerToASupplierAndInternal()
+        Ui.LogInAsAdmin()
+        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim customer As Integer, account As Integer, supplier As New SupplierModel With {.SupplierName = "Supp " & tag, .SupplierPhone = ""}
+        Dim failures = Dialogs(Sub(f)
+                                   Dim screen = DirectCast(f, frmFinancialTransaction)
+                                   screen.BTN_IN_COME.PerformClick()
+                                   Assert.Equal("أدخل مبلغ صحيح.", Ui.LastMessage())
+                                   For Each move In {(customer, 0, "50", True), (0, supplier.SupplierCode, "30", False), (0, 0, "5", False)}
+                                       If move.Item1 <> 0 Then screen.COMBO_CUSTOMER_CODE.SelectedValue = move.Item1
+                                       If move.Item2 <> 0 Then screen.COMBO_SUPPLIER_CODE.SelectedValue = move.Item2
+                                       screen.COMBO_ACCOUNT.SelectedValue = account
+                                       screen.TXT_AMOUNT.Text = move.Item3
+                                       If move.Item4 Then screen.BTN_IN_COME.PerformClick() Else screen.BTN_OUT_COME.PerformClick()
+                                       Assert.Equal("تم تسجيل الحركة بنجاح.", Ui.LastMessage())
+                                   Next
+                               End Sub)
+        Ui.Run(Sub()
+                   customer = MakeCustomer(tag)
+                   account = MakeAccount(tag)
+                   Dim suppliers As New SupplierViewModel()
+                   suppliers.LoadSuppliers()
+                   Assert.True(suppliers.AddSupplier(supplier).IsSuccess)
+                   Global.CashManager.My.MyProject.Forms.frmProductsMain.Show()
+                   Global.CashManager.My.MyProject.Forms.frmProductsMain.BTN_FINANCIAL_TRANSACTION.PerformClick()
+               End Sub)
+        Ui.OnDialog = Nothing
+        Assert.Empty(failures)
+        Dim ledger As New FinancialTransactionViewModel()
+        Assert.Equal(50D, ledger.GetCustomerBalance(customer))
+        Assert.Equal(-30D, ledger.GetSupplierBalance(supplier.SupplierCode))
+        Assert.Equal(15D, New AccountViewModel().GetAccountBalance(CStr(account)))
+    End Sub
+
+End Class
