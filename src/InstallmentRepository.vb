@@ -1,5 +1,3 @@
-Imports System.Data
-Imports System.Data.SqlClient
 ''' <summary>
 ''' Repository for instalment plans (PRODUCT_SALES_INSTALLMENT_PLANS) and their monthly
 ''' instalments (PRODUCT_SALES_INSTALLMENTS).

@@ -1,5 +1,3 @@
-Imports System.Data
-Imports System.Data.SqlClient
 ''' <summary>
 ''' Repository for the product stores (PRODUCT_STORE).
 ''' </summary>

@@ -1,5 +1,3 @@
-Imports System.ComponentModel
-
 ''' <summary>
 ''' ViewModel for the product stores: the bound list for frmStore and the raw table for the
 ''' invoice and product screens.

@@ -1,4 +1,3 @@
-Imports System.Data
 ''' <summary>
 ''' Repository for the product units (PRODUCT_UNITS).
 ''' </summary>

@@ -80,9 +80,7 @@ Public Class frmTask
             TXT_TITLE.Text = clickedRow.Cells("TITLE").Value.ToString()
             TXT_DESCRIPTION.Text = clickedRow.Cells("DESCRIPTION").Value.ToString()
             TXT_REMINDER_DATE.Value = DateTime.Parse(clickedRow.Cells("REMINDER_DATE").Value.ToString())
-            ' The grid holds the repeat flag as text, so anything other than "Yes" leaves the box
-            ' unchecked.
-            CHK_IS_REPEATED.Checked = (clickedRow.Cells("IS_REPEATED").Value.ToString() = "Yes")
+            CHK_IS_REPEATED.Checked = CBool(clickedRow.Cells("IS_REPEATED").Value)
             Dim repeatTypeText As String = clickedRow.Cells("REPEAT_TYPE").Value.ToString()
 
             COMBO_REPEAT_TYPE.SelectedIndex = GetRepeatTypeIndex(repeatTypeText)

@@ -246,7 +246,7 @@ Partial Public Class frmUsers
 
 #Region "Cancel button"
     ' معالج زر الإلغاء
-    Private Sub BTN_CANCEL_Click(sender As Object, e As EventArgs)
+    Private Sub BTN_CANCEL_Click(sender As Object, e As EventArgs) Handles BTN_CANCEL.Click
         ' إعادة تعيين حالة الواجهة
         ToggleEditMode(False)
         ClearInputs()

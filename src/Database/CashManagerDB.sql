@@ -463,7 +463,7 @@ INSERT INTO dbo.ACTION_TYPE (ACTION_TYPE_CODE, ACTION_TYPE_NAME) VALUES
 INSERT INTO dbo.BACKUP_TYPE (BACKUP_TYPE_CODE, BACKUP_TYPE_NAME) VALUES
     (1, N'يدوي'), (2, N'يومي'), (3, N'أسبوعي'), (4, N'شهري');
 INSERT INTO dbo.TASK_REPEAT_TYPES (REPEAT_TYPE_CODE, REPEAT_TYPE_NAME) VALUES
-    (0, N'بدون تكرار'), (1, N'يومي'), (2, N'أسبوعي'), (3, N'شهري'), (4, N'سنوي');
+    (0, N'None'), (1, N'Daily'), (2, N'Weekly'), (3, N'Monthly'), (4, N'Yearly');
 INSERT INTO dbo.PRODUCT_TRANSACTION_REASONS (REASON_CODE, REASON_NAME, TYPE_CODE) VALUES
     (1, N'رصيد افتتاحي', 1), (2, N'بيع', 2), (3, N'مرتجع بيع', 1), (4, N'شراء', 1), (5, N'مرتجع شراء', 2),
     (6, N'تالف', 2), (7, N'هدية', 2), (8, N'تحويل صادر', 2), (9, N'تحويل وارد', 1);

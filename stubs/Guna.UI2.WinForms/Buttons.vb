@@ -1,6 +1,5 @@
 ' Stand-in for the Guna.UI2.WinForms UI library: the buttons, plain WinForms Buttons whose
 ' FillColor is their BackColor.
-Imports Guna.UI2.WinForms.Suite
 
 Namespace Guna.UI2.WinForms
     Public Class Guna2Button

@@ -1,6 +1,5 @@
 ' Stand-in for the Guna.UI2.WinForms UI library: panels, group box and tab control, each a
 ' WinForms Panel or TabControl; FillColor is the BackColor.
-Imports Guna.UI2.WinForms.Suite
 
 Namespace Guna.UI2.WinForms
     Public Class Guna2Panel

@@ -1,7 +1,5 @@
 ' Stand-in for the Guna.UI2.WinForms UI library: text box, check boxes, radio button, date picker
 ' and numeric box, each the WinForms control of the same kind.
-Imports System.Drawing.Text
-Imports Guna.UI2.WinForms.Suite
 
 Namespace Guna.UI2.WinForms
     Public Class Guna2TextBox

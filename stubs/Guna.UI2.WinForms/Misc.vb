@@ -1,6 +1,5 @@
 ' Stand-in for the Guna.UI2.WinForms UI library: control box, chip, shapes, picture box,
 ' progress bar and progress indicator.
-Imports System.Drawing.Text
 
 Namespace Guna.UI2.WinForms
     ''' <summary>Closes, minimises or maximises (and restores) its form, as ControlBoxType says.</summary>

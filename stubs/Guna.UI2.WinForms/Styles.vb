@@ -1,6 +1,5 @@
 ' Stand-in for the Guna.UI2.WinForms UI library: the appearance sub-objects (states, theme styles)
 ' the designers fill in. They only hold the values.
-Imports System.Drawing.Text
 
 Namespace Guna.UI2.WinForms.Suite
     Public Class StateStyle

@@ -2,10 +2,6 @@
 ' local processing): ReportDataSource, ReportParameter, Warning, LocalProcessingException, CreateStreamCallback.
 ' It reads the .rdlc at ReportPath and renders it with the given parameters and data rows: "PDF" to the bytes of a
 ' PDF file, "Image" to one page image per stream.
-Imports System.Collections.ObjectModel
-Imports System.Collections.Specialized
-Imports System.Data
-Imports System.IO
 
 Namespace Microsoft.Reporting.WinForms
 

@@ -1,11 +1,6 @@
 ' Part of the stand-in for Microsoft.Reporting.WinForms (Microsoft Report Viewer, local processing): draws laid-out
 ' report pages with System.Drawing and writes them as a PDF file (each page a picture plus an invisible text layer
 ' that holds the same text, so it can be searched and copied) or as a placeable Windows metafile holding the picture.
-Imports System.Drawing
-Imports System.Drawing.Imaging
-Imports System.Globalization
-Imports System.IO
-Imports System.Text
 
 Namespace Microsoft.Reporting.WinForms
 

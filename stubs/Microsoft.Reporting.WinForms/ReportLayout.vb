@@ -2,12 +2,6 @@
 ' report definition (parameters, data sets and their fields, page size, text boxes and tables in the body) and lays
 ' the report out into pages of text cells. Expressions are literal text, =Fields!X.Value, =Parameters!X.Value and
 ' "text" joined with &.
-Imports System.Data
-Imports System.Drawing
-Imports System.Globalization
-Imports System.Text
-Imports System.Text.RegularExpressions
-Imports System.Xml.Linq
 
 Namespace Microsoft.Reporting.WinForms
 

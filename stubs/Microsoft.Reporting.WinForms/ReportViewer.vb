@@ -1,7 +1,5 @@
 ' Stand-in for the Microsoft.Reporting.WinForms.ReportViewer control (Microsoft Report Viewer): in local mode it
 ' renders its LocalReport and shows the pages one under the other; its toolbar's Print button prints them.
-Imports System.Drawing
-Imports System.Windows.Forms
 
 Namespace Microsoft.Reporting.WinForms
 

@@ -2,11 +2,6 @@
 ' control flow (DECLARE/SET/IF/ELSE/BEGIN..END/TRY/CATCH/THROW, nested transactions) is interpreted
 ' here statement by statement, plain statements are translated (Translator.vb) and sent to PostgreSQL,
 ' and results come back typed as SQL Server would give them.
-Imports System.Globalization
-Imports System.IO
-Imports System.Text
-Imports System.Collections.Concurrent
-Imports Npgsql
 
 Public Module Engine
     Public Const CanonicalDatabase As String = "CashManagerDB"

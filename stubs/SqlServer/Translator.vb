@@ -1,8 +1,6 @@
 ' Stand-in for SQL Server: the T-SQL side of the engine. Tokenizes a batch, splits it into
 ' statements and control flow, and rewrites each plain statement into PostgreSQL text
 ' (TOP, ISNULL, IIF, CONVERT/CAST, date functions, APPLY, OUTPUT INSERTED, string +, [names], dbo.).
-Imports System.Text
-Imports System.Globalization
 
 Public Enum TokKind
     Ident

@@ -1,9 +1,7 @@
-Imports System.IO
-Imports System.Reflection
-
 ''' <summary>Cash transactions on frmTransaction (jobs J11-J28), as a user runs them.</summary>
 <Collection("App")>
 Public Class CashTransactionTests
+    Implements IClassFixture(Of WhatsAppSession)
     Implements IDisposable
 
     Private Shared ReadOnly Settings As Global.CashManager.My.MySettings = Global.CashManager.My.MySettings.Default

@@ -6,22 +6,22 @@ Public Class CustomerAccountTests
         Dim tag = Guid.NewGuid().ToString("N").Substring(0, 8)
         Dim found As Integer, afterDuplicate As String = Nothing, afterEmpty As String = Nothing
         MainMenu.Open(Function() MainMenu.Main().BTN_ADD_CUSTOMER,
-                 Sub(f)
-                     Dim c = DirectCast(f, frmGetCustomer)
-                     For Each n In {"Ali " & tag, "Mona " & tag, "Ali " & tag}
-                         c.TXT_CUSTOMER_NAME.Text = n
-                         c.TXT_PHONE_NUMBER.Text = "0101234" & tag.Substring(0, 4)
-                         c.TXT_DEFAULT_SELL_RATIO.Text = "1.5"
-                         c.BTN_ADD.PerformClick()
-                     Next
-                     afterDuplicate = Ui.LastMessage()
-                     c.TXT_CUSTOMER_NAME.Text = "Empty " & tag
-                     c.TXT_PHONE_NUMBER.Text = ""
-                     c.BTN_ADD.PerformClick()
-                     afterEmpty = Ui.LastMessage()
-                     c.TXT_SEARCH.Text = tag
-                     found = c.DataGridResult.Rows.Count
-                 End Sub)
+                      Sub(f)
+                          Dim c = DirectCast(f, frmGetCustomer)
+                          For Each n In {"Ali " & tag, "Mona " & tag, "Ali " & tag}
+                              c.TXT_CUSTOMER_NAME.Text = n
+                              c.TXT_PHONE_NUMBER.Text = "0101234" & tag.Substring(0, 4)
+                              c.TXT_DEFAULT_SELL_RATIO.Text = "1.5"
+                              c.BTN_ADD.PerformClick()
+                          Next
+                          afterDuplicate = Ui.LastMessage()
+                          c.TXT_CUSTOMER_NAME.Text = "Empty " & tag
+                          c.TXT_PHONE_NUMBER.Text = ""
+                          c.BTN_ADD.PerformClick()
+                          afterEmpty = Ui.LastMessage()
+                          c.TXT_SEARCH.Text = tag
+                          found = c.DataGridResult.Rows.Count
+                      End Sub)
         Assert.Equal("اسم العميل موجود بالفعل.", afterDuplicate)
         Assert.Equal("يرجى ملء جميع الحقول.", afterEmpty)
         Assert.Equal(2, found)
@@ -274,7 +274,7 @@ Friend Module MainMenu
     Public Sub Open(button As Func(Of Control), work As Action(Of Form), Optional nested As Action(Of Form) = Nothing, Optional admin As Boolean = True)
         Dim first As Form = Nothing, failure As Exception = Nothing
         Ui.OnDialog = Sub(f)
-                          If first Is Nothing Then
+                          If first Is Nothing AndAlso f.Visible AndAlso Not f.IsDisposed Then
                               first = f
                               ' Later, outside the watcher's tick, so the message boxes the work opens get answered.
                               f.BeginInvoke(Sub()

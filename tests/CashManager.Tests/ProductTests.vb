@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 <Collection("App")>
 Public Class ProductTests
 

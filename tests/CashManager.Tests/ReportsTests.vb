@@ -1,7 +1,3 @@
-Imports System.Diagnostics
-Imports System.IO
-Imports Microsoft.Reporting.WinForms
-
 <Collection("App")>
 Public Class ReportsTests
     ''' <summary>Where the stand-in printer (cups-pdf, set up by .ci/cups.sh) writes its jobs.</summary>

@@ -1,8 +1,3 @@
-Imports System.Data.SqlClient
-Imports System.IO
-Imports System.Runtime.CompilerServices
-Imports System.Text.RegularExpressions
-
 ''' <summary>
 ''' The program's SQL against the database server: every statement the source holds whole, sent with
 ''' sample parameters, and the statements the repositories put together at run time, through their

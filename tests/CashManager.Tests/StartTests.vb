@@ -1,5 +1,3 @@
-Imports System.Threading
-
 <Collection("App")>
 Public Class StartTests
     <Fact>

@@ -1,8 +1,3 @@
-Imports System.Data.SqlClient
-Imports System.IO
-Imports System.Reflection
-Imports App = CashManager.My.MyProject
-
 ''' <summary>Start, login, system and dashboard jobs (J01-J10a) and the program's database access.</summary>
 <Collection("App")>
 Public Class SystemTests

@@ -1,8 +1,6 @@
-Imports System.IO
-Imports System.Reflection
-
 <Collection("App")>
 Public Class TransactionReportTests
+    Implements IClassFixture(Of WhatsAppSession)
     Private Shared ReadOnly Forms As Global.CashManager.My.MyProject.MyForms = Global.CashManager.My.MyProject.Forms
 
     ''' <summary>Two customers, two accounts under two new account types and three transactions (with profit, history and banknotes), named with one tag.</summary>
@@ -65,14 +63,16 @@ Public Class TransactionReportTests
         Dim first As Form = Nothing, failure As Exception = Nothing
         Ui.OnDialog = Sub(f)
                           If first Is Nothing Then
-                              first = f
-                              Try
-                                  work(f)
-                              Catch ex As Exception
-                                  failure = ex
-                              Finally
-                                  f.Close()
-                              End Try
+                              first = f ' work runs from the dialog's own loop, so its message boxes are answered
+                              f.BeginInvoke(Sub()
+                                                Try
+                                                    work(f)
+                                                Catch ex As Exception
+                                                    failure = ex
+                                                Finally
+                                                    f.Close()
+                                                End Try
+                                            End Sub)
                           ElseIf f IsNot first AndAlso nested IsNot Nothing Then
                               nested(f)
                           End If
@@ -303,8 +303,8 @@ Public Class TransactionReportTests
                      Sub(f)
                          Dim p = DirectCast(f, frmCustomerProfit)
                          Dim customers = p.DataGridResultCstomers
-                         Dim a = customers.Rows(RowOf(customers, "CUSTOMER_NAME", l.Name("CustA")))
-                         Assert.Equal({2D, 10D}, {CDec(a.Cells("TransactionCount").Value), CDec(a.Cells("TotalProfit").Value)})
+                         Dim a = Row(customers, "CUSTOMER_NAME", l.Name("CustA"))
+                         Assert.Equal({2D, 10D}, {CDec(a("TransactionCount")), CDec(a("TotalProfit"))})
                          p.ToggleSwitch.Checked = True
                          p.START_DATE.Value = DateTime.Now.AddDays(-3)
                          p.END_DATE.Value = DateTime.Now.AddDays(-2)
@@ -314,26 +314,43 @@ Public Class TransactionReportTests
                          p.ToggleSwitch.Checked = False
                          p.BTN_SEARCH.PerformClick()
                          Dim accounts = p.DataGridResultAccounts
-                         Assert.Equal(1, CInt(accounts.Rows(RowOf(accounts, "ACCOUNT_NAME", l.Name("AccX"))).Cells("TransactionCount").Value))
-                         Assert.Equal(2, CInt(accounts.Rows(RowOf(accounts, "ACCOUNT_NAME", l.Name("AccY"))).Cells("TransactionCount").Value))
+                         Assert.Equal(1, CInt(Row(accounts, "ACCOUNT_NAME", l.Name("AccX"))("TransactionCount")))
+                         Assert.Equal(2, CInt(Row(accounts, "ACCOUNT_NAME", l.Name("AccY"))("TransactionCount")))
                      End Sub)
     End Sub
 
     <Fact>
-    Public Sub SessionReportListsTheUsersSessions()
-        MakeLedger()
-        OpenFromMain(Function() Forms.frmMain.BTN_SETTING, Function() Forms.frmMain.BTN_SESSION,
-                     Sub(f)
-                         Dim s = DirectCast(f, frmSessionQuary)
-                         s.BTN_SEARCH.PerformClick()
-                         Dim all = s.DataGridResult.RowCount
-                         s.COMBO_USER.SelectedValue = Mcontrol.currentUser.UserId
-                         s.BTN_SEARCH.PerformClick()
-                         Assert.All(Column(s.DataGridResult, "USER_NAME"), Sub(n) Assert.Equal(Ui.AdminName, n))
-                         Assert.True(Column(s.DataGridResult, "TRANSACTIONS_COUNT").Any(Function(c) CInt(c) >= 3))
-                         Assert.True(all >= s.DataGridResult.RowCount)
-                     End Sub)
+    Public Sub SessionReportCountsTheTransactionsOfAClosedSession()
+        Dim session As Integer
+        Ui.Run(Sub()
+                   Ui.LogInAsAdmin()
+                   SessionViewModel.Instance.EndSession() ' log out, log in, work, log out
+                   SessionViewModel.Instance.StartSession(Mcontrol.currentUser.UserId)
+                   session = SessionViewModel.Instance.CurrentSessionId
+                   Threading.Thread.Sleep(1000) ' transactions are stamped to the second, the session to the millisecond
+                   MakeLedgerOnUi()
+                   SessionViewModel.Instance.EndSession()
+               End Sub)
+        Try
+            OpenFromMain(Function() Forms.frmMain.BTN_SETTING, Function() Forms.frmMain.BTN_SESSION,
+                         Sub(f)
+                             Dim s = DirectCast(f, frmSessionQuary)
+                             s.BTN_SEARCH.PerformClick() ' no user chosen: every user's sessions
+                             Assert.NotNull(Row(s.DataGridResult, "SESSION_ID", session))
+                             s.COMBO_USER.SelectedValue = Mcontrol.currentUser.UserId
+                             s.BTN_SEARCH.PerformClick()
+                             Assert.All(Column(s.DataGridResult, "USER_NAME"), Sub(n) Assert.Equal(Ui.AdminName, n))
+                             Dim r = Row(s.DataGridResult, "SESSION_ID", session)
+                             Assert.Equal({3D, 15D}, {CDec(r("TRANSACTIONS_COUNT")), CDec(r("TOTAL_PROFIT"))})
+                         End Sub)
+        Finally
+            Ui.Run(Sub() SessionViewModel.Instance.ResumeSession())
+        End Try
     End Sub
+
+    Private Shared Function Row(grid As DataGridView, column As String, value As String) As DataRow
+        Return DirectCast(grid.DataSource, DataTable).Rows.Cast(Of DataRow).Single(Function(r) r(column).ToString() = value)
+    End Function
 
     Private Shared Function CountFor(criteria As TransactionSearchCriteria) As Integer
         Dim vm As New TransactionViewModel()
@@ -357,7 +374,7 @@ Public Class TransactionReportTests
                          Assert.Contains("تم نقل 2 سجل بنجاح!", Ui.Messages)
                          Assert.Equal(3, CountFor(New TransactionSearchCriteria("= " & l.CustomerB)))
                          Assert.Equal(0, CountFor(New TransactionSearchCriteria("= " & l.CustomerA)))
-                         Assert.Null(DirectCast(m.COMBO_CUSTOMER_FROM.DataSource, DataTable).Rows.Find(l.CustomerA))
+                         Assert.Empty(DirectCast(m.COMBO_CUSTOMER_FROM.DataSource, DataTable).Select("CUSTOMER_CODE = " & l.CustomerA))
                      End Sub)
     End Sub
 
@@ -367,6 +384,7 @@ Public Class TransactionReportTests
         OpenFromMain(Function() Forms.frmMain.BTN_TRANSACTION, Function() Forms.frmMain.BTN_MOVE,
                      Sub(f)
                          Dim m = DirectCast(f, frmTransactionMover)
+                         m.Guna2TabControl1.SelectedIndex = 1
                          m.COMBO_ACCOUNT_FROM.SelectedValue = l.AccountY
                          m.COMBO_ACCOUNT_TO.SelectedValue = l.AccountY
                          m.BTN_MOVE_ACCOUNTS.PerformClick()

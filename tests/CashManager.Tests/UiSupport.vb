@@ -1,6 +1,3 @@
-Imports System.Reflection
-Imports System.Threading
-
 ''' <summary>
 ''' Runs the program's forms on one long-lived UI thread (as the program has one), answers its
 ''' message boxes as a user would, and logs in behind the licence step as DESIGN.md says.
@@ -129,5 +126,8 @@ End Class
 Public Class AppFixture
     Public Sub New()
         Global.CashManager.My.MySettings.Default.ServerName = If(Environment.GetEnvironmentVariable("CM_SERVER"), "127.0.0.1,1433")
+        ' Under Mono, Image.FromFile doesn't take MONO_IOMAP, so the default logo's backslash path
+        ' (frmConfigurationApp) fails there; the tests run as a user who picked the logo file.
+        Global.CashManager.My.MySettings.Default.SystemLogoPath = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "src", "images", "logoCashmanager.PNG")
     End Sub
 End Class

@@ -1,6 +1,3 @@
-Imports System.Reflection
-Imports OpenQA.Selenium
-
 ''' <summary>Quits the browser WhatsAppManager opened (the program offers no close) when the class is done.</summary>
 Public Class WhatsAppSession
     Implements IDisposable
@@ -8,10 +5,15 @@ Public Class WhatsAppSession
     Friend Shared ReadOnly DriverField As FieldInfo = GetType(WhatsAppManager).GetField("_driver", BindingFlags.Static Or BindingFlags.NonPublic)
 
     Public Shared Sub Quit()
-        Dim driver = TryCast(DriverField.GetValue(Nothing), IWebDriver)
+        Dim driver = TryCast(DriverField.GetValue(Nothing), OpenQA.Selenium.IWebDriver)
         If driver Is Nothing Then Return
         DriverField.SetValue(Nothing, Nothing)
         driver.Quit()
+    End Sub
+
+    ''' <summary>A class that uses WhatsApp starts and ends without a browser session left by another.</summary>
+    Public Sub New()
+        Quit()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -25,13 +27,13 @@ Public Class WhatsAppTests
 
     ''' <summary>What the WhatsApp Web stand-in recorded as sent (its WPP.sent()).</summary>
     Private Shared Function Sent() As List(Of Dictionary(Of String, Object))
-        Dim driver = DirectCast(WhatsAppSession.DriverField.GetValue(Nothing), IJavaScriptExecutor)
+        Dim driver = DirectCast(WhatsAppSession.DriverField.GetValue(Nothing), OpenQA.Selenium.IJavaScriptExecutor)
         Return DirectCast(driver.ExecuteScript("return WPP.sent()"), IEnumerable).Cast(Of Dictionary(Of String, Object)).ToList()
     End Function
 
-    ''' <summary>Opens WhatsApp Web with frmMain's button unless a session is open.</summary>
+    ''' <summary>Opens a new WhatsApp Web session with frmMain's button.</summary>
     Private Shared Sub EnsureOpen()
-        If WhatsAppSession.DriverField.GetValue(Nothing) IsNot Nothing Then Return
+        WhatsAppSession.Quit()
         Ui.Run(Sub()
                    Ui.LogInAsAdmin()
                    If Not MainMenu.Main().Visible Then MainMenu.Main().Show()
@@ -58,9 +60,9 @@ Public Class WhatsAppTests
             Else
                 EnsureOpen()
             End If
-            Dim driver = DirectCast(WhatsAppSession.DriverField.GetValue(Nothing), IWebDriver)
+            Dim driver = DirectCast(WhatsAppSession.DriverField.GetValue(Nothing), OpenQA.Selenium.IWebDriver)
             Assert.StartsWith("https://web.whatsapp.com/", driver.Url)
-            Assert.True(CBool(DirectCast(driver, IJavaScriptExecutor).ExecuteScript("return typeof WPP.chat.sendFileMessage === 'function'")))
+            Assert.True(CBool(DirectCast(driver, OpenQA.Selenium.IJavaScriptExecutor).ExecuteScript("return typeof WPP.chat.sendFileMessage === 'function'")))
         Next
     End Sub
 
@@ -81,7 +83,7 @@ Public Class WhatsAppTests
     Public Sub GroupsAreListedFromWhatsApp()
         EnsureOpen()
         Dim group = "120363" & New Random().Next(100000, 999999) & "@g.us"
-        DirectCast(WhatsAppSession.DriverField.GetValue(Nothing), IJavaScriptExecutor).ExecuteScript("await WPP.chat.sendTextMessage(arguments[0], 'hi', {createChat: true});", group)
+        DirectCast(WhatsAppSession.DriverField.GetValue(Nothing), OpenQA.Selenium.IJavaScriptExecutor).ExecuteScript("await WPP.chat.sendTextMessage(arguments[0], 'hi', {createChat: true});", group)
         Dim groups = WhatsAppManager.GetAllGroups()
         Assert.Contains(Tuple.Create(group, group.Split("@"c)(0)), groups)
         Assert.DoesNotContain(groups, Function(g) g.Item1.EndsWith("@c.us"))
@@ -98,15 +100,17 @@ Public Class WhatsAppTests
                           Dim c = DirectCast(f, frmGetCustomer)
                           MainMenu.Click(c.BTN_ExpandCollapseSearchAndPrint)
                           c.TXT_PHONE_SENDER_REPORT.Text = ""
+                          Ui.Messages.Clear()
                           MainMenu.Click(c.BTN_SEND_WHATSAPP)
                           emptyPhone = Ui.LastMessage()
                           c.TXT_PHONE_SENDER_REPORT.Text = phone
+                          Ui.Messages.Clear()
                           MainMenu.Click(c.BTN_SEND_WHATSAPP)
                           MainMenu.PumpUntilMessage("تم ارسال الملف بنجاح")
                       End Sub)
         Assert.Equal("يرجي ادخال رقم الارسال", emptyPhone)
         Assert.Equal("تم ارسال الملف بنجاح", Ui.LastMessage())
-        Dim file = Sent().Last(Function(m) CStr(m("chatId")) = "2" & phone & "@c.us")
+        Dim file = Sent().Last(Function(m) CStr(m("chatId")) = "2" & phone & "@c.us" AndAlso m.ContainsKey("mimetype"))
         Assert.Equal("application/pdf", file("mimetype"))
         Assert.Equal("كشف حساب", file("caption"))
         Dim pdf = IO.Path.Combine(Application.StartupPath, "pdf", CStr(file("fileName")))
@@ -125,10 +129,11 @@ Public Class WhatsAppTests
                           Dim a = DirectCast(f, frmGetAccount)
                           MainMenu.Click(a.BTN_ExpandCollapseSearchAndPrint)
                           a.TXT_PHONE_SENDER_REPORT.Text = phone
+                          Ui.Messages.Clear()
                           MainMenu.Click(a.BTN_SEND_WHATSAPP)
                           MainMenu.PumpUntilMessage("تم ارسال الملف بنجاح")
                       End Sub)
-        Dim file = Sent().Last(Function(m) CStr(m("chatId")) = "2" & phone & "@c.us")
+        Dim file = Sent().Last(Function(m) CStr(m("chatId")) = "2" & phone & "@c.us" AndAlso m.ContainsKey("mimetype"))
         Assert.Equal("application/pdf", file("mimetype"))
         Assert.Contains(name, PdfText(IO.Path.Combine(Application.StartupPath, "pdf", CStr(file("fileName")))))
     End Sub
@@ -154,6 +159,7 @@ Public Class WhatsAppTests
                           Next
                           c.TXT_MESSAGE.Text = "Hello"
                           Ui.Answers.Enqueue(DialogResult.Yes)
+                          Ui.Messages.Clear()
                           MainMenu.Click(send(c))
                           Dim stopAt = DateTime.Now.AddSeconds(60)
                           While Not done(c) AndAlso DateTime.Now < stopAt
@@ -169,7 +175,7 @@ Public Class WhatsAppTests
         SendToTicked(c.Names, Function(f) f.BTN_SEND_MESSAGE_PDF, Function(f) Ui.LastMessage() = "تم ارسال الملف بنجاح")
         Dim records = Sent()
         For i = 0 To 1
-            Dim file = records.Last(Function(m) CStr(m("chatId")) = "2" & c.Phones(i) & "@c.us")
+            Dim file = records.Last(Function(m) CStr(m("chatId")) = "2" & c.Phones(i) & "@c.us" AndAlso m.ContainsKey("mimetype"))
             Assert.Equal("application/pdf", file("mimetype"))
             Assert.Equal("Hello" & Environment.NewLine & c.Names(i) & Environment.NewLine & "الرصيد: " & {"350 جنيه (ليك)", "120 جنيه (عليك)"}(i), file("caption"))
             Assert.Contains(c.Names(i), PdfText(IO.Path.Combine(Application.StartupPath, "pdf", CStr(file("fileName")))))
