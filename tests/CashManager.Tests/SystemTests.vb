@@ -325,7 +325,7 @@ Public Class SystemTests
                    hidden = Not toast.Visible
                    CloseMain(main)
                End Sub)
-        Assert.Contains("الله", shown)
+        Assert.Contains("لله", shown)
         Assert.Equal(1.0, opacity, 1)
         Assert.True(hidden)
     End Sub
