@@ -22,7 +22,15 @@ Public Module Ui
                                 watch = New Windows.Forms.Timer With {.Interval = 100}
                                 watch.Start()
                                 ready.Set()
-                                Application.Run()
+                                ' Mono's X11 driver can throw from inside its own message queue (an expose
+                                ' for a window already gone); the loop then goes on, as nothing of a test's is lost.
+                                Do
+                                    Try
+                                        Application.Run()
+                                        Exit Do
+                                    Catch ex As NullReferenceException
+                                    End Try
+                                Loop
                             End Sub)
         t.SetApartmentState(ApartmentState.STA)
         t.IsBackground = True
@@ -126,8 +134,5 @@ End Class
 Public Class AppFixture
     Public Sub New()
         Global.CashManager.My.MySettings.Default.ServerName = If(Environment.GetEnvironmentVariable("CM_SERVER"), "127.0.0.1,1433")
-        ' Under Mono, Image.FromFile doesn't take MONO_IOMAP, so the default logo's backslash path
-        ' (frmConfigurationApp) fails there; the tests run as a user who picked the logo file.
-        Global.CashManager.My.MySettings.Default.SystemLogoPath = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "src", "images", "logoCashmanager.PNG")
     End Sub
 End Class
