@@ -20,6 +20,9 @@ lpstat -r | grep -q "is running" || { echo "cupsd did not start"; exit 1; }
 if ! lpstat -p "$PRINTER" >/dev/null 2>&1; then
   lpadmin -p "$PRINTER" -E -v cups-pdf:/ -P /usr/share/ppd/cups-pdf/CUPS-PDF_opt.ppd
 fi
+# cups-pdf can't make a PDF of a raw job (the receipt's paper cut): such a job is dropped, and the
+# queue goes on with the next one.
+lpadmin -p "$PRINTER" -o printer-error-policy=abort-job
 cupsenable "$PRINTER"
 cupsaccept "$PRINTER"
 lpadmin -d "$PRINTER"

@@ -166,6 +166,11 @@ Public Class InvoiceTests
         Dim p = MakeProduct(tag, 1D)
         Dim account As Integer, id As Integer, supplier As New SupplierModel With {.SupplierName = "Supp " & tag, .SupplierPhone = ""}
         Dim before = IO.Directory.GetFiles("/var/spool/cups-pdf/out").Length
+        Dim completedJobs = Function()
+                                Dim lpstat = Process.Start(New ProcessStartInfo("lpstat", "-W completed -o PDF") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+                                Return Regex.Matches(lpstat.StandardOutput.ReadToEnd(), "^PDF-(\d+)", RegexOptions.Multiline).Cast(Of Match).Select(Function(m) CInt(m.Groups(1).Value)).ToArray()
+                            End Function
+        Dim lastJob = completedJobs().DefaultIfEmpty().Max()
         Ui.Run(Sub()
                    account = MakeAccount(tag)
                    Dim suppliers As New SupplierViewModel()
@@ -184,14 +189,27 @@ Public Class InvoiceTests
                    uc.TXT_PAID_AMOUNT.Text = "30"
                    Assert.Equal("48.00", uc.TXT_TOTAL_AFTER_DISCOUNT.Text)
                    id = CInt(uc.TXT_INVOICE_ID.Text)
+                   Ui.Answers.Enqueue(DialogResult.OK)
+                   Ui.Answers.Enqueue(DialogResult.No)
+                   Dim shown = Ui.Messages.Count
                    uc.BTN_SAVE.PerformClick()
+                   ' After the receipt and its paper cut: the success message, the label prompt (No), a fresh form.
+                   Assert.Equal({"تم حفظ الفاتورة بنجاح.", "هل ترغب في طباعة باركود للمنتجات في هذه الفاتورة؟"}, Ui.Messages.Skip(shown))
+                   Assert.Equal(0, uc.DataGridResult.RowCount)
+                   Assert.Equal(CStr(id + 1), uc.TXT_INVOICE_ID.Text)
                End Sub)
-        ' The receipt prints; the paper cut after it needs winspool.Drv, which Mono lacks, and its
-        ' error ends the save before the label prompt (see the report on J94).
         Assert.Equal(7D, New ProductViewModel().GetStockQuantity(CStr(p.PRODUCT_CODE), 1))
         Assert.Equal(30D, Convert.ToDecimal(Scalar("SELECT AMOUNT FROM TRANSACTIONS WHERE REF_ID = " & id & " AND SOURCE_CODE = 6 AND ACCOUNT_OUT_CODE = " & account)))
         Assert.Equal(-18D, New SupplierTransactionViewModel().GetSupplierBalance(supplier.SupplierCode))
         Assert.True(WaitForPdf(before))
+        ' The cut is a raw job of its own on the receipt's printer, after the receipt's.
+        Dim cut = False
+        For i = 1 To 50
+            cut = completedJobs().Count(Function(j) j > lastJob) >= 2
+            If cut Then Exit For
+            Threading.Thread.Sleep(200)
+        Next
+        Assert.True(cut)
     End Sub
 
     Private Shared Function WaitForPdf(before As Integer) As Boolean
