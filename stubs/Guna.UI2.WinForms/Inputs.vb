@@ -43,6 +43,17 @@ Namespace Guna.UI2.WinForms
                 If value.A = 255 Then MyBase.BackColor = value
             End Set
         End Property
+
+        ' WinForms raises TextChanged only when the text really changes; Mono's box raises it also when
+        ' nothing changed (the designers' SelectedText = "", an empty AppendText), so frmChange's phone
+        ' box emptied frmTransaction's note. The text last raised tells.
+        Private lastText As String = ""
+
+        Protected Overrides Sub OnTextChanged(e As EventArgs)
+            If Text = lastText Then Return
+            lastText = Text
+            MyBase.OnTextChanged(e)
+        End Sub
     End Class
 
     Public Class Guna2CheckBox

@@ -178,7 +178,11 @@ Public Class CashTransactionTests
         Dim cash = NewAccount(True), customer = NewCustomer()
         Dim remaining As String = Nothing, breakdown As DataTable = Nothing
         Ui.Run(Sub()
+                   ' frmMain's load makes frmTransaction's default instance, which the change dialog's phone box writes through.
+                   Ui.LogInAsAdmin()
+                   If Not Global.CashManager.My.MyProject.Forms.frmMain.Visible Then Global.CashManager.My.MyProject.Forms.frmMain.Show()
                    Dim screen = OpenScreen()
+                   Mcontrol.currentUser.CustomerName = "فوري FCC" ' the licensee whose change dialog asks for a phone
                    screen.chkIgnoreDenominations.Checked = True
                    screen.COMBO_CUSTOMER.SelectedValue = customer
                    PickAccount(screen.COMBO_ACCOUNT, cash)
@@ -189,6 +193,13 @@ Public Class CashTransactionTests
                    screen.TXT_IN_200.Text = "3"
                    screen.TXT_IN_100.Text = ""
                    Ui.OnDialog = Sub(f)
+                                     DirectCast(f, frmChange).TXT_PHONE_CUSTOMER.Text = "01011112222"
+                                     Invoke(f, "BTN_CLOSE_Click")
+                                 End Sub
+                   screen.BTN_IN_COME.PerformClick()
+                   Assert.Equal("01011112222", screen.TXT_NOTE.Text)
+                   screen.TXT_NOTE.Text = "paid at the counter"
+                   Ui.OnDialog = Sub(f)
                                      Dim change = DirectCast(f, frmChange)
                                      remaining = change.lblRemaining.Text
                                      change.TXT_OUT_50.Text = "2"
@@ -196,6 +207,7 @@ Public Class CashTransactionTests
                                  End Sub
                    Save(screen.BTN_IN_COME)
                    Assert.Equal("100.00", remaining)
+                   Assert.Equal("paid at the counter", Rows(screen, customer).Single()("NOTES"))
 
                    Dim id = CInt(Rows(screen, customer).Single()("ID"))
                    RightClick(screen, id)

@@ -311,9 +311,13 @@ Public Class TransactionReportTests
                          p.BTN_SEARCH.PerformClick()
                          Assert.DoesNotContain(l.Name("CustA"), Column(customers, "CUSTOMER_NAME"))
                          p.Guna2TabControl1.SelectedIndex = 1
+                         Dim accounts = p.DataGridResultAccounts
+                         Dim shown = accounts.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).ToList()
+                         Assert.Equal({"اسم الحساب", "عدد المعاملات", "إجمالي الربح"}, accounts.Columns.Cast(Of DataGridViewColumn).Select(Function(c) c.HeaderText))
+                         Assert.Equal("2", shown.Single(Function(r) r.Cells("ACCOUNT_NAME").Value = l.Name("AccY")).Cells("TransactionCount").FormattedValue)
+                         Assert.Equal(shown.Sum(Function(r) CDec(r.Cells("TotalProfit").Value)).ToString("N2"), p.TXT_TOTAL_PROFIT.Text)
                          p.ToggleSwitch.Checked = False
                          p.BTN_SEARCH.PerformClick()
-                         Dim accounts = p.DataGridResultAccounts
                          Assert.Equal(1, CInt(Row(accounts, "ACCOUNT_NAME", l.Name("AccX"))("TransactionCount")))
                          Assert.Equal(2, CInt(Row(accounts, "ACCOUNT_NAME", l.Name("AccY"))("TransactionCount")))
                      End Sub)
