@@ -121,14 +121,14 @@ Public Class DatabaseManager
                     Using reader = cmd.ExecuteReader()
                         Do
                             ' DataTable.Load already advances to the next result set and closes
-                            ' the reader after the last one, so the reader must be checked before
-                            ' each read.
+                            ' the reader after the last one, so the reader is advanced here only
+                            ' past a result set without rows, which loads no table.
                             If Not reader.IsClosed AndAlso reader.HasRows Then
                                 Dim table As New DataTable()
                                 table.Load(reader)
                                 tables.Add(table)
                             End If
-                        Loop While Not reader.IsClosed AndAlso reader.NextResult()
+                        Loop While Not reader.IsClosed AndAlso (reader.HasRows OrElse reader.NextResult())
                     End Using
                 End Using
             Next

@@ -385,7 +385,7 @@ Public Class UC_PurchaseAndReturnInvoice
             Dim invoice = BuildInvoiceModel(invoiceId, partyCode, accountCode, notes, paymentType, paidTotal)
             Dim details = BuildInvoiceDetails()
             Dim transaction = BuildTransactionModel(invoiceId, paidTotal, notes, accountCode)
-            Dim supplierTransaction = supplierTransactionViewModel.BuildSupplierTransactionModel(invoiceId, partyCode, accountCode, total, paidTotal, paymentType, notes)
+            Dim supplierTransaction = BuildSupplierTransactionModel(invoiceId, partyCode, accountCode, total, paidTotal, paymentType, notes)
 
             ' ----------save or update ----------
             SaveOrUpdateInvoice(invoice, details, transaction, supplierTransaction)
@@ -473,8 +473,8 @@ Public Class UC_PurchaseAndReturnInvoice
             ' Resolve StoreCode from StoreName
             Dim storeName = row.Cells("STORE_NAME").Value.ToString()
             ' An unknown store name is saved with code 0. In the detail built below, both
-            ' UNIT_PRICE and BUY_PRICE come from the BUY_PRICE cell; the DISCOUNT and
-            ' FINAL_UNIT_PRICE cells are not carried over.
+            ' UNIT_PRICE and BUY_PRICE come from the BUY_PRICE cell; the FINAL_UNIT_PRICE
+            ' cell is not carried over.
             Dim storeCode As Integer = If(storeDataDict.ContainsKey(storeName), storeDataDict(storeName).StoreCode, 0)
             ' Build the detail object
             Dim detail As New ProductInvoiceDetailModel() With {
@@ -482,6 +482,7 @@ Public Class UC_PurchaseAndReturnInvoice
             .UNIT_CODE = unitCode,
             .STORE_CODE = storeCode,
             .BASE_QUANTITY = baseQty,
+            .DISCOUNT = CDec(Val(row.Cells("DISCOUNT").Value)),
             .UNIT_PRICE = Val(row.Cells("BUY_PRICE").Value),
             .QUANTITY = Val(row.Cells("QUANTITY").Value),
             .BUY_PRICE = Val(row.Cells("BUY_PRICE").Value),
@@ -505,7 +506,8 @@ Public Class UC_PurchaseAndReturnInvoice
         .AMOUNT = If(isReturn, -totalAmount, totalAmount),
         .PAID_AMOUNT = If(isReturn, -paidAmount, paidAmount),
         .PAYMENT_TYPE_CODE = paymentType,
-        .NOTES = notes
+        .NOTES = notes,
+        .CREATED_BY = Mcontrol.currentUser.UserId
     }
     End Function
 

@@ -379,7 +379,7 @@ Partial Public Class UC_SaleAndReturnInvoice
             Dim invoiceDetails As List(Of ProductInvoiceDetailModel) = BuildInvoiceDetails()
             Dim transaction As TransactionModel = BuildTransactionModel(invoiceId, paidAmount, notes, accountCode)
             Dim customerTransaction As ProductFinancialTransactionModel = productFinancialTransactionViewModel.BuildFinancialTransactionModel(1, invoiceId, customerCode, accountCode,
-                                                                                fullAmount, paidAmount, paymentType, notes)
+                                                                                If(InvoiceType = InvoiceTypeEnum.SalesReturn, -fullAmount, fullAmount), If(InvoiceType = InvoiceTypeEnum.SalesReturn, -paidAmount, paidAmount), paymentType, notes)
 
             ' Save or update the invoice
             SaveOrUpdateInvoice(invoice, invoiceDetails, transaction, customerTransaction, paymentType)

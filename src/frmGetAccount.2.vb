@@ -49,8 +49,8 @@ Partial Public Class frmGetAccount
 
         TXT_SEARCH.Focus()
 
-        ' The add/edit panel starts visible only when TEMP_GET_PRODUCT is 0.
-        If TEMP_GET_PRODUCT = 0 Then
+        ' The add/edit panel starts visible only when TEMP_GET_ACCOUNT is 0.
+        If TEMP_GET_ACCOUNT = 0 Then
             PANAL_ADD.Visible = True
         End If
 

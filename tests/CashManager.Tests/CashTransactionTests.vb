@@ -423,10 +423,12 @@ Public Class CashTransactionTests
     <Fact>
     Public Sub LookupScreensHandTheChosenCustomerAndAccountsBack()
         Dim cash = NewAccount(True), wallet = NewAccount(False, outFee:=7, monthlyLimit:=5000), customer = NewCustomer(buyRatio:=2)
+        Dim addPanelShown = False
         Ui.Run(Sub()
                    Dim screen = OpenScreen()
                    Ui.OnDialog = Sub(f)
                                      If TypeOf f Is frmGetCustomer Then DoubleClick(f, DirectCast(f, frmGetCustomer).DataGridResult, "CUSTOMER_CODE", customer)
+                                     If TypeOf f Is frmGetAccount Then addPanelShown = addPanelShown Or DirectCast(f, frmGetAccount).PANAL_ADD.Visible
                                      If TypeOf f Is frmGetAccount Then DoubleClick(f, DirectCast(f, frmGetAccount).DataGridResult, "ACCOUNT_CODE", If(TEMP_GET_ACCOUNT = 1, cash, wallet))
                                  End Sub
                    Invoke(screen, "BTN_GET_CUSTOMER_Click")
@@ -439,6 +441,7 @@ Public Class CashTransactionTests
                    Assert.Equal(wallet, CInt(screen.COMBO_ACCOUNT_FROM_OUT.SelectedValue))
                    Assert.Equal("7.00 5000.00", screen.TXT_ACCOUNT_OUT_FEE.Text & " " & screen.TXT_MONTHLY_LIMIT_ACCOUNT_OUT.Text)
                End Sub)
+        Assert.False(addPanelShown)
     End Sub
 
     <Fact>

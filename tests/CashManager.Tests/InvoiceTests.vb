@@ -207,27 +207,44 @@ Public Class InvoiceTests
         Ui.LogInAsAdmin()
         Dim tag = Guid.NewGuid().ToString("N").Substring(0, 8)
         Dim p = MakeProduct(tag, 5D)
-        Dim account As Integer, sale As Integer, purchase As Integer
+        Dim account As Integer, customer As Integer, sale As Integer, purchase As Integer, supplier As New SupplierModel With {.SupplierName = "Supp " & tag, .SupplierPhone = ""}
         Ui.Run(Sub()
                    account = MakeAccount(tag)
+                   customer = MakeCustomer(tag)
+                   Dim suppliers As New SupplierViewModel()
+                   suppliers.LoadSuppliers()
+                   Assert.True(suppliers.AddSupplier(supplier).IsSuccess)
                    Dim uc = OpenTab(Of UC_SaleAndReturnInvoice)(2)
+                   uc.COMBO_CUSTOMER_CODE.SelectedValue = customer
                    uc.COMBO_ACCOUNT.SelectedValue = account
+                   uc.COMBO_PAYMENT_TYPE_CODE.SelectedValue = CInt(PaymentTypeEnum.AGEL)
                    uc.TXT_SEARCH_BARCODE.Text = p.BARCODE
                    Press(uc, "TXT_SEARCH_BARCODE_KeyDown", Keys.Enter)
-                   uc.DataGridResult.Rows(0).Cells("QUANTITY").Value = 2D
+                   uc.DataGridResult.Rows(0).Cells("QUANTITY").Value = 3D
+                   uc.TXT_PAID_AMOUNT.Text = "20"
                    sale = CInt(uc.TXT_INVOICE_ID.Text)
                    uc.BTN_SAVE.PerformClick()
                    Assert.Equal("تم حفظ الفاتورة بنجاح.", Ui.LastMessage())
                    Dim back = OpenTab(Of UC_PurchaseAndReturnInvoice)(3)
+                   back.COMBO_SUPPLIER_CODE.SelectedValue = supplier.SupplierCode
                    back.COMBO_ACCOUNT.SelectedValue = account
+                   back.COMBO_PAYMENT_TYPE_CODE.SelectedValue = CInt(PaymentTypeEnum.AGEL)
                    back.TXT_SEARCH_BARCODE.Text = p.BARCODE
                    Press(back, "TXT_SEARCH_BARCODE_KeyDown", Keys.Enter)
+                   back.DataGridResult.Rows(0).Cells("QUANTITY").Value = 2D
+                   back.DataGridResult.Rows(0).Cells("DISCOUNT").Value = 1D
+                   back.TXT_PAID_AMOUNT.Text = "8"
+                   Assert.Equal("14.00", back.TXT_TOTAL_AFTER_DISCOUNT.Text)
                    purchase = CInt(back.TXT_INVOICE_ID.Text)
                    back.BTN_SAVE.PerformClick()
                End Sub)
         Assert.Equal(6D, New ProductViewModel().GetStockQuantity(CStr(p.PRODUCT_CODE), 1))
         Assert.Equal(20D, Convert.ToDecimal(Scalar("SELECT AMOUNT FROM TRANSACTIONS WHERE REF_ID = " & sale & " AND SOURCE_CODE = 5 AND ACCOUNT_OUT_CODE = " & account)))
         Assert.Equal(8D, Convert.ToDecimal(Scalar("SELECT AMOUNT FROM TRANSACTIONS WHERE REF_ID = " & purchase & " AND SOURCE_CODE = 7 AND ACCOUNT_IN_CODE = " & account)))
+        ' Credit returns lower what each party is owed: 30 back, 20 paid out; 14 back, 8 paid in.
+        Assert.Equal(10D, New FinancialTransactionViewModel().GetCustomerBalance(customer))
+        Assert.Equal(6D, New SupplierTransactionViewModel().GetSupplierBalance(supplier.SupplierCode))
+        Assert.Equal(1D, Convert.ToDecimal(Scalar("SELECT DISCOUNT FROM PRODUCT_INVOICE_DETAILS WHERE INVOICE_ID = " & purchase)))
     End Sub
 
     <Fact>

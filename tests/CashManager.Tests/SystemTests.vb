@@ -174,6 +174,9 @@ Public Class SystemTests
                        console.txtQueryBox.Text = "SELECT * FROM NO_SUCH_TABLE"
                        console.btnExecuteQuery.PerformClick()
                        results.Add(console.lblStatus.Text)
+                       console.txtQueryBox.Text = "SELECT 1; SELECT 2; SELECT 3"
+                       console.btnExecuteQuery.PerformClick()
+                       results.Add(console.lblStatus.Text)
                        console.Close()
                        login.Close()
                    End Sub)
@@ -186,6 +189,7 @@ Public Class SystemTests
         Assert.Equal("تم تنفيذ الاستعلام بنجاح. عدد النتائج: 2", results(3))
         Assert.Equal(name, results(4))
         Assert.StartsWith("خطأ: ", results(5))
+        Assert.Equal("تم تنفيذ الاستعلام بنجاح. عدد النتائج: 3", results(6))
     End Sub
 
     <Fact>
