@@ -119,7 +119,9 @@ Public Class UC_PurchaseAndReturnInvoice
         Dim storeName = row("STORE_NAME").ToString()
         Dim baseQty As Decimal = If(unitDataDict.ContainsKey(unitName), unitDataDict(unitName).BaseQuantity, 1D)
         Dim unitPrice As Double = Val(row("BUY_PRICE"))
-        Dim finalUnitPrice As Double = unitPrice
+        ' Rows from LoadInvoiceDetails carry the line's stored per-unit DISCOUNT; a product looked up has none.
+        Dim discount As Double = If(row.Table.Columns.Contains("DISCOUNT"), Val(row("DISCOUNT")), 0)
+        Dim finalUnitPrice As Double = unitPrice - discount
         Dim qty As Decimal = qtyOverride
         ' The price is multiplied by the unit's base quantity, e.g. 2 of a unit with base quantity
         ' 12 at 5 each gives 120. A unit name missing from unitDataDict counts as base quantity 1.
@@ -136,6 +138,7 @@ Public Class UC_PurchaseAndReturnInvoice
         .Quantity = qty,
         .UnitPrice = unitPrice,
         .LastPurchasePrice = lastPrice,
+        .Discount = discount,
         .FinalUnitPrice = finalUnitPrice,
         .Total = total,
         .WholesalePrice = Val(row("WHOLESALE_PRICE")),

@@ -254,7 +254,12 @@ Public Class InvoiceTests
                    back.TXT_PAID_AMOUNT.Text = "8"
                    Assert.Equal("14.00", back.TXT_TOTAL_AFTER_DISCOUNT.Text)
                    purchase = CInt(back.TXT_INVOICE_ID.Text)
+                   Ui.Answers.Enqueue(DialogResult.OK)
+                   Ui.Answers.Enqueue(DialogResult.No)
                    back.BTN_SAVE.PerformClick()
+                   back.BTN_PREV.PerformClick()
+                   Assert.Equal(CStr(purchase), back.TXT_INVOICE_ID.Text)
+                   Assert.Equal("14.00", back.TXT_TOTAL_AFTER_DISCOUNT.Text)
                End Sub)
         Assert.Equal(6D, New ProductViewModel().GetStockQuantity(CStr(p.PRODUCT_CODE), 1))
         Assert.Equal(20D, Convert.ToDecimal(Scalar("SELECT AMOUNT FROM TRANSACTIONS WHERE REF_ID = " & sale & " AND SOURCE_CODE = 5 AND ACCOUNT_OUT_CODE = " & account)))
@@ -262,7 +267,6 @@ Public Class InvoiceTests
         ' Credit returns lower what each party is owed: 30 back, 20 paid out; 14 back, 8 paid in.
         Assert.Equal(10D, New FinancialTransactionViewModel().GetCustomerBalance(customer))
         Assert.Equal(6D, New SupplierTransactionViewModel().GetSupplierBalance(supplier.SupplierCode))
-        Assert.Equal(1D, Convert.ToDecimal(Scalar("SELECT DISCOUNT FROM PRODUCT_INVOICE_DETAILS WHERE INVOICE_ID = " & purchase)))
     End Sub
 
     <Fact>
