@@ -44,27 +44,24 @@ Namespace Bunifu.UI.WinForms
             End Set
         End Property
 
-        ' WinForms leaves the bound list where it is when the selection is cleared; Mono moves the list
-        ' to its first row, which selects that row again. The second clear holds, and the passing
-        ' selection of the first row raises nothing.
+        ' WinForms leaves a bound list's position where it is when the selection is cleared. Mono moves the
+        ' position to the first row (it is never -1) before the change is raised, and the list follows it
+        ' back to that row. That return is refused: the clear holds and raises one change, to -1.
         Private clearing As Boolean
 
-        Public Shadows Property SelectedIndex As Integer
+        Public Overrides Property SelectedIndex As Integer
             Get
                 Return MyBase.SelectedIndex
             End Get
             Set(value As Integer)
-                clearing = value = -1
+                If clearing Then
+                    clearing = False
+                    Return
+                End If
+                clearing = value = -1 AndAlso MyBase.SelectedIndex <> -1 AndAlso DataManager IsNot Nothing AndAlso DataManager.Position > 0
                 MyBase.SelectedIndex = value
-                If clearing AndAlso MyBase.SelectedIndex <> -1 Then MyBase.SelectedIndex = -1
-                clearing = False
             End Set
         End Property
-
-        Protected Overrides Sub OnSelectedIndexChanged(e As EventArgs)
-            If clearing AndAlso MyBase.SelectedIndex <> -1 Then Return
-            MyBase.OnSelectedIndexChanged(e)
-        End Sub
 
         Public Property BorderColor As Color
         Public Property BorderRadius As Integer

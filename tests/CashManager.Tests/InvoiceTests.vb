@@ -339,9 +339,18 @@ Public Class InvoiceTests
                                    Dim screen = DirectCast(f, frmFinancialTransaction)
                                    screen.BTN_IN_COME.PerformClick()
                                    Assert.Equal("أدخل مبلغ صحيح.", Ui.LastMessage())
-                                   For Each move In {(customer, 0, "50", True), (0, supplier.SupplierCode, "30", False), (0, 0, "5", False)}
-                                       If move.Item1 <> 0 Then screen.COMBO_CUSTOMER_CODE.SelectedValue = move.Item1
-                                       If move.Item2 <> 0 Then screen.COMBO_SUPPLIER_CODE.SelectedValue = move.Item2
+                                   For Each move In {(customer, 0, "50", True), (0, supplier.SupplierCode, "500", False), (0, 0, "5", False)}
+                                       ' Each party is picked after the last row of the other list, which picking it clears.
+                                       If move.Item1 <> 0 Then
+                                           screen.COMBO_SUPPLIER_CODE.SelectedIndex = screen.COMBO_SUPPLIER_CODE.Items.Count - 1
+                                           screen.COMBO_CUSTOMER_CODE.SelectedValue = move.Item1
+                                       End If
+                                       If move.Item2 <> 0 Then
+                                           screen.COMBO_CUSTOMER_CODE.SelectedIndex = screen.COMBO_CUSTOMER_CODE.Items.Count - 1
+                                           screen.COMBO_SUPPLIER_CODE.SelectedValue = move.Item2
+                                       End If
+                                       Assert.Equal(If(move.Item1 = 0, -1, move.Item1), CInt(If(screen.COMBO_CUSTOMER_CODE.SelectedValue, -1)))
+                                       Assert.Equal(If(move.Item2 = 0, -1, move.Item2), CInt(If(screen.COMBO_SUPPLIER_CODE.SelectedValue, -1)))
                                        screen.COMBO_ACCOUNT.SelectedValue = account
                                        screen.TXT_AMOUNT.Text = move.Item3
                                        If move.Item4 Then screen.BTN_IN_COME.PerformClick() Else screen.BTN_OUT_COME.PerformClick()
@@ -361,8 +370,8 @@ Public Class InvoiceTests
         Assert.Empty(failures)
         Dim ledger As New FinancialTransactionViewModel()
         Assert.Equal(50D, ledger.GetCustomerBalance(customer))
-        Assert.Equal(-30D, ledger.GetSupplierBalance(supplier.SupplierCode))
-        Assert.Equal(15D, New AccountViewModel().GetAccountBalance(CStr(account)))
+        Assert.Equal(-500D, ledger.GetSupplierBalance(supplier.SupplierCode))
+        Assert.Equal(-455D, New AccountViewModel().GetAccountBalance(CStr(account)))
     End Sub
 
 End Class
