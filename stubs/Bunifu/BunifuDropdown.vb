@@ -60,6 +60,7 @@ Namespace Bunifu.UI.WinForms
                 End If
                 clearing = value = -1 AndAlso MyBase.SelectedIndex <> -1 AndAlso DataManager IsNot Nothing AndAlso DataManager.Position > 0
                 MyBase.SelectedIndex = value
+                clearing = False
             End Set
         End Property
 
