@@ -484,7 +484,8 @@ Public Class CashTransactionTests
     End Sub
 
     <Fact>
-    Public Sub FeeCalculatorConvertsBothWaysAndTheCalculatorButtonReportsItsMissingProgram()
+    Public Sub FeeCalculatorConvertsBothWaysAndTheCalculatorButtonStartsTheCalculator()
+        Dim before = Calculators()
         Ui.Run(Sub()
                    Dim screen = OpenScreen()
                    screen.TXT_IN_SAHB_CASH.Text = "1000"
@@ -493,10 +494,28 @@ Public Class CashTransactionTests
                    Assert.Equal("500.00 10", screen.TXT_IN_SAHB_VISA.Text & " " & screen.TXT_DIFF_SAHB_VISA.Text)
                    screen.TXT_IN_SAHB_CASH.Text = "abc"
                    Assert.Equal("0", screen.TXT_DIFF_SAHB_CASH.Text)
+                   Dim shown = Ui.Messages.Count
                    screen.BTN_OPEN_CALCULATOR.PerformClick()
-                   Assert.StartsWith("تعذر فتح الآلة الحاسبة: ", Ui.LastMessage())
+                   Assert.Equal(shown, Ui.Messages.Count)
                End Sub)
+        Dim started = New Process() {}, stopAt = DateTime.Now.AddSeconds(10)
+        While started.Length = 0 AndAlso DateTime.Now < stopAt
+            Thread.Sleep(100)
+            started = Calculators().Where(Function(p) Not before.Any(Function(b) b.Id = p.Id)).ToArray()
+        End While
+        Assert.Single(started).Kill()
     End Sub
+
+    ''' <summary>The running xcalc processes (Mono names one it started itself by its full path).</summary>
+    Private Shared Function Calculators() As Process()
+        Return Process.GetProcesses().Where(Function(p)
+                                                 Try
+                                                     Return Path.GetFileName(p.ProcessName) = "xcalc"
+                                                 Catch ex As InvalidOperationException
+                                                     Return False ' it ended meanwhile
+                                                 End Try
+                                             End Function).ToArray()
+    End Function
 
     <Fact>
     Public Sub DuplicateWarningAndConfirmationFollowTheirSettings()
