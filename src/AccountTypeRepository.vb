@@ -56,6 +56,7 @@ TransactionsAggregated AS (
                     THEN -(t.AMOUNT + t.ACCOUNT_OUT_FEE)  -- الخارج: خصم AMOUNT + المصاريف لو الحساب مش وهمي
                 WHEN t.TRANSACTION_TYPE = 3 
                     THEN 0  -- الداخلي: ملوش تأثير على AMOUNT
+                ELSE 0
             END
         ) AS DAILY_TOTAL
     FROM TRANSACTIONS t
@@ -69,6 +70,7 @@ TransactionsAggregated AS (
 RunningTotals AS (
     SELECT 
         TRANSACTION_DATE,
+        DAILY_TOTAL,
         SUM(DAILY_TOTAL) OVER (
             ORDER BY TRANSACTION_DATE 
             ROWS BETWEEN UNBOUNDED PRECEDING AND CURRENT ROW
@@ -79,17 +81,16 @@ RunningTotals AS (
 SELECT 
     TRANSACTION_DATE,
     CURRENT_TOTAL,
-    LAG(CURRENT_TOTAL, 1, 0) OVER (ORDER BY TRANSACTION_DATE) AS PREVIOUS_TOTAL,
-    CURRENT_TOTAL - LAG(CURRENT_TOTAL, 1, 0) OVER (ORDER BY TRANSACTION_DATE) AS DIFFERENCE
+    CURRENT_TOTAL - DAILY_TOTAL AS PREVIOUS_TOTAL,
+    DAILY_TOTAL AS DIFFERENCE
 FROM RunningTotals
-WHERE (TRANSACTION_DATE BETWEEN @StartDate AND @EndDate OR (@StartDate IS NULL AND @EndDate IS NULL))
+WHERE (@StartDate IS NULL OR TRANSACTION_DATE >= @StartDate) AND (@EndDate IS NULL OR TRANSACTION_DATE <= @EndDate)
 ORDER BY TRANSACTION_DATE DESC;
 
 
 "
-        ' Empty strings become DBNull. With both empty, the OR branch returns every day; with only
-        ' one empty, BETWEEN against NULL matches nothing. DateTime.Parse uses the current culture
-        ' and throws on text it cannot read.
+        ' Empty strings become DBNull, which leaves that side of the range open. DateTime.Parse
+        ' uses the current culture and throws on text it cannot read.
         Dim parameters As SqlParameter() = {
         DatabaseManager.CreateParam("@StartDate", If(Not String.IsNullOrEmpty(startDate), DateTime.Parse(startDate), DBNull.Value)),
         DatabaseManager.CreateParam("@EndDate", If(Not String.IsNullOrEmpty(endDate), DateTime.Parse(endDate), DBNull.Value))
