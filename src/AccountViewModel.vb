@@ -234,7 +234,7 @@ Public Class AccountViewModel
 
     Private Function EscapeRowFilter(input As String) As String
         Dim result As String = input.Replace("'", "''")
-        result = result.Replace("[", "[[]").Replace("]", "[]]")
+        result = System.Text.RegularExpressions.Regex.Replace(result, "[\[\]%*]", "[$0]")
         Return result
     End Function
 
