@@ -53,6 +53,10 @@ Public Class BackupRepository
             RunNonQuery("USE [CashManagerDB];")
             Return True
         Catch ex As Exception
+            Try
+                RunNonQuery("ALTER DATABASE [CashManagerDB] SET MULTI_USER;")
+            Catch
+            End Try
             MessageBox.Show("Restore failed: " & ex.Message)
             Return False
         End Try
