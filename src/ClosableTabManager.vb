@@ -30,7 +30,9 @@ Public Class ClosableTabManager
     Private Sub OnDrawItem(sender As Object, e As DrawItemEventArgs)
         Dim tabRect As Rectangle = Me.tabControl.GetTabRect(e.Index)
         Dim tabText As String = Me.tabControl.TabPages(e.Index).Text
-        e.Graphics.FillRectangle(New SolidBrush(Color.FromArgb(240, 240, 240)), tabRect)
+        Using backBrush As SolidBrush = New SolidBrush(Color.FromArgb(240, 240, 240))
+            e.Graphics.FillRectangle(backBrush, tabRect)
+        End Using
         Using textBrush As SolidBrush = New SolidBrush(Color.Black)
             e.Graphics.DrawString(tabText, tabControl.Font, textBrush, tabRect.X + 6, tabRect.Y + 7)
         End Using
@@ -57,8 +59,8 @@ Public Class ClosableTabManager
                 For Each child In page.Controls
                     child.Dispose()
                 Next
-                page.Dispose()
                 Me.tabControl.TabPages.RemoveAt(i)
+                page.Dispose()
                 ' Stop after one close. RemoveAt shifts the later pages down, but the loop bound
                 ' was fixed at the start, so going on could index past the end.
                 Exit For
