@@ -106,14 +106,14 @@ Public Module ComboBoxLoader
         End If
 
         ' Each transaction is counted once for its in-account and once for its out-account.
-        ' COUNT(*) also counts the NULL row from the LEFT JOIN, so an account with no transactions
-        ' gets 1, the same as an account used once.
+        ' COUNT(T.ACCOUNT_CODE) ignores the NULL row from the LEFT JOIN, so an account with no
+        ' transactions gets 0 and sorts after an account used once.
         Dim query As String = $"
         SELECT 
             A.ACCOUNT_CODE, 
             A.ACCOUNT_NAME, 
             A.IS_CASH_ACCOUNT,
-            COUNT(*) AS TransactionCount,
+            COUNT(T.ACCOUNT_CODE) AS TransactionCount,
             A.IS_VIRTUAL
         FROM ACCOUNT_CODE A
         LEFT JOIN (
@@ -123,7 +123,7 @@ Public Module ComboBoxLoader
         ) T ON A.ACCOUNT_CODE = T.ACCOUNT_CODE
         WHERE A.IS_ACTIVE = 1 {extraCondition}
         GROUP BY A.ACCOUNT_CODE, A.ACCOUNT_NAME , A.IS_CASH_ACCOUNT , A.IS_VIRTUAL
-        ORDER BY COUNT(*) DESC, A.ACCOUNT_NAME
+        ORDER BY COUNT(T.ACCOUNT_CODE) DESC, A.ACCOUNT_NAME
     "
 
         Dim dt As DataTable = DatabaseManager.ExecuteDataTable(query, Nothing)
