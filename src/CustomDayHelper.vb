@@ -29,11 +29,11 @@ Public NotInheritable Class CustomDayHelper
     End Function
 
     Public Shared Function GetFormattedStart() As String
-        Return GetStartOfDay().ToString("yyyy-MM-dd HH:mm:ss")
+        Return GetStartOfDay().ToString("yyyy-MM-dd HH:mm:ss", Globalization.CultureInfo.InvariantCulture)
     End Function
 
     Public Shared Function GetFormattedEnd() As String
-        Return GetEndOfDay().ToString("yyyy-MM-dd HH:mm:ss")
+        Return GetEndOfDay().ToString("yyyy-MM-dd HH:mm:ss", Globalization.CultureInfo.InvariantCulture)
     End Function
 
     Public Shared Function ApplyStartTimeToDate(baseDate As Date) As Date

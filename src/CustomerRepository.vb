@@ -200,8 +200,8 @@ ORDER BY main.IS_ACTIVE DESC, main.CUSTOMER_NAME ASC;
         ' ===== تحديد النوافذ الافتراضية (اليوم) مع دعم Custom_Day =====
         Dim defStart As Date, defEnd As Date
         If My.Settings.ActiveStartDayTime Then
-            defStart = CDate(CustomDayHelper.GetFormattedStart())
-            defEnd = CDate(CustomDayHelper.GetFormattedEnd())
+            defStart = CustomDayHelper.GetStartOfDay()
+            defEnd = CustomDayHelper.GetEndOfDay()
         Else
             defStart = Date.Today
             defEnd = defStart.AddDays(1)
