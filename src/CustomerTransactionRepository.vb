@@ -22,12 +22,12 @@ Public Class CustomerTransactionRepository
             ' AddWithValue with Nothing would leave the parameter unset, so a missing RefId is
             ' sent as DBNull.
             cmd.Parameters.AddWithValue("@REF_ID", If(model.RefId.HasValue, model.RefId.Value, DBNull.Value))
-            cmd.Parameters.AddWithValue("@AMOUNT", model.Amount)
+            cmd.Parameters.AddWithValue("@AMOUNT", If(CObj(model.Amount), DBNull.Value))
             cmd.Parameters.AddWithValue("@PAID_AMOUNT", model.PaidAmount)
             cmd.Parameters.AddWithValue("@PAYMENT_TYPE_CODE", model.PaymentTypeCode)
-            cmd.Parameters.AddWithValue("@ACCOUNT_CODE", model.AccountCode)
-            cmd.Parameters.AddWithValue("@NOTES", model.Notes)
-            cmd.Parameters.AddWithValue("@CREATED_BY", model.CREATED_BY)
+            cmd.Parameters.AddWithValue("@ACCOUNT_CODE", If(CObj(model.AccountCode), DBNull.Value))
+            cmd.Parameters.AddWithValue("@NOTES", If(CObj(model.Notes), DBNull.Value))
+            cmd.Parameters.AddWithValue("@CREATED_BY", If(CObj(model.CREATED_BY), DBNull.Value))
 
             cmd.ExecuteNonQuery()
         End Using
@@ -54,8 +54,8 @@ Public Class CustomerTransactionRepository
             cmd.Parameters.AddWithValue("@AMOUNT", model.Amount)
             cmd.Parameters.AddWithValue("@PAID_AMOUNT", model.PaidAmount)
             cmd.Parameters.AddWithValue("@PAYMENT_TYPE_CODE", model.PaymentTypeCode)
-            cmd.Parameters.AddWithValue("@ACCOUNT_CODE", model.AccountCode)
-            cmd.Parameters.AddWithValue("@NOTES", model.Notes)
+            cmd.Parameters.AddWithValue("@ACCOUNT_CODE", If(CObj(model.AccountCode), DBNull.Value))
+            cmd.Parameters.AddWithValue("@NOTES", If(CObj(model.Notes), DBNull.Value))
             cmd.Parameters.AddWithValue("@REF_ID", model.RefId)
             cmd.ExecuteNonQuery()
         End Using
