@@ -171,7 +171,7 @@ Public Class CustomerViewModel
             End If
         End If
 
-        If grid.Columns(e.ColumnIndex).Name = "chkbox" Then
+        If grid.Columns(e.ColumnIndex).Name = "chkbox" AndAlso e.RowIndex >= 0 Then
             Dim chkValue As Object = grid.Rows(e.RowIndex).Cells("chkbox").Value
             If chkValue IsNot Nothing Then
                 Dim isChecked As Boolean = Convert.ToBoolean(chkValue)
@@ -190,8 +190,10 @@ Public Class CustomerViewModel
 
                 If row.Cells(columnName).Value IsNot Nothing Then
                     Dim ext As Decimal
-                    If Decimal.TryParse(row.Cells(columnName).Value.ToString(), ext) Then
-                        ' The whole row is coloured whenever the value parses as a number.
+                    Dim isExt As Boolean
+                    Dim extText As String = row.Cells(columnName).Value.ToString()
+                    If (Boolean.TryParse(extText, isExt) AndAlso isExt) OrElse (Decimal.TryParse(extText, ext) AndAlso ext <> 0) Then
+                        ' The whole row is coloured whenever the value is true or a non-zero number.
                         row.DefaultCellStyle.BackColor = Color.DarkOrange
                     End If
                 End If
