@@ -13,9 +13,9 @@ Public Class DatabaseHelper
                 cmd.Parameters.Add(param)
             End If
             Dim result = cmd.ExecuteScalar()
-            ' Only a missing row gives 0. A NULL value comes back as DBNull, which Convert.ToInt32
-            ' rejects.
-            Return If(result IsNot Nothing, Convert.ToInt32(result), 0)
+            ' A missing row gives 0. A NULL value comes back as DBNull, which Convert.ToInt32
+            ' rejects, so it also gives 0.
+            Return If(result IsNot Nothing AndAlso result IsNot DBNull.Value, Convert.ToInt32(result), 0)
         End Using
     End Function
 
