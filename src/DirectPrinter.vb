@@ -48,6 +48,7 @@ Public Class DirectPrinter
     Private Sub PrintPage(sender As Object, ev As PrintPageEventArgs)
         Dim pageImage As Metafile = New Metafile(m_streams(m_currentPageIndex))
         ev.Graphics.DrawImage(pageImage, ev.PageBounds)
+        pageImage.Dispose()
         m_currentPageIndex += 1
         ev.HasMorePages = (m_currentPageIndex < m_streams.Count)
     End Sub
