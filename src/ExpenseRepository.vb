@@ -31,7 +31,7 @@ Public Class ExpenseRepository
             FROM EXPENSE_DATA e
             JOIN EXPENSE_TYPE_CODE et ON e.EXPENSE_TYPE_CODE = et.EXPENSE_TYPE_CODE
             WHERE e.EXPENSE_TYPE_CODE " & expensesCode & "
-                AND (e.CREATED_DATE BETWEEN @StartDate AND @EndDate OR (@StartDate IS NULL AND @EndDate IS NULL))"
+                AND (@StartDate IS NULL OR e.CREATED_DATE >= @StartDate) AND (@EndDate IS NULL OR e.CREATED_DATE <= @EndDate)"
 
         Dim parameters = New List(Of SqlClient.SqlParameter) From {
             DatabaseManager.CreateParam("@StartDate", If(Not String.IsNullOrEmpty(startDate), DateTime.Parse(startDate), DBNull.Value)),
@@ -48,7 +48,7 @@ Public Class ExpenseRepository
             FROM EXPENSE_DATA e
             JOIN EXPENSE_TYPE_CODE et ON e.EXPENSE_TYPE_CODE = et.EXPENSE_TYPE_CODE
             WHERE e.EXPENSE_TYPE_CODE " & expensesCode & "
-                AND (e.CREATED_DATE BETWEEN @StartDate AND @EndDate OR (@StartDate IS NULL AND @EndDate IS NULL))
+                AND (@StartDate IS NULL OR e.CREATED_DATE >= @StartDate) AND (@EndDate IS NULL OR e.CREATED_DATE <= @EndDate)
             GROUP BY et.EXPENSE_TYPE_NAME"
 
         Dim parameters = New List(Of SqlClient.SqlParameter) From {
@@ -139,9 +139,14 @@ Public Class ExpenseRepository
     Public Function AddExpenseWithTransaction(expense As ExpenseModel, transaction As TransactionModel) As OperationResult
         Try
             Dim result = AddNewExpense(expense)
+            If Not result.IsSuccess Then Return result
             Dim expenseId = CInt(result.Data)
             transaction.RefId = expenseId
             Dim transactionResult = transactionViewModel.AddNewTransaction(transaction)
+            If Not transactionResult.IsSuccess Then
+                DeleteExpense(expenseId)
+                Return transactionResult
+            End If
             Dim insertedTransaction As TransactionModel = DirectCast(transactionResult.Data, TransactionModel)
             transaction.Id = insertedTransaction.Id
             Return OperationResult.Success("تمت إضافة المصروف والحركة بنجاح.", New With {.Expense = expense, .Transaction = transaction})
