@@ -106,14 +106,16 @@ Public Class Form1
     Private Sub RunAdbCommand(command As String)
         ' Starts adb from a fixed install path and waits for it to exit. The exit code is not
         ' checked, so a failed command returns normally and the next step runs anyway.
-        Dim proc As New Process()
+        Using proc As New Process()
         proc.StartInfo.FileName = "C:\platform-tools\adb.exe"
         proc.StartInfo.Arguments = command
         proc.StartInfo.UseShellExecute = False
         proc.StartInfo.RedirectStandardOutput = True
         proc.StartInfo.CreateNoWindow = True
         proc.Start()
+        proc.StandardOutput.ReadToEnd()
         proc.WaitForExit()
+        End Using
     End Sub
 
     ' تحويل قيمة إلى وسيط واحد لـ shell الجهاز ولسطر أوامر ويندوز
@@ -195,7 +197,7 @@ Public Class Form1
 
         ' حاول تحصل على أبعاد الشاشة من ADB (إختياري)
         Try
-            Dim proc As New Process()
+            Using proc As New Process()
             ' This call runs adb from PATH, unlike RunAdbCommand's fixed path. If adb is not
             ' found, the catch keeps the 1080x1920 defaults.
             proc.StartInfo.FileName = "adb"
@@ -214,6 +216,7 @@ Public Class Form1
                 screenWidth = Integer.Parse(match.Groups(1).Value)
                 screenHeight = Integer.Parse(match.Groups(2).Value)
             End If
+            End Using
         Catch ex As Exception
             ' لو فشل، استخدم القيم الافتراضية
         End Try
