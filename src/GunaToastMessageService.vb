@@ -51,7 +51,7 @@ Public Class GunaToastMessageService
         Dim screenArea = Screen.PrimaryScreen.WorkingArea
         ' Placed 20 px in from the bottom-right of the primary screen's working area. The position
         ' is computed once, here in the constructor.
-        toastForm.Location = New Point(screenArea.Width - toastForm.Width - 20, screenArea.Height - toastForm.Height - 20)
+        toastForm.Location = New Point(screenArea.Right - toastForm.Width - 20, screenArea.Bottom - toastForm.Height - 20)
 
         ' إعداد لوحة Guna2Panel لتصميم البوب أب
         Dim panel As New Guna2Panel() With {
