@@ -186,7 +186,7 @@ Public Class InvoiceRepository
                 .BASE_QUANTITY = item.BASE_QUANTITY,
                 .QUANTITY = item.QUANTITY,
                 .REF_ID = invoice.INVOICE_ID,
-                .CREATED_AT = DateTime.Now,
+                .CREATED_AT = invoice.CREATED_AT,
                 .NOTES = If(invoice.INVOICE_TYPE_CODE = InvoiceTypeEnum.SalesReturn Or invoice.INVOICE_TYPE_CODE = InvoiceTypeEnum.PurchaseReturn, "فاتورة مرتجع", "فاتورة مباشرة")
             }
             transRepo.InsertTransaction(transaction)
