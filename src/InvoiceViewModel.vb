@@ -19,7 +19,7 @@ Public Class InvoiceViewModel
         If row Is Nothing Then Return Nothing
 
         ' Null codes load as 0 rather than Nothing, so a missing party, account, payment, sale
-        ' type or original invoice reads as 0. PAID_AMOUNT is cast without a null check.
+        ' type, original invoice or paid amount reads as 0.
         Dim invoice As New ProductInvoiceModel With {
             .INVOICE_ID = CType(row("INVOICE_ID"), Integer),
             .INVOICE_TYPE_CODE = CType(row("INVOICE_TYPE_CODE"), InvoiceTypeEnum),
@@ -28,7 +28,7 @@ Public Class InvoiceViewModel
             .CREATED_AT = CType(row("CREATED_AT"), DateTime),
             .TOTAL_AMOUNT = CType(row("TOTAL_AMOUNT"), Decimal),
             .DISCOUNT_AMOUNT = CType(row("DISCOUNT_AMOUNT"), Decimal),
-            .PAID_AMOUNT = CType(row("PAID_AMOUNT"), Decimal?),
+            .PAID_AMOUNT = If(row("PAID_AMOUNT") IsNot DBNull.Value, CType(row("PAID_AMOUNT"), Decimal?), 0),
             .PAYMENT_TYPE_CODE = If(row("PAYMENT_TYPE_CODE") IsNot DBNull.Value, CType(row("PAYMENT_TYPE_CODE"), Integer?), 0),
             .SALE_TYPE_CODE = If(row("SALE_TYPE_CODE") IsNot DBNull.Value, CType(row("SALE_TYPE_CODE"), Integer?), 0),
             .ORIGINAL_INVOICE_ID = If(row("ORIGINAL_INVOICE_ID") IsNot DBNull.Value, CType(row("ORIGINAL_INVOICE_ID"), Integer?), 0),
