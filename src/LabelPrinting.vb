@@ -67,6 +67,7 @@ Public Module LabelPrinting
 
     Public Sub DrawLabel(ByVal g As Graphics, ByVal item As LabelItem, ByVal t As LabelTemplate)
         g.Clear(Color.White)
+        g.PageUnit = GraphicsUnit.Pixel
 
         ' Sizes come from this Graphics' own DPI, so the same layout serves the printer page and
         ' the bitmap from SavePng.
@@ -147,13 +148,14 @@ Public Module LabelPrinting
             g.DrawImage(bmp, New Rectangle(xStart, y, targetW, barHpx))
             y += barHpx + spacePx
         End If
+        bmp.Dispose()
 
         ' 4) رقم النص (اختياري)
         If t.ShowCodeText Then
             Using fCode As New Font(t.FontName, t.CodePt)
                 Dim codeH As Integer = CInt(fCode.GetHeight(g))
                 Dim rcCode = New RectangleF(rc.Left, y, rc.Width, codeH)
-                g.DrawString(item.Barcode, fCode, Brushes.Black, rcCode, New StringFormat With {.Alignment = StringAlignment.Center})
+                g.DrawString(If(t.Kind = BcKind.Ean13, LabelPrinting.NormalizeEan13(item.Barcode), item.Barcode), fCode, Brushes.Black, rcCode, New StringFormat With {.Alignment = StringAlignment.Center})
                 y += codeH + spacePx
             End Using
         End If
@@ -179,6 +181,7 @@ Public Module LabelPrinting
         ' The counter lives in the closure, so each PrintPage draws the next item, one label per
         ' page, in list order. At least one item is expected, since the first page reads items(0).
         Dim i As Integer = 0
+        AddHandler doc.BeginPrint, Sub(s, e) i = 0
         AddHandler doc.PrintPage, Sub(s, e)
                                       LabelPrinting.DrawLabel(e.Graphics, items(i), t)
                                       i += 1
