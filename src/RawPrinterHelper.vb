@@ -18,7 +18,7 @@ Public NotInheritable Class RawPrinterHelper
     Private Shared Function OpenPrinter(src As String, ByRef hPrinter As IntPtr, pd As IntPtr) As Boolean
     End Function
 
-    <DllImport("winspool.Drv", EntryPoint:="StartDocPrinter", SetLastError:=True, CharSet:=CharSet.Ansi, ExactSpelling:=True)>
+    <DllImport("winspool.Drv", EntryPoint:="StartDocPrinterA", SetLastError:=True, CharSet:=CharSet.Ansi, ExactSpelling:=True)>
     Private Shared Function StartDocPrinter(hPrinter As IntPtr, level As Integer, ByRef di As DOCINFOA) As Boolean
     End Function
 

@@ -42,7 +42,7 @@ BOOL OpenPrinterA(const char *pPrinterName, void **phPrinter, void *pDefault)
 }
 
 /* Starts a raw CUPS job named after the document and returns its id (0 when CUPS refuses it). */
-BOOL StartDocPrinter(void *hPrinter, int Level, DOC_INFO_1 *pDocInfo)
+BOOL StartDocPrinterA(void *hPrinter, int Level, DOC_INFO_1 *pDocInfo)
 {
     PRINTER *printer = hPrinter;
     int job = cupsCreateJob(printer->http, printer->name, pDocInfo->pDocName, 0, NULL);
