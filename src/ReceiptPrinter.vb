@@ -25,11 +25,12 @@ Public Class ReceiptPrinter
 
         Select Case mode
             Case OutputMode.Preview
-                Dim preview As New PrintPreviewDialog()
-                preview.Document = doc
-                preview.Width = 400
-                preview.Height = 600
-                preview.ShowDialog()
+                Using preview As New PrintPreviewDialog()
+                    preview.Document = doc
+                    preview.Width = 400
+                    preview.Height = 600
+                    preview.ShowDialog()
+                End Using
 
             Case OutputMode.PrintDirect
                 doc.Print()
@@ -77,8 +78,9 @@ Public Class ReceiptPrinter
     End Function
 
     Private Sub doc_PrintPage(sender As Object, e As PrintPageEventArgs) Handles doc.PrintPage
-        Dim font As New Font("Courier New", 10)
-        e.Graphics.DrawString(receiptText, font, Brushes.Black, 10, 10)
+        Using font As New Font("Courier New", 10)
+            e.Graphics.DrawString(receiptText, font, Brushes.Black, 10, 10)
+        End Using
     End Sub
 
     Private Sub ExportToPdf(text As String, filePath As String)
