@@ -121,6 +121,9 @@ Public NotInheritable Class ReceiptPrinterServices
         ' The whole receipt is one page of the height set in PrintReceipt; content past it is not
         ' carried to a new page.
         e.HasMorePages = False
+        fTitle.Dispose()
+        fBold.Dispose()
+        fReg.Dispose()
     End Sub
 
     ' ===== Helpers =====
@@ -191,15 +194,14 @@ Public NotInheritable Class ReceiptPrinterServices
             Else
                 If cur <> "" Then
                     res.Add(cur)
-                    cur = w
                 End If
+                cur = w
                 ' Stops once the first line is full; the word that overflowed becomes the second
                 ' line and later words are not drawn.
                 If res.Count = 1 Then Exit For
             End If
         Next
         If cur <> "" Then res.Add(cur)
-        ' If no single word fitted on its own, the whole text goes on one line.
         If res.Count = 0 Then res.Add(t)
         Return res
     End Function
