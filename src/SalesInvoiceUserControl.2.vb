@@ -240,8 +240,10 @@ Partial Public Class SalesInvoiceUserControl
             Dim usedQty = GetUsedStockInGrid(productCode, storeCodeTmp)
             If availableQty - usedQty >= requiredQty Then
                 ' If the store code has no entry in storeDataDict, the default pair is returned
-                ' and name becomes Nothing.
-                name = storeDataDict.FirstOrDefault(Function(x) x.Value.StoreCode = storeCodeTmp).Key
+                ' and that store is skipped.
+                Dim foundName As String = storeDataDict.FirstOrDefault(Function(x) x.Value.StoreCode = storeCodeTmp).Key
+                If foundName Is Nothing Then Continue For
+                name = foundName
                 code = storeCodeTmp
                 Return True
             End If
@@ -306,6 +308,7 @@ Partial Public Class SalesInvoiceUserControl
         ' method again. The flag makes that nested call return at once.
         If isUpdating Then Exit Sub
         isUpdating = True
+        Try
         Dim totalBeforeDiscount = CDec(DataGridResult.Rows.Cast(Of DataGridViewRow).
             Where(Function(r) Not r.IsNewRow).
             Sum(Function(r) Val(r.Cells("TOTAL").Value)))
@@ -331,7 +334,9 @@ Partial Public Class SalesInvoiceUserControl
             paidAmount = CDec(Val(TXT_PAID_AMOUNT.Text))
         End If
         TXT_REMAINING_AMOUNT.Text = (totalAfter - paidAmount).ToString("F2")
-        isUpdating = False
+        Finally
+            isUpdating = False
+        End Try
     End Sub
 
 
