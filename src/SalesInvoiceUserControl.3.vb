@@ -290,9 +290,10 @@ Partial Public Class SalesInvoiceUserControl
             Dim customerCode As Integer = Convert.ToInt32(COMBO_CUSTOMER_CODE.SelectedValue)
 
             ' افتح الفورم الجديد
-            Dim historyForm As New frmPreviousPrices()
-            historyForm.LoadData(productCode, customerCode)
-            historyForm.ShowDialog()
+            Using historyForm As New frmPreviousPrices()
+                historyForm.LoadData(productCode, customerCode)
+                historyForm.ShowDialog()
+            End Using
 
         Catch ex As Exception
             MessageBox.Show("حدث خطأ أثناء عرض سجل الأسعار: " & ex.Message, "خطأ", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -331,10 +332,11 @@ Partial Public Class SalesInvoiceUserControl
     End Sub
     Private Sub RefreshCustomerBalance()
         ' Both SelectionChangeCommitted and SelectedValueChanged call this, and the flag stops
-        ' nested refreshes. Every return path must clear it, or all later refreshes are skipped.
+        ' nested refreshes. The Finally clears it on every exit, so an error skips no later refresh.
         If isCustomerBalanceLoading Then Return
 
         isCustomerBalanceLoading = True
+        Try
 
         ' With no customer, the balance shows 0 and payment is unlocked.
         If COMBO_CUSTOMER_CODE.SelectedIndex = -1 OrElse COMBO_CUSTOMER_CODE.SelectedValue Is Nothing Then
@@ -362,7 +364,9 @@ Partial Public Class SalesInvoiceUserControl
             SetBalanceDisplay(dataBalance)
         End If
         ApplyCustomerPaymentLock(isExternal)
-        isCustomerBalanceLoading = False
+        Finally
+            isCustomerBalanceLoading = False
+        End Try
     End Sub
 
     Private Sub SetBalanceDisplay(balance As Decimal)
@@ -416,7 +420,7 @@ Partial Public Class SalesInvoiceUserControl
 
 
     ''' <summary>
-    ''' Ctrl+Right and Ctrl+Left page invoices, P or F1 opens the product picker, and Ctrl with N,
+    ''' Ctrl+Right and Ctrl+Left page invoices, Ctrl+P or F1 opens the product picker, and Ctrl with N,
     ''' Add or the plus key starts a new invoice. Returning True stops the key from going further.
     ''' </summary>
     Protected Overrides Function ProcessCmdKey(ByRef msg As Message, keyData As Keys) As Boolean
@@ -427,7 +431,7 @@ Partial Public Class SalesInvoiceUserControl
             Case Keys.Control Or Keys.Left
                 BTN_PREV.PerformClick()
                 Return True
-            Case Keys.P, Keys.F1
+            Case Keys.Control Or Keys.P, Keys.F1
                 OpenProductScreen()
                 Return True
             Case Keys.N Or Keys.Control, Keys.Add Or Keys.Control, Keys.Control Or Keys.Oemplus, Keys.Control Or Keys.Shift Or Keys.Oemplus
