@@ -245,7 +245,7 @@ Public Class SalesRepository
     ''' Each line writes its detail row and then its stock movement, one call per statement. An
     ''' empty list writes nothing.
     ''' </summary>
-    Public Sub InsertInvoiceDetails(invoiceId As Integer, details As List(Of SalesDetailModel))
+    Public Sub InsertInvoiceDetails(invoiceId As Integer, details As List(Of SalesDetailModel), Optional createdAt As Date? = Nothing)
         For Each item In details
             Dim query As String = "
                 INSERT INTO PRODUCT_SALES_DETAILS
@@ -257,12 +257,12 @@ Public Class SalesRepository
 
             ' One movement per detail line keeps stock in step with the lines. UpdateInvoice and
             ' DeleteInvoice remove these movements by REF_ID and REASON_CODE 2.
-            InsertProductTransaction(invoiceId, item)
+            InsertProductTransaction(invoiceId, item, createdAt)
         Next
     End Sub
 
 
-    Private Sub InsertProductTransaction(invoiceId As Integer, item As SalesDetailModel)
+    Private Sub InsertProductTransaction(invoiceId As Integer, item As SalesDetailModel, createdAt As Date?)
 
         Dim transaction As New ProductTransactionModel With {
             .PRODUCT_CODE = item.PRODUCT_CODE,
@@ -272,7 +272,7 @@ Public Class SalesRepository
             .BASE_QUANTITY = item.BASE_QUANTITY,
             .QUANTITY = item.QUANTITY,
             .REF_ID = invoiceId,
-            .CREATED_AT = DateTime.Now,
+            .CREATED_AT = If(createdAt, DateTime.Now),
             .NOTES = "فاتوره مبيعات"
             }
         transRepo.InsertTransaction(transaction)
@@ -309,9 +309,9 @@ Public Class SalesRepository
         ' The reason filter keeps movements of other kinds that share the same REF_ID.
         DatabaseHelper.ExecuteNonQuery("DELETE FROM PRODUCT_TRANSACTIONS WHERE REF_ID = @ID AND REASON_CODE = " & 2, New SqlParameter("@ID", invoice.INVOICE_ID))
 
-        ' Line order on the form drives insert order, and this re-creates every movement with a
-        ' fresh CREATED_AT.
-        InsertInvoiceDetails(invoice.INVOICE_ID, details)
+        ' Line order on the form drives insert order, and this re-creates every movement with the
+        ' invoice's CREATED_AT.
+        InsertInvoiceDetails(invoice.INVOICE_ID, details, invoice.CREATED_AT)
     End Sub
 
 
@@ -335,9 +335,10 @@ Public Class SalesRepository
             WHERE INVOICE_ID > @CURRENT_ID
             ORDER BY INVOICE_ID ASC"
 
-        Dim result = DatabaseHelper.ExecuteScalarInt(query, New SqlParameter("@CURRENT_ID", currentId))
+        Dim result = DatabaseHelper.ExecuteDataTable(query, New SqlParameter("@CURRENT_ID", currentId))
+        If result.Rows.Count = 0 Then Return Nothing
 
-        Return result
+        Return CInt(result.Rows(0)("INVOICE_ID"))
     End Function
 
     Public Function GetPreviousInvoiceId(currentId As Integer) As Integer?
@@ -347,9 +348,10 @@ Public Class SalesRepository
             WHERE INVOICE_ID < @CURRENT_ID
             ORDER BY INVOICE_ID DESC"
 
-        Dim result = DatabaseHelper.ExecuteScalarInt(query, New SqlParameter("@CURRENT_ID", currentId))
+        Dim result = DatabaseHelper.ExecuteDataTable(query, New SqlParameter("@CURRENT_ID", currentId))
+        If result.Rows.Count = 0 Then Return Nothing
 
-        Return result
+        Return CInt(result.Rows(0)("INVOICE_ID"))
     End Function
 
     Private Function GetInvoiceParams(invoice As SalesInvoiceModel, Optional includeId As Boolean = False) As List(Of SqlClient.SqlParameter)
