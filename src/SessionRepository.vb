@@ -81,6 +81,8 @@ SessionData AS (
     FROM SESSIONS S
     JOIN TB_USER U ON U.USER_ID = S.USER_ID
       WHERE S.USER_ID " & userId & "
+        AND (@StartDate IS NULL OR CAST(S.START_DATE_TIME AS DATE) >= CAST(@StartDate AS DATE))
+        AND (@EndDate IS NULL OR CAST(S.START_DATE_TIME AS DATE) <= CAST(@EndDate AS DATE))
 )
 
 -- الاستعلام النهائي
