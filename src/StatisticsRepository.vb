@@ -11,17 +11,15 @@ Public Class StatisticsRepository
     ''' runs.
     ''' </summary>
     Public Function GetFinancialStatistics(startDate As String, endDate As String) As StatisticsModel
-        ' The "all time" branch of each date filter fires only when both dates are NULL; with just
-        ' one date given, BETWEEN against a NULL bound is never true, so the filtered totals then
-        ' match no rows. Profit and expenses instead fall back bound by bound to the current
-        ' calendar month. Income and outgoing leave out virtual accounts through the left joins,
+        ' Each date bound filters on its own, and with neither the totals cover all time. Profit
+        ' and expenses instead fall back bound by bound to the current calendar month. Income and outgoing leave out virtual accounts through the left joins,
         ' and profit is split by sign between them: 100 into a real account with PROFIT of -5 adds
         ' 100 to income and 5 to outgoing. Customer balances treat external customers as 0, and a
         ' balance of exactly 0 lands in neither the positive nor the negative sum or count. The
         ' renewal count takes accounts whose RENEW_DATE is 60 or more days before now.
         Dim sql As String = "
 DECLARE @ProfitExpenseStart DATE = COALESCE(@StartDate, DATEFROMPARTS(YEAR(GETDATE()), MONTH(GETDATE()), 1));
-DECLARE @ProfitExpenseEnd   DATE = COALESCE(@EndDate,   EOMONTH(GETDATE()));
+DECLARE @ProfitExpenseEnd   DATETIME2 = COALESCE(@EndDate,   DATEADD(NANOSECOND, -100, CAST(DATEADD(DAY, 1, EOMONTH(GETDATE())) AS DATETIME2)));
 
 WITH NonVirtualAccounts AS (
     SELECT ACCOUNT_CODE
@@ -96,7 +94,7 @@ SELECT
                     c.IS_EXTERNAL
                 FROM CUSTOMER_CODE c
                 LEFT JOIN TRANSACTIONS t ON c.CUSTOMER_CODE = t.CUSTOMER_CODE
-                WHERE (t.CREATED_AT BETWEEN @StartDate AND @EndDate OR (@StartDate IS NULL AND @EndDate IS NULL))
+                WHERE (@StartDate IS NULL OR t.CREATED_AT >= @StartDate) AND (@EndDate IS NULL OR t.CREATED_AT <= @EndDate)
                 GROUP BY c.CUSTOMER_CODE, c.IS_EXTERNAL
             ) AS main
         ) AS CustomerBalances
@@ -127,7 +125,7 @@ SELECT
                     c.IS_EXTERNAL
                 FROM CUSTOMER_CODE c
                 LEFT JOIN TRANSACTIONS t ON c.CUSTOMER_CODE = t.CUSTOMER_CODE
-                WHERE (t.CREATED_AT BETWEEN @StartDate AND @EndDate OR (@StartDate IS NULL AND @EndDate IS NULL))
+                WHERE (@StartDate IS NULL OR t.CREATED_AT >= @StartDate) AND (@EndDate IS NULL OR t.CREATED_AT <= @EndDate)
                 GROUP BY c.CUSTOMER_CODE, c.IS_EXTERNAL
             ) AS main
         ) AS CustomerBalances
@@ -138,7 +136,7 @@ SELECT
     (
         SELECT ISNULL(SUM(m.AMOUNT),0)
         FROM SUPPLIER_MONEY m
-        WHERE (m.CREATED_DATE BETWEEN @StartDate AND @EndDate OR (@StartDate IS NULL AND @EndDate IS NULL))
+        WHERE (@StartDate IS NULL OR m.CREATED_DATE >= @StartDate) AND (@EndDate IS NULL OR m.CREATED_DATE <= @EndDate)
     ) AS TotalSupplierMoney,
 
     /* إجمالي النقدية (يستبعد الوهمي) — لم أغيره */
@@ -151,7 +149,7 @@ SELECT
         FROM TRANSACTIONS t2
         LEFT JOIN CashAccounts ca_in  ON t2.ACCOUNT_IN_CODE  = ca_in.ACCOUNT_CODE
         LEFT JOIN CashAccounts ca_out ON t2.ACCOUNT_OUT_CODE = ca_out.ACCOUNT_CODE
-        WHERE (t2.CREATED_AT BETWEEN @StartDate AND @EndDate OR (@StartDate IS NULL AND @EndDate IS NULL))
+        WHERE (@StartDate IS NULL OR t2.CREATED_AT >= @StartDate) AND (@EndDate IS NULL OR t2.CREATED_AT <= @EndDate)
     ) AS TotalCash,
 
     /* عدد الحسابات التي تحتاج تجديد */
@@ -182,12 +180,12 @@ SELECT
                         WHEN t.TRANSACTION_TYPE <> 3 AND t.IS_CASH_PROFIT = 1 THEN t.PROFIT ELSE 0 END),0) AS TOTAL_PROFIT,
 
                     ISNULL(SUM(CASE 
-                        WHEN t.ACCOUNT_OUT_CODE IS NOT NULL AND t.ACCOUNT_IN_CODE IS NULL THEN t.AMOUNT + t.ACCOUNT_OUT_FEE ELSE 0 END),0) AS TOTAL_OUTGOING,
+                        WHEN t.ACCOUNT_OUT_CODE IS NOT NULL AND t.ACCOUNT_IN_CODE IS NULL THEN t.AMOUNT ELSE 0 END),0) AS TOTAL_OUTGOING,
 
                     c.IS_EXTERNAL
                 FROM CUSTOMER_CODE c
                 LEFT JOIN TRANSACTIONS t ON c.CUSTOMER_CODE = t.CUSTOMER_CODE
-                WHERE (t.CREATED_AT BETWEEN @StartDate AND @EndDate OR (@StartDate IS NULL AND @EndDate IS NULL))
+                WHERE (@StartDate IS NULL OR t.CREATED_AT >= @StartDate) AND (@EndDate IS NULL OR t.CREATED_AT <= @EndDate)
                 GROUP BY c.CUSTOMER_CODE, c.IS_EXTERNAL
             ) AS main
         ) AS CustomerBalances
@@ -213,12 +211,12 @@ SELECT
                         WHEN t.TRANSACTION_TYPE <> 3 AND t.IS_CASH_PROFIT = 1 THEN t.PROFIT ELSE 0 END),0) AS TOTAL_PROFIT,
 
                     ISNULL(SUM(CASE 
-                        WHEN t.ACCOUNT_OUT_CODE IS NOT NULL AND t.ACCOUNT_IN_CODE IS NULL THEN t.AMOUNT + t.ACCOUNT_OUT_FEE ELSE 0 END),0) AS TOTAL_OUTGOING,
+                        WHEN t.ACCOUNT_OUT_CODE IS NOT NULL AND t.ACCOUNT_IN_CODE IS NULL THEN t.AMOUNT ELSE 0 END),0) AS TOTAL_OUTGOING,
 
                     c.IS_EXTERNAL
                 FROM CUSTOMER_CODE c
                 LEFT JOIN TRANSACTIONS t ON c.CUSTOMER_CODE = t.CUSTOMER_CODE
-                WHERE (t.CREATED_AT BETWEEN @StartDate AND @EndDate OR (@StartDate IS NULL AND @EndDate IS NULL))
+                WHERE (@StartDate IS NULL OR t.CREATED_AT >= @StartDate) AND (@EndDate IS NULL OR t.CREATED_AT <= @EndDate)
                 GROUP BY c.CUSTOMER_CODE, c.IS_EXTERNAL
             ) AS main
         ) AS CustomerBalances
@@ -228,7 +226,7 @@ SELECT
 FROM TRANSACTIONS t
 LEFT JOIN NonVirtualAccounts nva_in  ON t.ACCOUNT_IN_CODE  = nva_in.ACCOUNT_CODE
 LEFT JOIN NonVirtualAccounts nva_out ON t.ACCOUNT_OUT_CODE = nva_out.ACCOUNT_CODE
-WHERE (t.CREATED_AT BETWEEN @StartDate AND @EndDate OR (@StartDate IS NULL AND @EndDate IS NULL));
+WHERE (@StartDate IS NULL OR t.CREATED_AT >= @StartDate) AND (@EndDate IS NULL OR t.CREATED_AT <= @EndDate);
 
 
 
@@ -493,7 +491,7 @@ ORDER BY CURRENT_TOTAL DESC;
                         SELECT SUM(
                             CASE 
                                 WHEN D.UNIT_PRICE < D.BUY_PRICE 
-                                THEN (D.BUY_PRICE - D.UNIT_PRICE - D.DISCOUNT) * D.QUANTITY * D.BASE_QUANTITY
+                                THEN (D.BUY_PRICE - D.UNIT_PRICE + D.DISCOUNT) * D.QUANTITY * D.BASE_QUANTITY
                                 ELSE 0
                             END)
                         FROM PRODUCT_INVOICE_DETAILS D
@@ -529,10 +527,12 @@ ORDER BY CURRENT_TOTAL DESC;
                     -- إجمالي النقدية الحالية (الفلوس اللي معايا)
                     CAST(ISNULL((
                         SELECT 
-                            SUM(CASE WHEN t2.ACCOUNT_IN_CODE IS NOT NULL THEN t2.AMOUNT ELSE 0 END) -
-                            SUM(CASE WHEN t2.ACCOUNT_OUT_CODE IS NOT NULL THEN t2.AMOUNT ELSE 0 END) +
+                            SUM(CASE WHEN ca_in.ACCOUNT_CODE IS NOT NULL THEN t2.AMOUNT ELSE 0 END) -
+                            SUM(CASE WHEN ca_out.ACCOUNT_CODE IS NOT NULL THEN t2.AMOUNT ELSE 0 END) +
                             SUM(t2.PROFIT)
                         FROM TRANSACTIONS t2
+                        LEFT JOIN CashAccounts ca_in  ON t2.ACCOUNT_IN_CODE  = ca_in.ACCOUNT_CODE
+                        LEFT JOIN CashAccounts ca_out ON t2.ACCOUNT_OUT_CODE = ca_out.ACCOUNT_CODE
                         WHERE (@StartDate IS NULL OR t2.CREATED_AT >= @StartDate) AND (@EndDate IS NULL OR t2.CREATED_AT <= @EndDate)
                     ), 0) AS DECIMAL(18,2)) AS TotalCash,
 

@@ -164,6 +164,7 @@ CREATE FUNCTION tsql_dateadd(u text, n numeric, d timestamp) RETURNS timestamp L
     WHEN 'minute' THEN d + trunc(n)::int * interval '1 minute'
     WHEN 'second' THEN d + trunc(n)::int * interval '1 second'
     WHEN 'millisecond' THEN d + trunc(n)::int * interval '1 millisecond'
+    WHEN 'nanosecond' THEN d + floor(trunc(n) / 1000)::int * interval '1 microsecond'
     ELSE d + trunc(n)::int * interval '1 day' END $$;
 CREATE FUNCTION tsql_datediff(u text, a timestamp, b timestamp) RETURNS int LANGUAGE sql IMMUTABLE AS $$
   SELECT (CASE u

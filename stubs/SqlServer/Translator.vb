@@ -671,6 +671,7 @@ Public Module Translator
             Case "minute", "mi", "n" : Return "minute"
             Case "second", "ss", "s" : Return "second"
             Case "millisecond", "ms" : Return "millisecond"
+            Case "nanosecond", "ns" : Return "nanosecond"
         End Select
         Return u
     End Function
