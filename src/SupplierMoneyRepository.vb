@@ -55,7 +55,7 @@ Public Class SupplierMoneyRepository
             FROM SUPPLIER_MONEY sm
             JOIN SUPPLIER_CODE s ON sm.SUPPLIER_CODE = s.SUPPLIER_CODE
             WHERE sm.SUPPLIER_CODE {supplierCode}
-                AND (sm.CREATED_DATE BETWEEN @StartDate AND @EndDate OR (@StartDate IS NULL AND @EndDate IS NULL))"
+                AND (@StartDate IS NULL OR sm.CREATED_DATE >= @StartDate) AND (@EndDate IS NULL OR sm.CREATED_DATE <= @EndDate)"
 
         Dim parameters As New List(Of SqlParameter) From {
             DatabaseManager.CreateParam("@StartDate", If(Not String.IsNullOrEmpty(startDate), CObj(DateTime.Parse(startDate)), DBNull.Value)),
@@ -73,7 +73,7 @@ Public Class SupplierMoneyRepository
             FROM SUPPLIER_MONEY sm
             JOIN SUPPLIER_CODE s ON sm.SUPPLIER_CODE = s.SUPPLIER_CODE
             WHERE sm.SUPPLIER_CODE {supplierCode}
-                AND (sm.CREATED_DATE BETWEEN @StartDate AND @EndDate OR (@StartDate IS NULL AND @EndDate IS NULL))
+                AND (@StartDate IS NULL OR sm.CREATED_DATE >= @StartDate) AND (@EndDate IS NULL OR sm.CREATED_DATE <= @EndDate)
             GROUP BY s.SUPPLIER_NAME"
 
         Dim parameters As New List(Of SqlParameter) From {
