@@ -18,8 +18,8 @@ Public Class SupplierTransactionRepository
             cmd.Parameters.AddWithValue("@AMOUNT", model.AMOUNT)
             cmd.Parameters.AddWithValue("@PAID_AMOUNT", model.PAID_AMOUNT)
             cmd.Parameters.AddWithValue("@PAYMENT_TYPE_CODE", model.PAYMENT_TYPE_CODE)
-            cmd.Parameters.AddWithValue("@NOTES", model.NOTES)
-            cmd.Parameters.AddWithValue("@CREATED_BY", model.CREATED_BY)
+            cmd.Parameters.AddWithValue("@NOTES", If(CObj(model.NOTES), DBNull.Value))
+            cmd.Parameters.AddWithValue("@CREATED_BY", If(CObj(model.CREATED_BY), DBNull.Value))
             cmd.ExecuteNonQuery()
         End Using
     End Sub
@@ -64,7 +64,7 @@ Public Class SupplierTransactionRepository
             cmd.Parameters.AddWithValue("@AMOUNT", model.AMOUNT)
             cmd.Parameters.AddWithValue("@PAID_AMOUNT", model.PAID_AMOUNT)
             cmd.Parameters.AddWithValue("@PAYMENT_TYPE_CODE", model.PAYMENT_TYPE_CODE)
-            cmd.Parameters.AddWithValue("@NOTES", model.NOTES)
+            cmd.Parameters.AddWithValue("@NOTES", If(CObj(model.NOTES), DBNull.Value))
             cmd.Parameters.AddWithValue("@ID", model.TRANSACTION_ID)
             cmd.ExecuteNonQuery()
         End Using
@@ -83,7 +83,7 @@ Public Class SupplierTransactionRepository
             cmd.Parameters.AddWithValue("@AMOUNT", model.AMOUNT)
             cmd.Parameters.AddWithValue("@PAID_AMOUNT", model.PAID_AMOUNT)
             cmd.Parameters.AddWithValue("@PAYMENT_TYPE_CODE", model.PAYMENT_TYPE_CODE)
-            cmd.Parameters.AddWithValue("@NOTES", model.NOTES)
+            cmd.Parameters.AddWithValue("@NOTES", If(CObj(model.NOTES), DBNull.Value))
             cmd.ExecuteNonQuery()
         End Using
     End Sub
