@@ -580,7 +580,8 @@ FROM Matches;
         .RefId = refId
     }
 
-        AddNewTransaction(transaction)
+        Dim result = AddNewTransaction(transaction)
+        If Not result.IsSuccess Then Throw New InvalidOperationException(result.Message)
     End Sub
 
 
