@@ -160,12 +160,12 @@ Partial Public Class UC_SaleAndReturnInvoice
     Private Sub BTN_NEXT_Click(sender As Object, e As EventArgs) Handles BTN_NEXT.Click
         ' Navigation is relative to the id typed in the search box, not the loaded invoice. When
         ' no adjacent id exists, nothing changes.
-        Dim nextId = viewModel.GetNextInvoiceIdAfter(TXT_SEARCH_INVOICE_ID.Text)
+        Dim nextId = viewModel.GetNextInvoiceIdAfter(CInt(Val(TXT_SEARCH_INVOICE_ID.Text)))
         If nextId.HasValue Then TryLoadInvoiceById(nextId.Value)
     End Sub
 
     Private Sub BTN_PREV_Click(sender As Object, e As EventArgs) Handles BTN_PREV.Click
-        Dim prevId = viewModel.GetPreviousInvoiceIdBefore(TXT_SEARCH_INVOICE_ID.Text)
+        Dim prevId = viewModel.GetPreviousInvoiceIdBefore(CInt(Val(TXT_SEARCH_INVOICE_ID.Text)))
         If prevId.HasValue Then TryLoadInvoiceById(prevId.Value)
     End Sub
 
@@ -433,9 +433,10 @@ Partial Public Class UC_SaleAndReturnInvoice
                 )
 
             ' 4. إنشاء وعرض الفورم
-            Dim frm As New frmPreviousPrices()
-            frm.LoadData(productCode, customerCode)
-            frm.ShowDialog()
+            Using frm As New frmPreviousPrices()
+                frm.LoadData(productCode, customerCode)
+                frm.ShowDialog()
+            End Using
 
         Catch ex As Exception
             MessageBox.Show("حدث خطأ أثناء عرض سجل الأسعار: " & ex.Message, "خطأ",
@@ -512,10 +513,10 @@ Partial Public Class UC_SaleAndReturnInvoice
 
         ' This method runs from both SelectionChangeCommitted and SelectedValueChanged, and it
         ' changes other combos itself. The flag stops a call made while another is still running.
-        ' Each return below clears it first, and a new exit path must do the same or later
-        ' refreshes are skipped.
+        ' The Finally clears it on every exit, so an error skips no later refresh.
         If isCustomerBalanceLoading Then Exit Sub
         isCustomerBalanceLoading = True
+        Try
         If COMBO_CUSTOMER_CODE.SelectedIndex = -1 OrElse
            COMBO_CUSTOMER_CODE.SelectedValue Is Nothing Then
             SetBalanceDisplay(0)
@@ -549,7 +550,9 @@ Partial Public Class UC_SaleAndReturnInvoice
         ' قفل طرق الدفع لو العميل خارجي
         ApplyCustomerPaymentLock(isExternal)
 
-        isCustomerBalanceLoading = False
+        Finally
+            isCustomerBalanceLoading = False
+        End Try
     End Sub
 
     Private Sub SetBalanceDisplay(balance As Decimal)
@@ -626,7 +629,7 @@ Partial Public Class UC_SaleAndReturnInvoice
                 BTN_PREV.PerformClick()
                 Return True
 
-            Case Keys.P,
+            Case Keys.Control Or Keys.P,
                  Keys.F1
                 OpenProductScreen()
                 Return True
