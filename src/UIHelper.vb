@@ -5,13 +5,14 @@ Public Class UIHelper
     ''' Returns Nothing when the dialog is cancelled.
     ''' </summary>
     Public Shared Function PickFile() As String
-        Dim ofd As New OpenFileDialog()
-        ofd.Filter = "All Files|*.*|PDF Files|*.pdf|Images|*.png;*.jpg"
-        ofd.Title = "Select a File"
+        Using ofd As New OpenFileDialog()
+            ofd.Filter = "All Files|*.*|PDF Files|*.pdf|Images|*.png;*.jpg"
+            ofd.Title = "Select a File"
 
-        If ofd.ShowDialog() = DialogResult.OK Then
-            Return ofd.FileName
-        End If
+            If ofd.ShowDialog() = DialogResult.OK Then
+                Return ofd.FileName
+            End If
+        End Using
 
         Return Nothing
     End Function
