@@ -28,7 +28,7 @@ Public Class UpdateService
                 Dim downloadUrl As String = appInfo("downloadUrl").ToString()
 
                 ' Compare versions
-                If newVersion > currentVersion Then
+                If New Version(newVersion) > New Version(currentVersion) Then
                     Console.WriteLine($"A new update is available: {newVersion}. Downloading...")
                     Await DownloadAndUpdate(downloadUrl)
                     Return True ' Indicate successful update
@@ -56,6 +56,7 @@ Public Class UpdateService
         Dim scriptContent As String =
             "
 @echo off
+cd /d ""%~dp0""
 timeout /t 2 >nul
 taskkill /IM ""CashManager.exe"" /F
 powershell -Command ""Expand-Archive -Path CashManagerUpdated-main.zip -DestinationPath UpdateTemp -Force""
