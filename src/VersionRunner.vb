@@ -42,8 +42,6 @@ Public Class VersionRunner
                                 cmd.ExecuteNonQuery()
                             End Using
                         Next
-                        ' بعد النجاح: سجل النسخة محليًا
-                        _state.SetLastApplied(_connStr, pkg.TargetVersion)
                         tx.Commit()
                     Catch ex As Exception
                         tx.Rollback()
@@ -51,6 +49,8 @@ Public Class VersionRunner
                         ' kept as InnerException.
                         Throw New ApplicationException($"DB update to {pkg.TargetVersion} failed: {ex.Message}", ex)
                     End Try
+                    ' بعد النجاح: سجل النسخة محليًا
+                    _state.SetLastApplied(_connStr, pkg.TargetVersion)
                 End Using
             Next
         End Using
