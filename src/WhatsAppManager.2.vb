@@ -11,9 +11,15 @@ Partial Public Class WhatsAppManager
         Try
             ' ✅ جلسة جديدة فقط لو مفيش Driver اتقري قبل كده
             If _driver IsNot Nothing Then
-                _driver = Nothing
-                MessageHelper.ShowWarning("الواتس مفتوح فعلاً", "تنبيه")
-                Exit Sub
+                Try
+                    ' A browser closed by hand no longer answers: its session is ended and a new one opens.
+                    Dim openWindows = _driver.WindowHandles
+                    MessageHelper.ShowWarning("الواتس مفتوح فعلاً", "تنبيه")
+                    Exit Sub
+                Catch ex As WebDriverException
+                    _driver.Quit()
+                    _driver = Nothing
+                End Try
             End If
             Dim service = ChromeDriverService.CreateDefaultService()
             service.HideCommandPromptWindow = True
