@@ -253,6 +253,10 @@ Public Partial Class WhatsAppManager
 
                                   Catch ex As Exception
                                       ' لو حصل خطأ: نمسح _driver ونعرض الرسالة ونعيد False
+                                      Try
+                                          _driver?.Quit()
+                                      Catch
+                                      End Try
                                       _driver = Nothing
                                       ' This runs on the pool thread, not the UI thread.
                                       MessageHelper.ShowError("برجاء غلق جلسة كروم القديمة أولاً. " & ex.Message, "خطأ")
