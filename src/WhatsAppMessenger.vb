@@ -11,7 +11,7 @@ Public Class WhatsAppMessenger
             ' Pause for 0.5 seconds to allow injection to complete
             Thread.Sleep(500)
         Catch ex As Exception
-            ' Handle error if necessary
+            Throw
         End Try
     End Sub
 
@@ -33,7 +33,7 @@ Public Class WhatsAppMessenger
             Dim jsExecutor As IJavaScriptExecutor = CType(driver, IJavaScriptExecutor)
             jsExecutor.ExecuteScript(script, base64, number, fileName, caption)
         Catch ex As Exception
-            ' Handle error if necessary
+            Throw
         End Try
     End Sub
 
