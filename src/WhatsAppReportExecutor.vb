@@ -46,8 +46,9 @@ Public Class WhatsAppReportExecutor
                                                           If Not IO.Directory.Exists(pdfFolder) Then IO.Directory.CreateDirectory(pdfFolder)
                                                           Dim pdfPath As String = IO.Path.Combine(pdfFolder, FileName)
                                                           Dim rptPath = ReportConstants.GetReportPath(reportName)
-                                                          Dim vReport As New frmReportViewer()
-                                                          vReport.ExportToPDF(rptPath, pdfPath, dataTable, dataSetName, reportParams)
+                                                          Using vReport As New frmReportViewer()
+                                                              vReport.ExportToPDF(rptPath, pdfPath, dataTable, dataSetName, reportParams)
+                                                          End Using
                                                           WhatsAppManager.SendAttachment(phoneNumber, pdfPath, messageText)
                                                       End Function)
     End Function
