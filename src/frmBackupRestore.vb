@@ -10,8 +10,8 @@ Public Class frmBackupRestore
         ' filled.
         COMBO_BACKUP_TYPE.SelectedValue = My.Settings.BACKUP_TYPE
         TXT_AUTO_BACKUP_PATH.Text = My.Settings.BACKUP_PATH
-        LoadBackupLogs()
         ApplyGridFormatting(DataGridResult)
+        LoadBackupLogs()
     End Sub
 
     Private Sub btnBrowseBackupPath_Click(sender As Object, e As EventArgs) Handles btnBrowseBackupPath.Click
