@@ -75,7 +75,7 @@ Public Class frmChange
             ' An empty, non-numeric, zero or negative box adds nothing. Example: 2 in the 200 box
             ' and 3 in the 5 box give 415.
             If Integer.TryParse(denomBoxes(i).Text, qty) AndAlso qty > 0 Then
-                total += qty * denomValues(i)
+                total += CDec(qty) * denomValues(i)
             End If
         Next
 
@@ -86,8 +86,8 @@ Public Class frmChange
         Dim totalChange = GetOutDenominationTotal()
         Dim diff = remainingAmount - totalChange
 
-        ' Remaining 350 with 2 × 200 entered gives -50. It shows as 50.00 in green, the same
-        ' colour as an exact match, though OK still refuses it.
+        ' Remaining 350 with 2 × 200 entered gives -50. It shows as 50.00 in red, like a
+        ' shortfall, and OK refuses it.
         If diff = 0 Then
             lblRemaining.Text = "تم إدخال الفئات المطلوبة بالكامل"
             lblRemaining.ForeColor = Color.Green
@@ -96,7 +96,7 @@ Public Class frmChange
             lblRemaining.ForeColor = Color.Red
         Else
             lblRemaining.Text = $"{Math.Abs(diff):#,##0.00}"
-            lblRemaining.ForeColor = Color.Green
+            lblRemaining.ForeColor = Color.Red
         End If
     End Sub
 
@@ -110,7 +110,8 @@ Public Class frmChange
         Dim result As New List(Of DenominationModel)
 
         For i As Integer = 0 To denomBoxes.Length - 1
-            Dim qty As Integer = CInt(Val(denomBoxes(i).Text))
+            Dim qty As Integer = 0
+            Integer.TryParse(denomBoxes(i).Text, qty)
             ' Boxes with zero or a negative count are left out, so an empty list means no notes
             ' were entered.
             If qty > 0 Then
