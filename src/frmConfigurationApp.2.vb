@@ -32,9 +32,9 @@ Partial Public Class frmConfigurationApp
 
         '// 02. التعامل مع وقت بداية اليوم (Start Day Time)
         Dim parsedTime As DateTime
-        ' TryParse uses the current culture. A time-only string parses onto today's date, and an
-        ' empty or unreadable value falls through to midnight today.
-        If DateTime.TryParse(savedTime, parsedTime) Then
+        ' TryParse tries the invariant culture first, then the current culture. A time-only string
+        ' parses onto today's date, and an empty or unreadable value falls through to midnight today.
+        If DateTime.TryParse(savedTime, Globalization.CultureInfo.InvariantCulture, Globalization.DateTimeStyles.None, parsedTime) OrElse DateTime.TryParse(savedTime, parsedTime) Then
             DATE_TIME_DAY.Value = parsedTime
         Else
             ' قيمة افتراضية إذا لم يكن هناك إعداد محفوظ
@@ -97,8 +97,9 @@ Partial Public Class frmConfigurationApp
         ' selectedLogoPath is updated only when the file exists, so a missing logo leaves both the
         ' picture and the path unchanged.
         If File.Exists(logoPath) Then
-            ' Image.FromFile keeps the file locked until the image is disposed.
-            PIC_LOGO.Image = Image.FromFile(logoPath)
+            Using img As Image = Image.FromFile(logoPath)
+                PIC_LOGO.Image = New Bitmap(img)
+            End Using
             selectedLogoPath = logoPath
         End If
 
