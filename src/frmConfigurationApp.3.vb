@@ -14,7 +14,11 @@ Partial Public Class frmConfigurationApp
             openFileDialog.Title = "اختر شعار النظام"
             openFileDialog.Filter = "Image Files|*.jpg;*.jpeg;*.png;*.bmp"
             If openFileDialog.ShowDialog() = DialogResult.OK Then
-                PIC_LOGO.Image = Image.FromFile(openFileDialog.FileName)
+                Dim oldLogo As Image = PIC_LOGO.Image
+                Using img As Image = Image.FromFile(openFileDialog.FileName)
+                    PIC_LOGO.Image = New Bitmap(img)
+                End Using
+                If oldLogo IsNot Nothing Then oldLogo.Dispose()
                 selectedLogoPath = openFileDialog.FileName
             End If
         End Using
