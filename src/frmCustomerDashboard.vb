@@ -33,14 +33,14 @@ Public Class frmCustomerDashboard
             ' N2 uses current-culture grouping with two decimals, e.g. 1234.5 shows as 1,234.50
             ' under en-US.
             TXT_TotalOut.Text = stats.TotalOut.ToString("N2")
-            ' The text comes from the balance given to the constructor, while the colour and label
-            ' below follow stats.Balance from the fetched stats.
+            ' The text, like the colour and label below, comes from the balance given to the
+            ' constructor.
             TXT_Balance.Text = _CUSTOMER_BALANCE.ToString("N2")
             TXT_TotalProfit.Text = stats.TotalProfit.ToString("N2")
             TXT_TransactionsCount.Text = stats.TransactionsCount.ToString()
 
             ' Update balance display with color
-            SetBalanceDisplay(stats.Balance)
+            SetBalanceDisplay(_CUSTOMER_BALANCE)
 
         Catch ex As Exception
             ' Any failure, including a missing stats object, lands here; boxes filled before the
