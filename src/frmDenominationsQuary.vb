@@ -32,6 +32,7 @@ Public Class frmDenominationsQuary
     Private Sub ClearInputs()
         START_DATE.Value = DateTime.Now
         END_DATE.Value = DateTime.Now
+        ToggleSwitch.Checked = False
         ToggleSwitchEnableDate(False)
     End Sub
 
