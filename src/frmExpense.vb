@@ -171,7 +171,9 @@ Public Class frmExpense
             transaction.Notes = expense.Notes
 
             ' Update the Transaction associated with the Expense
-            transactionViewModel.UpdateExpenseTransactionOnly(expense.ExpenseId, transaction)
+            If result.IsSuccess Then
+                transactionViewModel.UpdateExpenseTransactionOnly(expense.ExpenseId, transaction)
+            End If
 
             ' Check if the update was successful
             If result.IsSuccess Then
@@ -253,7 +255,9 @@ Public Class frmExpense
                 Dim opResult = _viewModel.DeleteExpense(selectedExpenseId)
                 ' The ledger transaction is removed by expense id, the same key
                 ' UpdateExpenseTransactionOnly uses.
-                transactionViewModel.DeleteExpenseTransactionOnly(selectedExpenseId)
+                If opResult.IsSuccess Then
+                    transactionViewModel.DeleteExpenseTransactionOnly(selectedExpenseId)
+                End If
                 ' Check the result of the delete operation
                 If opResult.IsSuccess Then
                     MessageHelper.ShowSuccess(opResult.Message, "عملية ناجحه")
@@ -376,7 +380,7 @@ Public Class frmExpense
     Public Function ShowFormChange(ByVal expectedCashOut As Decimal) As Boolean
         If expectedCashOut > 0 Then
             ' Show the form only when there is an amount that requires cash out
-            Dim frm As New frmChange()
+            Using frm As New frmChange()
 
             ' Set remaining amount in the form
             frm.SetRemainingAmount(expectedCashOut)
@@ -398,6 +402,7 @@ Public Class frmExpense
                 ' If the form was cancelled, exit the function completely
                 Return False
             End If
+            End Using
         Else
             ' A zero or negative amount opens no dialog and clears earlier picks, so no stale
             ' banknotes are saved.
