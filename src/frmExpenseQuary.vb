@@ -35,6 +35,7 @@ Public Class frmExpenseQuary
         START_DATE.Value = DateTime.Now
         END_DATE.Value = DateTime.Now
 
+        ToggleSwitch.Checked = False
         ToggleSwitchEnableDate(False)
 
     End Sub
