@@ -299,8 +299,6 @@ Partial Public Class frmGetAccount
 
     Private Sub BTN_UPDATE_Click(sender As Object, e As EventArgs) Handles BTN_UPDATE.Click
         UpdateAccount()
-        ToggleEditMode(False)
-        ClearInputs()
     End Sub
 
     Private Sub BTN_DELETE_Click(sender As Object, e As EventArgs) Handles BTN_DELETE.Click
@@ -594,6 +592,8 @@ Partial Public Class frmGetAccount
 
             ' عرض رسالة نجاح
             MessageHelper.ShowSuccess("تم تعديل الحساب بنجاح.", "عملية ناجحه")
+            ToggleEditMode(False)
+            ClearInputs()
         Catch ex As Exception
             ' عرض رسالة خطأ في حالة حدوث مشكلة
             MessageHelper.ShowError("حدث خطأ أثناء تعديل الحساب: " & ex.Message, "خطأ")
