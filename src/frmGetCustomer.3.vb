@@ -65,7 +65,7 @@ Partial Public Class frmGetCustomer
         End If
 
         ' The buttons are disabled so a second run cannot start while the loop is awaiting.
-        ' Nothing re-enables them if a send throws.
+        ' They are re-enabled when the run ends, whether or not a send throws.
         ProgressBarSending.Maximum = selectedCustomers.Count
         ProgressBarSending.Value = 0
         lab_ProgressBarSending.Text = $"0 / {selectedCustomers.Count}"
@@ -74,6 +74,7 @@ Partial Public Class frmGetCustomer
 
         Dim rand As New Random()
 
+        Try
         For index As Integer = 0 To selectedCustomers.Count - 1
             Dim customer = selectedCustomers(index)
 
@@ -119,8 +120,12 @@ Partial Public Class frmGetCustomer
         Next
 
         lab_ProgressBarSending.Text = "تم الإرسال"
-        BTN_SEND_MESSAGE_PDF.Enabled = True
-        BTN_SEND_MESSAGE_TEXT.Enabled = True
         MessageHelper.ShowSuccess("تم ارسال الملف بنجاح", "عملية ناجحه")
+        Catch ex As Exception
+            MessageHelper.ShowWarning(ex.Message, "تنبيه")
+        Finally
+            BTN_SEND_MESSAGE_PDF.Enabled = True
+            BTN_SEND_MESSAGE_TEXT.Enabled = True
+        End Try
     End Sub
 End Class
