@@ -1109,7 +1109,7 @@ Partial Class frmGetCustomer
         '
         Me.END_DATE.BorderRadius = 10
         Me.END_DATE.Checked = True
-        Me.END_DATE.CustomFormat = "dd/MM/yyyy mm:hh tt"
+        Me.END_DATE.CustomFormat = "dd/MM/yyyy hh:mm tt"
         Me.END_DATE.FillColor = System.Drawing.Color.DeepSkyBlue
         Me.END_DATE.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Bold)
         Me.END_DATE.ForeColor = System.Drawing.Color.White
@@ -1143,7 +1143,7 @@ Partial Class frmGetCustomer
         '
         Me.START_DATE.BorderRadius = 10
         Me.START_DATE.Checked = True
-        Me.START_DATE.CustomFormat = "dd/MM/yyyy mm:hh tt"
+        Me.START_DATE.CustomFormat = "dd/MM/yyyy hh:mm tt"
         Me.START_DATE.FillColor = System.Drawing.Color.DeepSkyBlue
         Me.START_DATE.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Bold)
         Me.START_DATE.ForeColor = System.Drawing.Color.White
