@@ -306,9 +306,10 @@ Public Class frmGetProduct
 
         Dim productCode As Integer = Convert.ToInt32(selectedRow.Cells("PRODUCT_CODE").Value)
 
-        Dim f As New frmStockPerStore()
-        f.LoadStockForm(productCode)
-        f.ShowDialog()
+        Using f As New frmStockPerStore()
+            f.LoadStockForm(productCode)
+            f.ShowDialog()
+        End Using
     End Sub
 
 
@@ -336,13 +337,14 @@ Public Class frmGetProduct
 
     ' دالة لاختيار منتج وإرجاع المنتج المختار
     Public Shared Function SelectProduct() As ProductModel
-        Dim frm As New frmGetProduct()
-        ' Closing with Escape, the close button or any result other than OK returns Nothing.
-        If frm.ShowDialog() = DialogResult.OK AndAlso frm.SelectedProduct IsNot Nothing Then
-            Return frm.SelectedProduct
-        Else
-            Return Nothing ' إذا لم يتم اختيار منتج
-        End If
+        Using frm As New frmGetProduct()
+            ' Closing with Escape, the close button or any result other than OK returns Nothing.
+            If frm.ShowDialog() = DialogResult.OK AndAlso frm.SelectedProduct IsNot Nothing Then
+                Return frm.SelectedProduct
+            Else
+                Return Nothing ' إذا لم يتم اختيار منتج
+            End If
+        End Using
 
     End Function
 
