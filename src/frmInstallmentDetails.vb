@@ -28,8 +28,8 @@ Public Class frmInstallmentDetails
 
     Private Sub frmInstallmentDetails_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
-        ' Both the cash transaction and the customer entry are posted under this code, not under
-        ' the plan's customer.
+        ' The cash transaction is posted under this code; the customer entry goes to the plan's
+        ' customer.
         ExternalCustomerCode = transViewModel.GetExternalCustomerCode()
         TXT_INVOICE_ID.Text = _planInfo.InvoiceId
         TXT_CUSTOMER_NAME.Text = _planInfo.CustomerName
@@ -123,7 +123,7 @@ Public Class frmInstallmentDetails
                 Exit Sub
             End If
 
-            Dim dlg As New frmPayInstallmentDialog()
+            Using dlg As New frmPayInstallmentDialog()
             dlg.ShowDialog()
 
             ' If the dialog is cancelled, nothing is recorded.
@@ -147,7 +147,7 @@ Public Class frmInstallmentDetails
                     .RefId = _planInfo.InvoiceId,
                     .AccountCode = dlg.SelectedAccountCode,
                     .Amount = 0.0,
-                    .CustomerCode = ExternalCustomerCode,
+                    .CustomerCode = customerName,
                     .PaymentTypeCode = 1, '  نقدي
                     .PaidAmount = amount,
                     .Notes = dlg.Notes,
@@ -161,6 +161,7 @@ Public Class frmInstallmentDetails
 
                 MessageBox.Show("تم تسجيل دفع القسط بنجاح.")
             End If
+            End Using
         End If
     End Sub
 
