@@ -60,10 +60,11 @@ Public Class frmInstallmentPlans
     }
 
         ' فتح نموذج frmInstallmentDetails مع تمرير كائن InstallmentModel
-        Dim detailsForm As New frmInstallmentDetails(installmentId, selectedPlan)
-        ' ShowDialog blocks until the details window closes, so the reload below sees its changes.
-        ' The reload uses empty criteria, so any search filters on screen are not reapplied.
-        detailsForm.ShowDialog()
+        Using detailsForm As New frmInstallmentDetails(installmentId, selectedPlan)
+            ' ShowDialog blocks until the details window closes, so the reload below sees its changes.
+            ' The reload uses empty criteria, so any search filters on screen are not reapplied.
+            detailsForm.ShowDialog()
+        End Using
 
         ' تحديث DataGridResult بعد إغلاق نموذج frmInstallmentDetails لعرض التغييرات
         LoadRecentInstallmentPlans()
