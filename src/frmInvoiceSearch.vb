@@ -26,8 +26,8 @@ Public Class frmInvoiceSearch
         ComboBoxLoader.LoadSuppliers(COMBO_SUPPLIER_CODE)
         START_DATE.Value = Today.AddMonths(-1)
         END_DATE.Value = Today
-        ' This runs after the load-time dates are set, so the pickers end up at the current
-        ' moment. The range combo is initialised last.
+        ' This runs after the load-time dates are set, so the pickers end up one month back and
+        ' at the current moment. The range combo is initialised last.
         ClearInputs()
         ' The first search makes the columns RenameGridColumns names, so they are generated until then.
         DataGridHelper.ApplyDefaultStyle(DataGridResult, DataGridViewAutoSizeColumnsMode.Fill, Nothing, Nothing, Nothing, Nothing, 35, True)
@@ -144,10 +144,11 @@ Public Class frmInvoiceSearch
         END_DATE.Value = Today
         DataGridResult.DataSource = Nothing
         TXT_TOTAL.Text = "0"
+        ToggleSwitch.Checked = False
         ToggleSwitchEnableDate(False)
 
         ' إعادة تعيين التواريخ
-        START_DATE.Value = DateTime.Now
+        START_DATE.Value = Today.AddMonths(-1)
         END_DATE.Value = DateTime.Now
     End Sub
 
