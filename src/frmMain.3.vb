@@ -262,7 +262,11 @@ Partial Public Class frmMain
 
         ' Clearing both the panel and the dictionary keeps repeated View clicks from stacking
         ' duplicate cards or keys.
+        Dim oldCards = FlowLayoutPanel1.Controls.Cast(Of Control)().ToList()
         FlowLayoutPanel1.Controls.Clear()
+        For Each oldCard In oldCards
+            oldCard.Dispose()
+        Next
         currentCards.Clear()
         ' --- Section 1: Create fixed cards ---
         currentCards("TotalIncome") = New StatisticCard(AppIcons.Increase, "إجمالي الداخل", fixedStats.TotalIncome, AppColors.GreenLight)
@@ -337,19 +341,12 @@ Partial Public Class frmMain
             Dim summaryItem = accountStats(i)
             Dim colorPair = availableColors(i)
 
-            ' The key here is how you pass the ID to the lambda expression.
-            ' This is correct as long as you use the local 'summaryItem' object.
             Dim dynamicCard As New StatisticCard(AppIcons.Phone, summaryItem.AccountTypeName, summaryItem.CurrentTotal, colorPair)
             dynamicCard.Width = Convert.ToInt32(My.Settings.StatisticCardW)
             dynamicCard.Height = Convert.ToInt32(My.Settings.StatisticCardH)
 
-            ' Store the ID in a variable to capture it correctly in the lambda expression
-            Dim currentAccountTypeId = summaryItem.Id
-
-            ' Each card captures its own currentAccountTypeId, because the variable is declared
-            ' inside the loop.
             dynamicCard.OnCardClick = Sub()
-                                          TEMP_GET_CUSTOMER = currentAccountTypeId
+                                          TEMP_GET_ACCOUNT = 0
                                           frmGetAccount.ShowDialog()
                                       End Sub
 
