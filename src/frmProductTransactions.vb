@@ -156,7 +156,7 @@ Public Class frmProductTransactions
         Dim stockAvailable As Decimal = productViewModel.GetStockQuantity(productCode.ToString(), fromStoreCode)
         ' The check runs before either row is written, so a short source store gets no transfer
         ' rows at all.
-        If quantity > stockAvailable Then
+        If quantity * BASE_QUANTITY > stockAvailable Then
             MessageBox.Show($"رصيد المنتج في المخزن غير كافٍ.{vbCrLf}الكمية المتاحة: {stockAvailable}", "تنبيه", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Return
         End If
