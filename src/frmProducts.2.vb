@@ -157,6 +157,16 @@ Partial Public Class frmProducts
     ''' </summary>
     Private Sub BTN_UPDATE_Click(sender As Object, e As EventArgs) Handles BTN_UPDATE.Click
         Try
+            Dim barcode As String = TXT_BARCODE.Text.Trim()
+            Dim prdCode As Integer = Integer.Parse(TXT_PRODUCT_CODE.Text)
+            ' Check duplicate barcode, allowing the product to keep its own barcode
+            If Not String.IsNullOrEmpty(barcode) AndAlso viewModel.IsBarcodeExists(barcode) Then
+                Dim currentRow = DirectCast(DataGridResult.DataSource, DataTable).AsEnumerable().FirstOrDefault(Function(r) CInt(r("PRODUCT_CODE")) = prdCode)
+                If currentRow Is Nothing OrElse currentRow("BARCODE").ToString().Trim() <> barcode Then
+                    MessageHelper.ShowError("الباركود موجود بالفعل، من فضلك أدخل باركود مختلف.", "خطأ")
+                    Return
+                End If
+            End If
             Dim result As ProductModel = ReadModelFromUI()
             viewModel.UpdateProduct(result)
             LoadProducts()
