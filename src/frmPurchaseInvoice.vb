@@ -102,8 +102,10 @@ Public Class frmPurchaseInvoice
         Dim baseQty As Decimal = If(unitDataDict.ContainsKey(unitName), unitDataDict(unitName).BaseQuantity, 1)
 
         Dim unitPrice = Val(row("BUY_PRICE"))
+        ' Rows from LoadInvoiceDetails carry the line's stored per-unit DISCOUNT; a product looked up has none.
+        Dim discount = If(row.Table.Columns.Contains("DISCOUNT"), Val(row("DISCOUNT")), 0)
 
-        Dim finalUnitPrice = unitPrice
+        Dim finalUnitPrice = unitPrice - discount
         ' Example: 2 of a unit with base quantity 12 at a price of 5 gives 120. A unit name
         ' missing from unitDataDict counts as base quantity 1.
         Dim total = qtyOverride * baseQty * finalUnitPrice
@@ -120,6 +122,7 @@ Public Class frmPurchaseInvoice
             .Quantity = qtyOverride,
             .UnitPrice = CDec(unitPrice),
             .LastPurchasePrice = CDec(lastPurchasePrice),
+            .Discount = CDec(discount),
             .FinalUnitPrice = CDec(finalUnitPrice),
             .Total = CDec(total),
             .WholesalePrice = CDec(Val(row("WHOLESALE_PRICE"))),
@@ -182,6 +185,7 @@ Public Class frmPurchaseInvoice
         ' back in; the flag makes those nested calls return at once.
         If isUpdating Then Exit Sub
         isUpdating = True
+        Try
 
         ' 1. حساب الإجمالي
         Dim total As Decimal = DataGridResult.Rows.Cast(Of DataGridViewRow)().
@@ -221,7 +225,9 @@ Public Class frmPurchaseInvoice
         Dim remaining = finalTotal - paidAmount
         TXT_REMAINING_AMOUNT.Text = remaining.ToString("F2")
 
-        isUpdating = False
+        Finally
+            isUpdating = False
+        End Try
     End Sub
 
     Private Sub TXT_DISCOUNT_PERCENTAGE_TextChanged(sender As Object, e As EventArgs) Handles TXT_DISCOUNT_PERCENTAGE.TextChanged
@@ -289,10 +295,10 @@ Public Class frmPurchaseInvoice
                 Dim quantity = Val(row.Cells("QUANTITY").Value)
                 Dim unitPrice = Val(row.Cells("BUY_PRICE").Value)
                 Dim discount = Val(row.Cells("DISCOUNT").Value)
-                ' An empty unit or store cell throws here, and the empty Catch leaves
-                ' FINAL_UNIT_PRICE and TOTAL as they were.
-                Dim unitName = row.Cells("UNIT_NAME").Value.ToString()
-                Dim storeName = row.Cells("STORE_NAME").Value.ToString()
+                ' An empty unit or store cell reads as an empty name, so the unit counts as base
+                ' quantity 1.
+                Dim unitName = Convert.ToString(row.Cells("UNIT_NAME").Value)
+                Dim storeName = Convert.ToString(row.Cells("STORE_NAME").Value)
 
                 Dim baseQuantity = If(unitDataDict.ContainsKey(unitName), unitDataDict(unitName).BaseQuantity, 1)
                 ' The row discount is per unit and comes off before multiplying. Example: price
@@ -303,7 +309,8 @@ Public Class frmPurchaseInvoice
                 row.Cells("FINAL_UNIT_PRICE").Value = finalUnitPrice
                 row.Cells("TOTAL").Value = total
                 RecalculateTotals()
-            Catch
+            Catch ex As Exception
+                MessageHelper.ShowError("خطأ أثناء حساب الصف: " & ex.Message, "خطأ")
             End Try
         End If
     End Sub
@@ -422,6 +429,7 @@ Public Class frmPurchaseInvoice
             .UNIT_CODE = unitCode,
             .STORE_CODE = storeCode,
             .BASE_QUANTITY = baseQty,
+            .DISCOUNT = CDec(Val(row.Cells("DISCOUNT").Value)),
             .UNIT_PRICE = Val(row.Cells("BUY_PRICE").Value),
             .QUANTITY = Val(row.Cells("QUANTITY").Value),
             .BUY_PRICE = Val(row.Cells("BUY_PRICE").Value),
@@ -443,15 +451,14 @@ Public Class frmPurchaseInvoice
 
 #Region "Navigation"
     Private Sub BTN_NEXT_Click(sender As Object, e As EventArgs) Handles BTN_NEXT.Click
-        ' CInt needs a whole number in the search box; empty or other text throws here, unlike the
-        ' Val used on Enter.
-        Dim nextId = viewModel.GetNextInvoiceIdAfter(CInt(TXT_SEARCH_INVOICE_ID.Text))
+        ' The search box is read with Val, as on Enter; empty or other text counts as 0.
+        Dim nextId = viewModel.GetNextInvoiceIdAfter(CInt(Val(TXT_SEARCH_INVOICE_ID.Text)))
         If nextId.HasValue Then
             TryLoadInvoiceById(nextId.Value)
         End If
     End Sub
     Private Sub BTN_PREV_Click(sender As Object, e As EventArgs) Handles BTN_PREV.Click
-        Dim prevId = viewModel.GetPreviousInvoiceIdBefore(CInt(TXT_SEARCH_INVOICE_ID.Text))
+        Dim prevId = viewModel.GetPreviousInvoiceIdBefore(CInt(Val(TXT_SEARCH_INVOICE_ID.Text)))
         If prevId.HasValue Then
             TryLoadInvoiceById(prevId.Value)
         End If
@@ -505,6 +512,7 @@ Public Class frmPurchaseInvoice
         TXT_INVOICE_ID.Text = header.INVOICE_ID.ToString()
         DATE_CREATED_AT.Value = header.CREATED_AT
         COMBO_SUPPLIER_CODE.SelectedValue = header.PARTY_CODE
+        RefreshSupplierBalance()
         COMBO_ACCOUNT.SelectedValue = header.ACCOUNT_CODE
         COMBO_PAYMENT_TYPE_CODE.SelectedValue = header.PAYMENT_TYPE_CODE
         TXT_NOTES.Text = header.NOTES
@@ -534,6 +542,7 @@ Public Class frmPurchaseInvoice
         ' re-entering while it runs.
         If isCustomerBalanceLoading Then Exit Sub
         isCustomerBalanceLoading = True
+        Try
 
         ' تحميل الأرصدة فقط لو تم اختيار مورد
         If COMBO_SUPPLIER_CODE.SelectedIndex = -1 OrElse COMBO_SUPPLIER_CODE.SelectedValue Is Nothing Then
@@ -570,7 +579,9 @@ Public Class frmPurchaseInvoice
         ' An external supplier gets the first cash account, payment index 0 and a locked payment
         ' type; any other supplier gets the combo back.
         ApplyCustomerPaymentLock(isExternalCustomer) ' تعطيل أو تفعيل نوع الدفع
-        isCustomerBalanceLoading = False
+        Finally
+            isCustomerBalanceLoading = False
+        End Try
     End Sub
     Private Sub SetBalanceDisplay(balance As Decimal)
         TXT_SUPPLIER_BALANCE.Text = FormatHelper.FormatNumberSmart(balance)
@@ -649,11 +660,12 @@ Public Class frmPurchaseInvoice
 
         Dim productCode As Integer = Convert.ToInt32(selectedRow.Cells("PRODUCT_CODE").Value)
 
-        Dim frm As New frmPreviousPrices()
+        Using frm As New frmPreviousPrices()
 
-        frm.LoadData(productCode) ' بدون فرع معين
+            frm.LoadData(productCode) ' بدون فرع معين
 
-        frm.ShowDialog()
+            frm.ShowDialog()
+        End Using
 
 
     End Sub
@@ -684,8 +696,7 @@ Public Class frmPurchaseInvoice
                 HandleEscapeKey()
                 Return True
 
-            ' A plain P is taken here before any text box sees it; a shifted P does not match.
-            Case Keys.F1, Keys.P
+            Case Keys.F1, Keys.Control Or Keys.P
                 OpenProductScreen()
                 Return True
 
