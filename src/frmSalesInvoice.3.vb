@@ -101,13 +101,13 @@ Partial Public Class frmSalesInvoice
     Private Sub BTN_NEXT_Click(sender As Object, e As EventArgs) Handles BTN_NEXT.Click
         ' Navigation is relative to the id in the search box, not currentInvoiceId. Nothing
         ' happens when no later invoice exists.
-        Dim nextId = viewModel.GetNextInvoiceIdAfter(CInt(TXT_SEARCH_INVOICE_ID.Text))
+        Dim nextId = viewModel.GetNextInvoiceIdAfter(CInt(Val(TXT_SEARCH_INVOICE_ID.Text)))
         If nextId.HasValue Then TryLoadInvoiceById(nextId.Value)
 
     End Sub
 
     Private Sub BTN_PREV_Click(sender As Object, e As EventArgs) Handles BTN_PREV.Click
-        Dim prevId = viewModel.GetPreviousInvoiceIdBefore(CInt(TXT_SEARCH_INVOICE_ID.Text))
+        Dim prevId = viewModel.GetPreviousInvoiceIdBefore(CInt(Val(TXT_SEARCH_INVOICE_ID.Text)))
         If prevId.HasValue Then TryLoadInvoiceById(prevId.Value)
 
     End Sub
@@ -339,9 +339,10 @@ Partial Public Class frmSalesInvoice
             Dim productCode As Integer = Convert.ToInt32(selectedRow.Cells("PRODUCT_CODE").Value)
             Dim customerCode As Integer = Convert.ToInt32(COMBO_CUSTOMER_CODE.SelectedValue)
 
-            Dim frm As New frmPreviousPrices()
-            frm.LoadData(productCode, customerCode)
-            frm.ShowDialog()
+            Using frm As New frmPreviousPrices()
+                frm.LoadData(productCode, customerCode)
+                frm.ShowDialog()
+            End Using
 
         Catch ex As Exception
             MessageBox.Show("حدث خطأ أثناء عرض سجل الأسعار: " & ex.Message, "خطأ", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -388,10 +389,11 @@ Partial Public Class frmSalesInvoice
 
     Private Sub RefreshCustomerBalance()
         ' The flag blocks nested calls while a refresh runs, since two customer events both call
-        ' this. Every return path must reset it, or later customer changes are never shown.
+        ' this. The Finally resets it on every exit, so an error hides no later customer change.
         If isCustomerBalanceLoading Then Exit Sub
 
         isCustomerBalanceLoading = True
+        Try
 
         If COMBO_CUSTOMER_CODE.SelectedIndex = -1 OrElse COMBO_CUSTOMER_CODE.SelectedValue Is Nothing Then
             SetBalanceDisplay(0D)
@@ -416,7 +418,9 @@ Partial Public Class frmSalesInvoice
         End If
 
         ApplyCustomerPaymentLock(isExternal)
-        isCustomerBalanceLoading = False
+        Finally
+            isCustomerBalanceLoading = False
+        End Try
 
     End Sub
 
@@ -486,7 +490,7 @@ Partial Public Class frmSalesInvoice
                 HandleEscapeKey()
                 Return True
 
-            Case Keys.F1, Keys.P
+            Case Keys.F1, Keys.Control Or Keys.P
                 OpenProductScreen()
                 Return True
 
