@@ -29,6 +29,7 @@ Public Class frmSessionQuary
         COMBO_USER.SelectedIndex = -1
         START_DATE.Value = DateTime.Now
         END_DATE.Value = DateTime.Now
+        ToggleSwitch.Checked = False
         ToggleSwitchEnableDate(False)
     End Sub
     Private Sub ToggleSwitchEnableDate(isEnable As Boolean)
