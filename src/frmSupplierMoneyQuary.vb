@@ -27,7 +27,8 @@ Public Class frmSupplierMoneyQuary
         COMBO_SUPPLIER_CODE.SelectedIndex = -1
         START_DATE.Value = DateTime.Now
         END_DATE.Value = DateTime.Now
-        ' Only disables the date group. The date-range switch keeps its state.
+        ' Turns the date-range switch off and disables the date group.
+        ToggleSwitch.Checked = False
         ToggleSwitchEnableDate(False)
 
     End Sub
