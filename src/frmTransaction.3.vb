@@ -95,12 +95,13 @@ Partial Public Class frmTransaction
             If My.Settings.WhatsAppReceiptSendType = 0 Then
                 WhatsAppManager.SendText(customerPhone, message)
             ElseIf My.Settings.WhatsAppReceiptSendType = 1 Then
-                Dim viewer As New frmReportViewer
-                If My.Settings.CHK_TRANSACTION_DENOMINATIONS_VISIBLE Then
-                    viewer.ExportToPDF(reportPathWithFeaat, fullPdfPath, denomTable, "DenominationDataSet", reportParameters)
-                Else
-                    viewer.ExportToPDF(reportPath, fullPdfPath, Nothing, Nothing, reportParameters)
-                End If
+                Using viewer As New frmReportViewer
+                    If My.Settings.CHK_TRANSACTION_DENOMINATIONS_VISIBLE Then
+                        viewer.ExportToPDF(reportPathWithFeaat, fullPdfPath, denomTable, "DenominationDataSet", reportParameters)
+                    Else
+                        viewer.ExportToPDF(reportPath, fullPdfPath, Nothing, Nothing, reportParameters)
+                    End If
+                End Using
 
 
                 WhatsAppManager.SendAttachment(customerPhone, fullPdfPath, "كشف حساب")
@@ -112,24 +113,25 @@ Partial Public Class frmTransaction
             ' Print errors are caught and shown here. Errors from the WhatsApp calls above are not
             ' caught in this method.
             Try
-                Dim printReport As New Microsoft.Reporting.WinForms.LocalReport()
-                If My.Settings.CHK_TRANSACTION_DENOMINATIONS_VISIBLE Then
-                    printReport.ReportPath = reportPathWithFeaat
-                    printReport.DataSources.Add(New ReportDataSource("DenominationDataSet", denomTable))
-                Else
-                    printReport.ReportPath = reportPath
-                End If
+                Using printReport As New Microsoft.Reporting.WinForms.LocalReport()
+                    If My.Settings.CHK_TRANSACTION_DENOMINATIONS_VISIBLE Then
+                        printReport.ReportPath = reportPathWithFeaat
+                        printReport.DataSources.Add(New ReportDataSource("DenominationDataSet", denomTable))
+                    Else
+                        printReport.ReportPath = reportPath
+                    End If
 
-                Dim parameters As List(Of Microsoft.Reporting.WinForms.ReportParameter) =
-                reportParameters.Select(Function(p)
-                                            Return New Microsoft.Reporting.WinForms.ReportParameter(p.Key, p.Value)
-                                        End Function).ToList()
+                    Dim parameters As List(Of Microsoft.Reporting.WinForms.ReportParameter) =
+                    reportParameters.Select(Function(p)
+                                                Return New Microsoft.Reporting.WinForms.ReportParameter(p.Key, p.Value)
+                                            End Function).ToList()
 
-                printReport.SetParameters(parameters)
+                    printReport.SetParameters(parameters)
 
-                Dim printer As New DirectPrinter()
-                printer.Export(printReport)
-                printer.Print(My.Settings.PrinterReceiptName)
+                    Dim printer As New DirectPrinter()
+                    printer.Export(printReport)
+                    printer.Print(My.Settings.PrinterReceiptName)
+                End Using
             Catch ex As Exception
                 MessageBox.Show("حدث خطأ أثناء الطباعة: " & ex.Message, "خطأ في الطباعة", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
@@ -576,21 +578,22 @@ Partial Public Class frmTransaction
         ' validation and the save.
         If expectedCashOut > 0 Then
 
-            Dim formChange As New frmChange
-            formChange.SetRemainingAmount(expectedCashOut)
+            Using formChange As New frmChange
+                formChange.SetRemainingAmount(expectedCashOut)
 
-            ' Earlier out denominations are filled in, so reopening the dialog keeps the previous
-            ' choice.
-            If outDenoms IsNot Nothing AndAlso outDenoms.Any() Then
-                formChange.SetOutDenominations(outDenoms)
-            End If
+                ' Earlier out denominations are filled in, so reopening the dialog keeps the previous
+                ' choice.
+                If outDenoms IsNot Nothing AndAlso outDenoms.Any() Then
+                    formChange.SetOutDenominations(outDenoms)
+                End If
 
-            If formChange.ShowDialog() = DialogResult.OK Then
-                outDenoms = formChange.GetOutDenominations()
-                Return True
-            Else
-                Return False
-            End If
+                If formChange.ShowDialog() = DialogResult.OK Then
+                    outDenoms = formChange.GetOutDenominations()
+                    Return True
+                Else
+                    Return False
+                End If
+            End Using
 
         Else
             outDenoms.Clear()
