@@ -321,6 +321,14 @@ Partial Public Class frmTransaction
 
             outDenoms = denominations.Where(Function(x) x.Direction = 2).ToList()
 
+            TXT_IN_200.Text = "0"
+            TXT_IN_100.Text = "0"
+            TXT_IN_50.Text = "0"
+            TXT_IN_20.Text = "0"
+            TXT_IN_10.Text = "0"
+            TXT_IN_5.Text = "0"
+            TXT_IN_1.Text = "0"
+
             If inDenoms IsNot Nothing AndAlso inDenoms.Any() Then
                 For Each denom In inDenoms
                     Select Case denom.DenominationValue
@@ -402,7 +410,8 @@ Partial Public Class frmTransaction
             _historyViewModel.LogDeleted(transactionId, currentUser.UserId)
 
             ' تنفيذ الحذف عبر ViewModel
-            If _viewModelTransaction.DeleteTransaction(transactionId).IsSuccess Then
+            Dim result = _viewModelTransaction.DeleteTransaction(transactionId)
+            If result.IsSuccess Then
                 ' Denominations are removed only after the transaction itself was deleted.
                 _denominationViewModel.DeleteDenominations(transactionId)
 
@@ -412,6 +421,8 @@ Partial Public Class frmTransaction
                 SetEditMode(False, False)
                 ClearInputs()
 
+            Else
+                MessageHelper.ShowError(result.Message, "خطأ")
             End If
         Catch ex As Exception
             MessageHelper.ShowWarning("خطأ اثناء تحديد العملية التي تريد حذفها " & ex.Message, "تنبيه")
@@ -662,8 +673,9 @@ Partial Public Class frmTransaction
             Dim selectedId = Convert.ToString(selectedRow.Cells("ID").Value)
             Dim transactionId As Object = selectedRow.Cells("ID").Value
 
-            Dim frm As New frmTransactionHistory(CInt(transactionId))
-            frm.ShowDialog()
+            Using frm As New frmTransactionHistory(CInt(transactionId))
+                frm.ShowDialog()
+            End Using
 
         Catch ex As Exception
             MessageHelper.ShowWarning("خطأ اثناء تحديد العملية التي تريد حذفها " & ex.Message, "تنبيه")
@@ -682,7 +694,7 @@ Partial Public Class frmTransaction
         For i As Integer = 0 To txts.Length - 1
             Dim count As Integer = Val(txts(i).Text)
             If count > 0 Then
-                total += count * values(i)
+                total += CDec(count) * values(i)
             End If
         Next
         Return total
