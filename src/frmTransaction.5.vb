@@ -370,7 +370,7 @@ Partial Public Class frmTransaction
             Dim dt As DataTable = Await Task.Run(Function() _viewModelTransaction.FetchAccountData(CInt(accountId)))
 
             ' With no row, the fields stay cleared.
-            If dt IsNot Nothing AndAlso dt.Rows.Count > 0 Then
+            If dt IsNot Nothing AndAlso dt.Rows.Count > 0 AndAlso Object.Equals(combo.SelectedValue, accountId) Then
                 Dim row As DataRow = dt.Rows(0)
 
                 ' Only the combo tagged "ACCOUNT_1" sets the profit rate and mode. Any other tag
