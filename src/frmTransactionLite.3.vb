@@ -49,7 +49,11 @@ Partial Public Class frmTransactionLite
             ' Only new transactions produce a receipt or WhatsApp message. Updates are only
             ' logged.
             If Not isUpdate Then
-                ExportAndSendTransactionReport(result, transaction)
+                Try
+                    ExportAndSendTransactionReport(result, transaction)
+                Catch ex As Exception
+                    MessageHelper.ShowError(ex.Message, "خطأ")
+                End Try
             End If
             ' ProfitAmount carries only the cash profit; normal profit credited to the account
             ' leaves the drawer alone. Example: a 500 deposit with a 20 cash profit nets +480.
@@ -130,7 +134,7 @@ Partial Public Class frmTransactionLite
         Dim isExternal = False
         Dim account_From = COMBO_ACCOUNT.Text
         Dim account_TO = COMBO_ACCOUNT_FROM_OUT.Text
-        Dim amount_ = TXT_AMOUNT_IN.Text
+        Dim amount_ = If(transaction IsNot Nothing AndAlso transaction.TransactionType = TransactionTypeEnum.OUT_GOING, TXT_AMOUNT_OUT.Text, TXT_AMOUNT_IN.Text)
 
         If COMBO_CUSTOMER.SelectedItem IsNot Nothing Then
             Dim row = TryCast(COMBO_CUSTOMER.SelectedItem, DataRowView)
@@ -202,14 +206,15 @@ Partial Public Class frmTransactionLite
             If My.Settings.WhatsAppReceiptSendType = 0 Then
                 WhatsAppManager.SendText(customerPhone, msg)
             ElseIf My.Settings.WhatsAppReceiptSendType = 1 Then
-                Dim viewer = New frmReportViewer()
-                If My.Settings.CHK_TRANSACTION_DENOMINATIONS_VISIBLE Then
-                    ' The data source name must match the data set defined in the report that has
-                    ' denominations.
-                    viewer.ExportToPDF(reportPathResWithFeaat, pdfPath, denomTable, "DenominationDataSet", paramDicReport)
-                Else
-                    viewer.ExportToPDF(reportPathRes, pdfPath, Nothing, Nothing, paramDicReport)
-                End If
+                Using viewer = New frmReportViewer()
+                    If My.Settings.CHK_TRANSACTION_DENOMINATIONS_VISIBLE Then
+                        ' The data source name must match the data set defined in the report that has
+                        ' denominations.
+                        viewer.ExportToPDF(reportPathResWithFeaat, pdfPath, denomTable, "DenominationDataSet", paramDicReport)
+                    Else
+                        viewer.ExportToPDF(reportPathRes, pdfPath, Nothing, Nothing, paramDicReport)
+                    End If
+                End Using
                 WhatsAppManager.SendAttachment(customerPhone, pdfPath, "كشف حساب")
             End If
         End If
@@ -221,21 +226,23 @@ Partial Public Class frmTransactionLite
             ' Only printing is guarded. A print error shows a message, and the transaction stays
             ' saved because saving happened earlier.
             Try
-                Dim localReport As New LocalReport()
+                Using localReport As New LocalReport()
 
-                If My.Settings.CHK_TRANSACTION_DENOMINATIONS_VISIBLE Then
-                    localReport.ReportPath = reportPathResWithFeaat
-                Else
-                    localReport.ReportPath = reportPathRes
-                End If
+                    If My.Settings.CHK_TRANSACTION_DENOMINATIONS_VISIBLE Then
+                        localReport.ReportPath = reportPathResWithFeaat
+                        localReport.DataSources.Add(New ReportDataSource("DenominationDataSet", denomTable))
+                    Else
+                        localReport.ReportPath = reportPathRes
+                    End If
 
-                ' LocalReport rejects parameter names the report does not declare, so every key
-                ' must exist in both receipt reports.
-                localReport.SetParameters(paramDicReport.Select(Function(p) New ReportParameter(p.Key, p.Value)))
+                    ' LocalReport rejects parameter names the report does not declare, so every key
+                    ' must exist in both receipt reports.
+                    localReport.SetParameters(paramDicReport.Select(Function(p) New ReportParameter(p.Key, p.Value)))
 
-                Dim printer As New DirectPrinter()
-                printer.Export(localReport)
-                printer.Print(My.Settings.PrinterReceiptName)
+                    Dim printer As New DirectPrinter()
+                    printer.Export(localReport)
+                    printer.Print(My.Settings.PrinterReceiptName)
+                End Using
             Catch ex As Exception
                 MessageBox.Show("حدث خطأ أثناء الطباعة: " & ex.Message, "خطأ في الطباعة", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
@@ -464,19 +471,20 @@ Partial Public Class frmTransactionLite
     '-----------------------Handle Change Form-------------------------------
     Public Function ShowFormChange(expectedCashOut As Decimal) As Boolean
         If expectedCashOut > 0 Then
-            Dim fraf = New frmChange()
-            fraf.SetRemainingAmount(expectedCashOut)
+            Using fraf = New frmChange()
+                fraf.SetRemainingAmount(expectedCashOut)
 
-            If outDenoms IsNot Nothing AndAlso outDenoms.Any() Then
-                fraf.SetOutDenominations(outDenoms)
-            End If
+                If outDenoms IsNot Nothing AndAlso outDenoms.Any() Then
+                    fraf.SetOutDenominations(outDenoms)
+                End If
 
-            If fraf.ShowDialog() = DialogResult.OK Then
-                outDenoms = fraf.GetOutDenominations()
-                Return True
-            Else
-                Return False
-            End If
+                If fraf.ShowDialog() = DialogResult.OK Then
+                    outDenoms = fraf.GetOutDenominations()
+                    Return True
+                Else
+                    Return False
+                End If
+            End Using
         Else
             outDenoms.Clear()
             Return True

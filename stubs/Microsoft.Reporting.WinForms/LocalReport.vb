@@ -39,10 +39,16 @@ Namespace Microsoft.Reporting.WinForms
     End Class
 
     Public Class LocalReport
+        Implements IDisposable
+
         Private ReadOnly _parameters As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
 
         Public Property ReportPath As String
         Public ReadOnly Property DataSources As New Collection(Of ReportDataSource)()
+
+        ' The real LocalReport is disposable; this one holds nothing that needs releasing.
+        Public Sub Dispose() Implements IDisposable.Dispose
+        End Sub
 
         Public Sub SetParameters(parameters As IEnumerable(Of ReportParameter))
             Dim definition = LoadDefinition()
