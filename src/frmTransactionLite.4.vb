@@ -3,6 +3,8 @@ Imports Guna.UI2.WinForms
 Partial Public Class frmTransactionLite
     Inherits System.Windows.Forms.Form
 
+    Private isLoadingTransactionFromGrid As Boolean = False
+
     ''' <summary>
     ''' Both values are read before either combo changes. Assigning COMBO_ACCOUNT first would
     ''' otherwise lose the value being moved to the other side.
@@ -183,7 +185,12 @@ Partial Public Class frmTransactionLite
 
         End If
 
-        COMBO_CUSTOMER.SelectedValue = selectedRow.Cells("CUSTOMER_CODE").Value
+        Try
+            isLoadingTransactionFromGrid = True
+            COMBO_CUSTOMER.SelectedValue = selectedRow.Cells("CUSTOMER_CODE").Value
+        Finally
+            isLoadingTransactionFromGrid = False
+        End Try
         ' === بناءً على نوع العملية ===
 
 
@@ -355,8 +362,8 @@ Partial Public Class frmTransactionLite
 
             ' ✅ تنفيذ الحذف
             Dim result = _viewModelTransaction.DeleteTransaction(CInt(idObj))
-            ' The history entry above is written before the delete, so it exists even if the
-            ' delete fails. Denominations are removed only after a successful delete.
+            ' The history entry above is written before the delete because LogDeleted reads the
+            ' row that the delete removes. Denominations are removed only after a successful delete.
             If result.IsSuccess Then
                 ' ✅ حذف الفئات المرتبطة بالحركة
                 _denominationViewModel.DeleteDenominations(CInt(idObj))
@@ -366,6 +373,8 @@ Partial Public Class frmTransactionLite
                 ' إعادة تعيين الحقول بعد الحذف
                 SetEditMode(False, False)
                 ClearInputs()
+            Else
+                MessageHelper.ShowError(result.Message, "خطأ")
             End If
 
         Catch ex As Exception
@@ -586,8 +595,9 @@ Partial Public Class frmTransactionLite
         Try
             Dim selectedAccountID As String = Convert.ToString(selectedRow.Cells("ID").Value)
             Dim idObj As Object = selectedRow.Cells("ID").Value
-            Dim historyForm As New frmTransactionHistory(CInt(idObj))
-            historyForm.ShowDialog()
+            Using historyForm As New frmTransactionHistory(CInt(idObj))
+                historyForm.ShowDialog()
+            End Using
 
         Catch ex As Exception
             MessageHelper.ShowWarning("خطأ اثناء تحديد العملية التي تريد حذفها " & ex.Message, "تنبيه")
@@ -695,9 +705,9 @@ Partial Public Class frmTransactionLite
         ' TXT_DISCOUNT_TextChanged, which recalculates profit.
         TXT_DISCOUNT.Text = If(TXT_DISCOUNT.Tag = "add", buyRatio.ToString("0.##"), sellRatio.ToString("0.##"))
 
-        ' The search runs only for a real selection and only when
-        ' ActiveAutoSearchTransactionCustomer is on.
-        If COMBO_CUSTOMER.SelectedIndex <> -1 AndAlso My.Settings.ActiveAutoSearchTransactionCustomer Then
+        ' The search runs only for a real selection, not while a grid row is being loaded, and only
+        ' when ActiveAutoSearchTransactionCustomer is on.
+        If COMBO_CUSTOMER.SelectedIndex <> -1 AndAlso Not isLoadingTransactionFromGrid AndAlso My.Settings.ActiveAutoSearchTransactionCustomer Then
             SearchWithFilter(True)
 
         End If
