@@ -15,6 +15,8 @@ Partial Public Class frmTransactionLite
         Public AccountOutValue As Object
     End Class
 
+    Private ReadOnly _accountLoadVersion As New Dictionary(Of ComboBox, Integer)
+
 
     Private Sub UpdateProfit()
 
@@ -185,12 +187,9 @@ Partial Public Class frmTransactionLite
 
     End Sub
     Private Function EscapeLikeValue(value As String) As String
-        ' Quotes are doubled to keep the term inside the filter's string literal. A % is bracketed
-        ' so it matches literally, not as a wildcard.
-        Return value.Replace("'", "''").
-                 Replace("[", "[[]").
-                 Replace("]", "[]]").
-                 Replace("%", "[%]")
+        ' Quotes are doubled to keep the term inside the filter's string literal. Brackets, % and *
+        ' are each bracketed in one pass so they match literally, not as wildcards.
+        Return System.Text.RegularExpressions.Regex.Replace(value.Replace("'", "''"), "[\[\]%*]", "[$0]")
     End Function
 
     ''' <summary>
@@ -276,6 +275,10 @@ Partial Public Class frmTransactionLite
             Case accountId Is Nothing
                 Exit Sub
         End Select
+        Dim version As Integer
+        _accountLoadVersion.TryGetValue(combo, version)
+        version += 1
+        _accountLoadVersion(combo) = version
         ' إظهار اللودر
         If loader IsNot Nothing Then loader.Visible = True
         ' Old values are cleared before the await so a previous account's figures are not shown
@@ -287,6 +290,7 @@ Partial Public Class frmTransactionLite
         Try
             ' تنفيذ البحث في الخلفية
             Dim details = Await Task.Run(Function() _viewModelTransaction.FetchAccountData(CInt(accountId)))
+            If version <> _accountLoadVersion(combo) Then Return
             If details IsNot Nothing AndAlso details.Rows.Count > 0 Then
                 Dim row = details.Rows(0)
                 ' A Tag of "ACCOUNT_1" marks the incoming side. The other side loads the out fee
@@ -317,7 +321,7 @@ Partial Public Class frmTransactionLite
             MessageBox.Show("حصل خطأ أثناء تحميل البيانات: " & ex.Message)
         Finally
             ' إخفاء اللودر بعد الانتهاء
-            If loader IsNot Nothing Then loader.Visible = False
+            If loader IsNot Nothing AndAlso version = _accountLoadVersion(combo) Then loader.Visible = False
         End Try
     End Sub
 
