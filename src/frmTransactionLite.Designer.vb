@@ -2164,8 +2164,8 @@ Partial Class frmTransactionLite
         Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 16.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(1670, 957)
-        Me.Controls.Add(Me.PANEL_FOTTER)
         Me.Controls.Add(Me.DataGridResult)
+        Me.Controls.Add(Me.PANEL_FOTTER)
         Me.Controls.Add(Me.Guna2Panel1)
         Me.Controls.Add(Me.PanelHeader)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
