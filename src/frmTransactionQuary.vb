@@ -103,8 +103,8 @@ Public Class frmTransactionQuary
             End If
         End If
 
-        ' Only the date group is disabled here. Whether dates are searched still follows
-        ' ToggleSwitch.Checked.
+        ' The toggle is turned off and the date group disabled, so dates are not searched.
+        ToggleSwitch.Checked = False
         ToggleSwitchEnableDate(False)
         TXT_AMOUNT.Text = ""
 
@@ -253,8 +253,9 @@ Public Class frmTransactionQuary
             Dim ID1 As Object = selectedRow.Cells("ID").Value
 
             ' Open the Transaction History form for the selected row
-            Dim detailsForm As New frmTransactionHistory(ID1) ' Pass the ID as the argument
-            detailsForm.ShowDialog()
+            Using detailsForm As New frmTransactionHistory(ID1) ' Pass the ID as the argument
+                detailsForm.ShowDialog()
+            End Using
         Catch ex As Exception
             MessageHelper.ShowWarning("خطأ اثناء تحديد العملية التي تريد حذفها " & ex.Message, "تنبيه")
         End Try
@@ -297,8 +298,8 @@ Public Class frmTransactionQuary
     Private Async Sub BTN_SEND_WHATSAPP_Click(sender As Object, e As EventArgs) Handles BTN_SEND_WHATSAPP.Click
         ' Validate customer selection
         Dim selectedRowView As DataRowView = TryCast(COMBO_CUSTOMER.SelectedItem, DataRowView)
-        ' The customer combo supplies only the name and phone. The statement holds whatever the
-        ' last search loaded, whether or not it was filtered on this customer.
+        ' The customer combo supplies the name and phone. The statement holds the rows of the last
+        ' search that belong to this customer.
         If selectedRowView Is Nothing Then
             MessageHelper.ShowWarning("يرجى اختيار عميل أولاً!", "تنبيه")
             Return
@@ -318,7 +319,7 @@ Public Class frmTransactionQuary
         New Dictionary(Of String, String) From {
             {"HideAmountColumn", "True"} ' Additional filter for the transaction report
         },
-         _viewModel.TransactionTable, 'datatable
+         New DataView(_viewModel.TransactionTable, "CUSTOMER_CODE = " & COMBO_CUSTOMER.SelectedValue, "", DataViewRowState.CurrentRows).ToTable(), 'datatable
         "DataSetTransaction", 'data set name
         "كشف حساب")
 
