@@ -13,7 +13,7 @@ Public Class frmTransactionsReport
         ' a clean viewer.
         Me.ReportViewer.Reset()
         Me.ReportViewer.ProcessingMode = ProcessingMode.Local
-        Me.ReportViewer.LocalReport.ReportPath = "Reports\rptTransactions.rdlc"
+        Me.ReportViewer.LocalReport.ReportPath = Application.StartupPath & "\Reports\rptTransactions.rdlc"
         Me.ReportViewer.LocalReport.DataSources.Clear()
         ' This data set name must match the one declared in the RDLC template, or the report gets
         ' no data.
