@@ -5,6 +5,7 @@ Public Class frmWhatesapp
     Private driver As IWebDriver
     Private driverPath As String = "chromedriver.exe"
     Public PageLoadOK As Boolean = False
+    Private isSending As Integer = 0
 
     Private Sub FrmMain_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
@@ -30,6 +31,11 @@ Public Class frmWhatesapp
         ' Use existing user profile to persist login session
         chromeOption.AddArgument("user-data-dir=" & chromeProfilePath)
 
+        If driver IsNot Nothing Then
+            driver.Quit()
+            driver.Dispose()
+            driver = Nothing
+        End If
         driver = New ChromeDriver(chromeService, chromeOption)
 
         driver.Navigate().GoToUrl("https://web.whatsapp.com/")
@@ -75,6 +81,7 @@ Public Class frmWhatesapp
         Try
             Exejs.ExecuteScript(strscript)
         Catch ex As Exception
+            Throw
         End Try
     End Sub
 
@@ -113,13 +120,13 @@ Public Class frmWhatesapp
 
 
     Private Sub FrmMain_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        ' This ends every process named chromedriver, not only the one this form started. Errors
-        ' are ignored so closing continues.
-        KillAllChromeDrivers()
         If driver IsNot Nothing Then
             driver.Quit()
             driver.Dispose()
         End If
+        ' This ends every process named chromedriver, not only the one this form started. Errors
+        ' are ignored so closing continues.
+        KillAllChromeDrivers()
     End Sub
 
     Private Sub KillAllChromeDrivers()
@@ -193,6 +200,7 @@ Public Class frmWhatesapp
     ''' thread.
     ''' </summary>
     Private Sub SendWhatsAppMessageAsync(phone As String, message As String, Optional filePath As String = Nothing)
+        If Threading.Interlocked.CompareExchange(isSending, 1, 0) <> 0 Then Exit Sub
         Dim t As New Threading.Thread(
         Sub()
             Try
@@ -301,10 +309,15 @@ Public Class frmWhatesapp
                     New Action(Sub() MessageHelper.ShowInfo("✅ تم إرسال الرسالة بنجاح إلى " & phone, "تنبيه")))
 
             Catch ex As Exception
+                Try
                 Me.Invoke(
                 New Action(Sub()
                                MessageBox.Show("❌ خطأ عام أثناء الإرسال: " & ex.Message)
                            End Sub))
+                Catch invokeEx As InvalidOperationException
+                End Try
+            Finally
+                Threading.Interlocked.Exchange(isSending, 0)
             End Try
         End Sub)
 
