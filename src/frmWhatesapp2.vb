@@ -25,6 +25,10 @@ Public Class frmWhatesapp2
 
         chromeOptions.AddArgument("user-data-dir=" & profilePath)
 
+        If driver IsNot Nothing Then
+            driver.Quit()
+            driver.Dispose()
+        End If
         driver = New ChromeDriver(chromeDriverService, chromeOptions)
         driver.Navigate().GoToUrl("https://web.whatsapp.com/")
     End Sub
@@ -39,11 +43,17 @@ Public Class frmWhatesapp2
         ' The file goes out after the text message, and its caption repeats the same text.
         If TextBox3.Text <> "" Then
             Dim filePath = TextBox3.Text ' ده اللي اختير من الـ OpenFileDialog
-            Dim fileBytes = IO.File.ReadAllBytes(filePath)
+            Dim fileBytes As Byte()
+            Try
+                fileBytes = IO.File.ReadAllBytes(filePath)
+            Catch ex As Exception
+                MessageBox.Show("File Error: " & ex.Message)
+                Return
+            End Try
             Dim base64String = Convert.ToBase64String(fileBytes)
 
-            ' The type is always application/pdf, whatever kind of file was picked.
-            Dim fileBase64 = $"data:application/pdf;base64,{base64String}" ' لو PDF
+            ' The type follows the extension of the picked file.
+            Dim fileBase64 = $"data:{GetMimeType(filePath)};base64,{base64String}"
 
             SendAttachment(driver, number, fileBase64, IO.Path.GetFileName(filePath), TextBox2.Text)
         End If
@@ -119,11 +129,11 @@ Public Class frmWhatesapp2
 
 
     Private Sub FrmMain_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        KillAllChromeDrivers()
         If driver IsNot Nothing Then
             driver.Quit()
             driver.Dispose()
         End If
+        KillAllChromeDrivers()
 
     End Sub
 
@@ -173,6 +183,18 @@ Public Class frmWhatesapp2
         Catch ex As NoSuchElementException
             Return False
         End Try
+    End Function
+
+    Private Shared Function GetMimeType(filePath As String) As String
+        Select Case IO.Path.GetExtension(filePath).ToLowerInvariant()
+            Case ".pdf" : Return "application/pdf"
+            Case ".txt" : Return "text/plain"
+            Case ".png" : Return "image/png"
+            Case ".jpg", ".jpeg" : Return "image/jpeg"
+            Case ".xls" : Return "application/vnd.ms-excel"
+            Case ".xlsx" : Return "application/vnd.openxmlformats-officedocument.spreadsheetml.sheet"
+            Case Else : Return "application/octet-stream"
+        End Select
     End Function
 
 End Class
