@@ -56,8 +56,8 @@ Public Class frmCustomerProfit
     Private Sub LoadByDateCustomers()
         ' This sends a 24-hour value although the picker shows 12-hour time, so 08:30 PM is sent
         ' as 20:30:00.
-        Dim startDate As String = START_DATE.Value.ToString("yyyy-MM-dd HH:mm:ss")
-        Dim endDate As String = END_DATE.Value.ToString("yyyy-MM-dd HH:mm:ss")
+        Dim startDate As String = START_DATE.Value.ToString("yyyy-MM-dd HH:mm:ss", Globalization.CultureInfo.InvariantCulture)
+        Dim endDate As String = END_DATE.Value.ToString("yyyy-MM-dd HH:mm:ss", Globalization.CultureInfo.InvariantCulture)
         _viewModel.LoadFilteredProfits(startDate, endDate)
         DataGridResultCstomers.DataSource = _viewModel.ProfitTable
         SetGridHeadersCustomers()
@@ -65,8 +65,8 @@ Public Class frmCustomerProfit
         CalculateTotals()
     End Sub
     Private Sub LoadByDateAccounts()
-        Dim startDate As String = START_DATE.Value.ToString("yyyy-MM-dd HH:mm:ss")
-        Dim endDate As String = END_DATE.Value.ToString("yyyy-MM-dd HH:mm:ss")
+        Dim startDate As String = START_DATE.Value.ToString("yyyy-MM-dd HH:mm:ss", Globalization.CultureInfo.InvariantCulture)
+        Dim endDate As String = END_DATE.Value.ToString("yyyy-MM-dd HH:mm:ss", Globalization.CultureInfo.InvariantCulture)
         _viewModel.LoadAccountFilteredProfits(startDate, endDate)
         DataGridResultAccounts.DataSource = _viewModel.ProfitTableAccount
         SetGridHeadersAccounts()
