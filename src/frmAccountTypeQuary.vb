@@ -168,7 +168,7 @@ Public Class frmAccountTypeQuary
 
             If DataGridResult.Columns.Contains("TRANSACTION_DATE") Then
 
-                selectedDate = Convert.ToDateTime(selectedRow.Cells("TRANSACTION_DATE").Value).ToString("yyyy-MM-dd")
+                selectedDate = Convert.ToDateTime(selectedRow.Cells("TRANSACTION_DATE").Value).ToString("yyyy-MM-dd", Globalization.CultureInfo.InvariantCulture)
                 ' Searching stays disabled while drilled down and is re-enabled only by Back.
                 BTN_SEARCH.Enabled = False
 
