@@ -73,7 +73,7 @@ Public Class PurchaseRepository
     ''' An empty list inserts nothing. Every line also overwrites the product's prices, so when a
     ''' product appears twice the later line's prices stay.
     ''' </summary>
-    Public Sub InsertInvoiceDetails(invoiceId As Integer, details As List(Of PurchaseDetailModel))
+    Public Sub InsertInvoiceDetails(invoiceId As Integer, details As List(Of PurchaseDetailModel), Optional createdAt As Date? = Nothing)
         For Each item In details
             Dim query = "
                 INSERT INTO PRODUCT_PURCHASE_DETAILS 
@@ -107,12 +107,12 @@ Public Class PurchaseRepository
                 .BASE_QUANTITY = item.BASE_QUANTITY,
                 .QUANTITY = item.QUANTITY,
                 .REF_ID = invoiceId,
-                .CREATED_AT = DateTime.Now,
+                .CREATED_AT = If(createdAt, DateTime.Now),
                 .NOTES = "فاتوره مشتريات"
             }
             ' UpdateInvoice and DeleteInvoice find these movements by REF_ID and reason 4.
-            ' Changing either value leaves old movements behind. The movement is stamped with the
-            ' current time, not the invoice date.
+            ' Changing either value leaves old movements behind. A new movement is stamped with the
+            ' current time; an update keeps the invoice date.
             transRepo.InsertTransaction(transaction)
         Next
     End Sub
@@ -141,7 +141,7 @@ Public Class PurchaseRepository
         'حذف الحركات القديمة من جدول حركات المنتجات
         DatabaseHelper.ExecuteNonQuery("DELETE FROM PRODUCT_TRANSACTIONS WHERE REF_ID = @ID AND REASON_CODE = " & 4, New SqlParameter("@ID", invoice.INVOICE_ID))
 
-        InsertInvoiceDetails(invoice.INVOICE_ID, details)
+        InsertInvoiceDetails(invoice.INVOICE_ID, details, invoice.CREATED_AT)
     End Sub
 
     ''' <summary>
