@@ -297,6 +297,36 @@ Public Class TransactionReportTests
     End Sub
 
     <Fact>
+    Public Sub BalancesOfADayRangeOpenAtTheRunningTotalAndCountAVirtualAccountsProfit()
+        ' The day before the range: 100 into a real account; the range's day: 100 into a virtual one, each with profit 5.
+        Dim day = New Date(2001, 1, 1).AddDays(New Random().Next(3000))
+        Ui.Run(Sub()
+                   Ui.LogInAsAdmin()
+                   Dim tag = Guid.NewGuid().ToString("N").Substring(0, 8)
+                   Dim type As New AccountTypeModel With {.AccountTypeName = "Type " & tag, .ProfitTypeCode = 1}
+                   Assert.True(New AccountTypeViewModel().AddNewAccountType(type).IsSuccess)
+                   Dim vm As New TransactionViewModel()
+                   For Each t In {(False, day.AddDays(-1)), (True, day)}
+                       Dim account = New AccountViewModel().AddAccount(New Account With {.accountName = "Acc " & tag & t.Item1, .accountTypeCode = type.AccountTypeCode, .isVirtual = t.Item1, .isActive = True, .renewDate = "2026-01-01", .notes = ""})
+                       Dim model = vm.BuildTransactionModel(1, 100D, 0, "note " & tag, TransactionTypeEnum.IN_COMING, TransactionSourceEnum.TA7WEEL, account)
+                       model.ProfitAmount = 5D
+                       model.CreatedAt = t.Item2.AddHours(12)
+                       Assert.True(vm.AddNewTransaction(model).IsSuccess)
+                   Next
+               End Sub)
+        OpenFromMain(Function() Forms.frmMain.BTN_TRANSACTION, Function() Forms.frmMain.BTN_QUARY_ACCOUNT_TYPE,
+                     Sub(f)
+                         Dim a = DirectCast(f, frmAccountTypeQuary)
+                         a.ToggleSwitch.Checked = True
+                         a.START_DATE.Value = day
+                         a.END_DATE.Value = day
+                         a.BTN_SEARCH.PerformClick()
+                         Assert.Equal("5.00", a.TXT_TOTAL_DIFFERENCE.Text)
+                         Assert.Equal((CDec(a.TXT_TOTAL_CURRENT.Text) - 5D).ToString("F2"), a.TXT_TOTAL_OPENING.Text)
+                     End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ProfitPerCustomerAndPerAccount()
         Dim l = MakeLedger()
         OpenFromMain(Function() Forms.frmMain.BTN_TRANSACTION, Function() Forms.frmMain.BTN_CUSTOMER_PROFIT,
