@@ -317,6 +317,7 @@ Public Class InvoiceTests
                    uc.TXT_SEARCH_BARCODE.Text = p.BARCODE
                    Press(uc, "TXT_SEARCH_BARCODE_KeyDown", Keys.Enter)
                    uc.DataGridResult.Rows(0).Cells("QUANTITY").Value = 3D
+                   uc.DATE_CREATED_AT.Value = Date.Today.AddDays(-3)
                    id = CInt(uc.TXT_INVOICE_ID.Text)
                    uc.BTN_SAVE.PerformClick()
 
@@ -345,6 +346,8 @@ Public Class InvoiceTests
         Assert.Equal(10D, prices.Rows(0).Field(Of Decimal)("UNIT_PRICE"))
         Assert.Equal(4D, New ProductViewModel().GetStockQuantity(CStr(p.PRODUCT_CODE), 1))
         Assert.Equal(-10D, New FinancialTransactionViewModel().GetCustomerBalance(customer))
+        ' The edit rewrites the invoice's stock movements; they keep the invoice's date.
+        Assert.Equal(Date.Today.AddDays(-3), CDate(Scalar("SELECT MAX(CREATED_AT) FROM PRODUCT_TRANSACTIONS WHERE REF_ID = " & id & " AND PRODUCT_CODE = " & p.PRODUCT_CODE)).Date)
     End Sub
 
     <Fact>
