@@ -168,7 +168,8 @@ Public Class PurchaseRepository
             FROM PRODUCT_PURCHASE_INVOICES 
             WHERE INVOICE_ID > @CURRENT_ID 
             ORDER BY INVOICE_ID ASC"
-        Return DatabaseHelper.ExecuteScalarInt(query, New SqlParameter("@CURRENT_ID", currentId))
+        Dim row = DatabaseHelper.ExecuteSingleRow(query, New SqlParameter("@CURRENT_ID", currentId))
+        Return If(row Is Nothing, Nothing, CType(row("INVOICE_ID"), Integer?))
     End Function
 
     Public Function GetPreviousInvoiceId(currentId As Integer) As Integer?
@@ -177,7 +178,8 @@ Public Class PurchaseRepository
             FROM PRODUCT_PURCHASE_INVOICES 
             WHERE INVOICE_ID < @CURRENT_ID 
             ORDER BY INVOICE_ID DESC"
-        Return DatabaseHelper.ExecuteScalarInt(query, New SqlParameter("@CURRENT_ID", currentId))
+        Dim row = DatabaseHelper.ExecuteSingleRow(query, New SqlParameter("@CURRENT_ID", currentId))
+        Return If(row Is Nothing, Nothing, CType(row("INVOICE_ID"), Integer?))
     End Function
 
     ''' <summary>
