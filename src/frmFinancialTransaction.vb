@@ -130,7 +130,7 @@ Public Class frmFinancialTransaction
         End If
 
         Dim transaction As TransactionModel = BuildTransactionModel(amount, notes, accountInCode, accountOutCode, transactionType)
-        transactionViewModel.AddNewTransaction(transaction)
+        If Not transactionViewModel.AddNewTransaction(transaction).IsSuccess Then Return
 
         Select Case customerType
             Case "Customer"
