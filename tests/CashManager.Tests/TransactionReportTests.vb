@@ -376,6 +376,11 @@ Public Class TransactionReportTests
                              Assert.All(Column(s.DataGridResult, "USER_NAME"), Sub(n) Assert.Equal(Ui.AdminName, n))
                              Dim r = Row(s.DataGridResult, "SESSION_ID", session)
                              Assert.Equal({3D, 15D}, {CDec(r("TRANSACTIONS_COUNT")), CDec(r("TOTAL_PROFIT"))})
+                             s.ToggleSwitch.Checked = True ' a range that ends the day before the session
+                             s.START_DATE.Value = DateTime.Now.AddDays(-2)
+                             s.END_DATE.Value = DateTime.Now.AddDays(-1)
+                             s.BTN_SEARCH.PerformClick()
+                             Assert.DoesNotContain(CStr(session), Column(s.DataGridResult, "SESSION_ID"))
                          End Sub)
         Finally
             Ui.Run(Sub() SessionViewModel.Instance.ResumeSession())
