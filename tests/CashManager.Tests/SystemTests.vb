@@ -366,6 +366,16 @@ Public Class SystemTests
         Assert.NotEqual(inRange, allTime)
     End Sub
 
+    <Fact>
+    Public Sub J10_DashboardWithoutRangeCountsTheLastDayOfTheMonth()
+        Dim lastDay = New DateTime(Date.Today.Year, Date.Today.Month, Date.DaysInMonth(Date.Today.Year, Date.Today.Month))
+        Dim expenses As New ExpenseViewModel()
+        expenses.LoadExpenses()
+        Dim before = New StatisticsViewModel().LoadStatistics().TotalExpenses
+        Assert.True(expenses.AddNewExpense(New ExpenseModel With {.ExpenseTypeCode = 1, .Amount = 33.5D, .Notes = "J10", .CreatedDate = lastDay.AddHours(12), .UpdatedDate = lastDay}).IsSuccess)
+        Assert.Equal(before + 33.5D, New StatisticsViewModel().LoadStatistics().TotalExpenses)
+    End Sub
+
     Private Shared Function Cards(main As frmMain) As Dictionary(Of String, StatisticCard)
         Return DirectCast(GetType(frmMain).GetField("currentCards", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(main), Dictionary(Of String, StatisticCard))
     End Function
