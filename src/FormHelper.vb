@@ -7,8 +7,7 @@ Module FormHelper
 
     ''' <summary>
     ''' Always sizes against the primary screen's working area. For example, a 1920x1040 area at 0.9
-    ''' gives 1728x936, placed at (96, 52). The offsets are measured from 0,0, not from
-    ''' WorkingArea.Left or Top.
+    ''' gives 1728x936, placed at (96, 52) from the working area's top-left corner.
     ''' </summary>
     Public Sub SetFormSizeAndCenter(form As Form, Optional widthPercentage As Double = 0.9, Optional heightPercentage As Double = 0.9)
         ' Get the current screen's work area (excluding the taskbar)
@@ -23,8 +22,8 @@ Module FormHelper
         form.Size = New Size(newWidth, newHeight)
 
         ' Center the form
-        Dim centerX As Integer = (screenWidth - newWidth) \ 2
-        Dim centerY As Integer = (screenHeight - newHeight) \ 2
+        Dim centerX As Integer = Screen.PrimaryScreen.WorkingArea.Left + (screenWidth - newWidth) \ 2
+        Dim centerY As Integer = Screen.PrimaryScreen.WorkingArea.Top + (screenHeight - newHeight) \ 2
         form.Location = New Point(centerX, centerY)
     End Sub
     ''' <summary>
