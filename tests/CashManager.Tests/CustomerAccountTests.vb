@@ -139,7 +139,7 @@ Public Class CustomerAccountTests
     Public Sub AccountsAreAddedAndFilteredByTypeAndName()
         Dim tag = Guid.NewGuid().ToString("N").Substring(0, 8)
         Dim type = NewAccountType("Wallets " & tag)
-        Dim answers As New List(Of String), ofType As Integer, byName As Integer
+        Dim answers As New List(Of String), ofType As Integer, byName As Integer, bracketed As Integer
         MainMenu.Open(Function() MainMenu.Main().BTN_ADD_ACCOUNT,
                       Sub(f)
                           Dim a = DirectCast(f, frmGetAccount)
@@ -153,10 +153,16 @@ Public Class CustomerAccountTests
                           ofType = a.DataGridResult.Rows.Count
                           a.TXT_SEARCH.Text = "Etisalat " & tag
                           byName = a.DataGridResult.Rows.Count
+                          a.TXT_ACCOUNT_NAME.Text = "Orange [" & tag & "]"
+                          a.COMBO_ACCOUNT_TYPE.SelectedValue = type.AccountTypeCode
+                          a.BTN_ADD.PerformClick()
+                          a.TXT_SEARCH.Text = "[" & tag & "]"
+                          bracketed = a.DataGridResult.Rows.Count
                       End Sub)
         Assert.Equal({"تمت إضافة الحساب بنجاح.", "تمت إضافة الحساب بنجاح.", "الحساب موجود بالفعل.", "يرجى إدخال جميع البيانات المطلوبة."}, answers)
         Assert.Equal(2, ofType)
         Assert.Equal(1, byName)
+        Assert.Equal(1, bracketed)
     End Sub
 
     <Fact>
