@@ -356,6 +356,7 @@ Public Class InvoiceTests
         Dim tag = Guid.NewGuid().ToString("N").Substring(0, 8)
         Dim p = MakeProduct(tag, 1D)
         Dim before = IO.Directory.GetFiles("/var/spool/cups-pdf/out").Length
+        Dim printed = IO.Directory.GetFiles("/var/spool/cups-pdf/out")
         Dim failures = Dialogs(Sub(f) DirectCast(f, frmPrintBarcodes).btnPrint.PerformClick())
         Ui.Run(Sub()
                    Dim uc = OpenTab(Of UC_PurchaseAndReturnInvoice)(1)
@@ -370,6 +371,24 @@ Public Class InvoiceTests
         Assert.Empty(failures)
         Assert.Equal("تم إرسال 2 ملصق للطباعة.", Ui.LastMessage())
         Assert.True(WaitForPdf(before))
+        ' Each label fits its page (drawn in the printer's pixels, not its hundredths of an inch): a grey rendering
+        ' of every new label-sized page (PGM: three header lines, then a byte a pixel) has bars, none in its last column or row.
+        Threading.Thread.Sleep(2000)
+        Dim labels = 0
+        For Each pdf In IO.Directory.GetFiles("/var/spool/cups-pdf/out").Except(printed)
+            Dim image = IO.Path.Combine(IO.Path.GetTempPath(), "printed-label-" & tag)
+            Dim render = Process.Start(New ProcessStartInfo("pdftoppm", "-r 72 -gray -singlefile """ & pdf & """ """ & image & """") With {.UseShellExecute = False})
+            render.WaitForExit()
+            If render.ExitCode <> 0 Then Continue For
+            Dim pixels = IO.File.ReadAllBytes(image & ".pgm")
+            Dim size = Text.Encoding.ASCII.GetString(pixels, 3, 10).Split(" "c, ChrW(10)).Take(2).Select(AddressOf Integer.Parse).ToArray()
+            If size.Max() > 200 Then Continue For
+            Dim start = pixels.Length - size(0) * size(1)
+            labels += 1
+            Assert.Contains(pixels.Skip(start), Function(b) b < 100)
+            Assert.DoesNotContain(pixels.Where(Function(b, i) i >= start AndAlso ((i - start) Mod size(0) = size(0) - 1 OrElse i >= pixels.Length - size(0))), Function(b) b < 100)
+        Next
+        Assert.True(labels > 0)
     End Sub
 
     <Fact>
