@@ -66,6 +66,21 @@ Public Class WhatsAppTests
         Next
     End Sub
 
+    <Fact>
+    Public Sub OpeningWhatsAppAgainKeepsTheOpenSessionAndReopensAClosedOne()
+        EnsureOpen()
+        Dim first = DirectCast(WhatsAppSession.DriverField.GetValue(Nothing), OpenQA.Selenium.IWebDriver)
+        Ui.Messages.Clear()
+        Ui.Run(Sub() MainMenu.Click(MainMenu.Main().BTN_WHATSAPP))
+        Assert.Equal("الواتس مفتوح فعلاً", Ui.LastMessage())
+        Assert.Same(first, WhatsAppSession.DriverField.GetValue(Nothing))
+        first.Close()
+        Ui.Run(Sub() MainMenu.Click(MainMenu.Main().BTN_WHATSAPP))
+        Dim reopened = DirectCast(WhatsAppSession.DriverField.GetValue(Nothing), OpenQA.Selenium.IWebDriver)
+        Assert.NotSame(first, reopened)
+        Assert.True(CBool(DirectCast(reopened, OpenQA.Selenium.IJavaScriptExecutor).ExecuteScript("return typeof WPP.chat.sendTextMessage === 'function'")))
+    End Sub
+
     <Theory>
     <InlineData("0101 234-5678", "+201012345678")>
     <InlineData("٠١٠١٢٣٤٥٦٧٨", "+201012345678")>
