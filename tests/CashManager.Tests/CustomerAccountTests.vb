@@ -5,6 +5,7 @@ Public Class CustomerAccountTests
     Public Sub CustomersAreAddedListedAndSearchedOnTheCustomerScreen()
         Dim tag = Guid.NewGuid().ToString("N").Substring(0, 8)
         Dim found As Integer, afterDuplicate As String = Nothing, afterEmpty As String = Nothing
+        Dim afterBadRatio As String = Nothing
         MainMenu.Open(Function() MainMenu.Main().BTN_ADD_CUSTOMER,
                       Sub(f)
                           Dim c = DirectCast(f, frmGetCustomer)
@@ -19,25 +20,35 @@ Public Class CustomerAccountTests
                           c.TXT_PHONE_NUMBER.Text = ""
                           c.BTN_ADD.PerformClick()
                           afterEmpty = Ui.LastMessage()
+                          c.TXT_PHONE_NUMBER.Text = "01012345678"
+                          c.TXT_DEFAULT_SELL_RATIO.Text = "abc"
+                          c.BTN_ADD.PerformClick()
+                          afterBadRatio = Ui.LastMessage()
                           c.TXT_SEARCH.Text = tag
                           found = c.DataGridResult.Rows.Count
                       End Sub)
         Assert.Equal("اسم العميل موجود بالفعل.", afterDuplicate)
         Assert.Equal("يرجى ملء جميع الحقول.", afterEmpty)
+        Assert.Equal("يرجى إدخال نسب رقمية صحيحة.", afterBadRatio)
         Assert.Equal(2, found)
     End Sub
 
     <Fact>
     Public Sub NonAdminsDoNotSeeTheCustomersMoney()
         Dim shown As Boolean() = Nothing, canUnmask As Boolean
+        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 8), searched As Boolean() = Nothing
+        NewCustomer("Hidden " & tag, "01077777777")
         MainMenu.Open(Function() MainMenu.Main().BTN_CUSTOMER,
                       Sub(f)
                           Dim c = DirectCast(f, frmGetCustomer)
                           shown = {"TOTAL_IN_COME", "TOTAL_OUT_COME", "BALANCE", "CUSTOMER_NAME"}.Select(Function(n) c.DataGridResult.Columns(n).Visible).ToArray()
                           canUnmask = c.ToggleSwitch.Enabled
+                          c.TXT_SEARCH.Text = tag
+                          searched = {"TOTAL_IN_COME", "TOTAL_OUT_COME", "BALANCE", "CUSTOMER_CODE", "CUSTOMER_NAME"}.Select(Function(n) c.DataGridResult.Columns(n).Visible).ToArray()
                       End Sub, admin:=False)
         Assert.Equal({False, False, False, True}, shown)
         Assert.False(canUnmask)
+        Assert.Equal({False, False, False, False, True}, searched)
     End Sub
 
     ''' <summary>A customer made through the program's view model, with its code.</summary>
