@@ -288,6 +288,9 @@ Public Class CashTransactionTests
                    Dim change As New frmChange()
                    change.Show()
                    change.SetRemainingAmount(100)
+                   change.TXT_OUT_200.Text = "12345678"
+                   Assert.Equal(Color.Red, change.lblRemaining.ForeColor)
+                   change.TXT_OUT_200.Text = "1.5"
                    change.TXT_OUT_50.Text = "1"
                    change.btnOK.PerformClick()
                    Assert.Equal("يجب إدخال الفئات بشكل صحيح بحيث يساوي المبلغ المتبقي.", Ui.LastMessage())
@@ -337,6 +340,29 @@ Public Class CashTransactionTests
                    history.ShowDialog()
                End Sub)
         Assert.Equal("إضافة 400.00,تعديل 450.00,حذف 450.00", String.Join(",", trail.Select("", "ID").Select(Function(r) r("ACTION_TYPE_NAME") & " " & r("AMOUNT"))))
+    End Sub
+
+    <Fact>
+    Public Sub EditingAnotherRowShowsOnlyItsOwnBanknotes()
+        Dim cash = NewAccount(True), customer = NewCustomer()
+        Dim shown As New List(Of String)
+        Ui.Run(Sub()
+                   Dim screen = OpenScreen()
+                   For Each notes In {"3", ""}
+                       screen.chkIgnoreDenominations.Checked = notes <> ""
+                       screen.COMBO_CUSTOMER.SelectedValue = customer
+                       PickAccount(screen.COMBO_ACCOUNT, cash)
+                       screen.TXT_AMOUNT.Text = If(notes = "", "100", "600")
+                       screen.TXT_IN_200.Text = notes
+                       Save(screen.BTN_IN_COME)
+                   Next
+                   For Each saved In Rows(screen, customer)
+                       Dim row = screen.DataGridResult.Rows.Cast(Of DataGridViewRow)().First(Function(r) CInt(r.Cells("ID").Value) = CInt(saved("ID")))
+                       Invoke(screen, "DataGridResult_CellDoubleClick", New DataGridViewCellEventArgs(0, row.Index))
+                       shown.Add(screen.TXT_IN_200.Text)
+                   Next
+               End Sub)
+        Assert.Equal({"3", "0"}, shown)
     End Sub
     ''' <summary>The messages the WhatsApp Web stand-in recorded after the first skip ones, as JSON.</summary>
     Private Shared Function WhatsAppSent(skip As Integer) As String
@@ -481,6 +507,31 @@ Public Class CashTransactionTests
                    Assert.StartsWith(screen.COMBO_CUSTOMER.Text, shown)
                End Sub)
         Assert.EndsWith(" 300.00 120.00 2 180.00", shown)
+    End Sub
+
+    <Fact>
+    Public Sub CustomerDashboardLabelsTheBalanceItShows()
+        Dim cash = NewAccount(True), customer = NewCustomer()
+        Dim shown As String = Nothing
+        Ui.Run(Sub()
+                   Dim screen = OpenScreen()
+                   For Each amount In {"300", "120"}
+                       screen.COMBO_CUSTOMER.SelectedValue = customer
+                       PickAccount(screen.COMBO_ACCOUNT, cash)
+                       screen.TXT_AMOUNT.Text = amount
+                       If amount = "300" Then screen.DATE_TIME.Value = DateTime.Now.AddDays(-1)
+                       Save(If(amount = "300", screen.BTN_IN_COME, screen.BTN_OUT_COME))
+                   Next
+                   screen.COMBO_CUSTOMER.SelectedValue = customer
+                   Invoke(screen, "COMBO_CUSTOMER_SelectionChangeCommitted")
+                   Ui.OnDialog = Sub(f)
+                                     Dim d = DirectCast(f, frmCustomerDashboard)
+                                     shown = d.TXT_Balance.Text & " " & d.LAB_CURRENT_BALANCE_CUSTOMER.Text
+                                     f.Close()
+                                 End Sub
+                   screen.BTN_INFO.PerformClick()
+               End Sub)
+        Assert.Equal("180.00 الرصيد ( له )", shown)
     End Sub
 
     <Fact>
