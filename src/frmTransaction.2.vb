@@ -342,7 +342,11 @@ Partial Public Class frmTransaction
                 ' The table must be built before the export, which uses it. Both steps run only
                 ' for new transactions.
                 dtDenoms = BuildFixedDenominationTable(inDenoms, outDenoms)
-                ExportAndSendTransactionReport(result, model)
+                Try
+                    ExportAndSendTransactionReport(result, model)
+                Catch ex As Exception
+                    MessageHelper.ShowError(ex.Message, "خطأ")
+                End Try
             End If
 
             newGetAmont -= model.ProfitAmount
