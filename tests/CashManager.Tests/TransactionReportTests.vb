@@ -132,6 +132,8 @@ Public Class TransactionReportTests
                                            q.START_DATE.Value = DateTime.Now.AddDays(-3)
                                            q.END_DATE.Value = DateTime.Now.AddDays(-2)
                                        End Sub))
+                   Threading.Thread.Sleep(1000) ' transactions are stamped to the second
+                   Assert.Equal({l.Ids(0), l.Ids(1)}, search(Sub() q.COMBO_CUSTOMER.SelectedValue = l.CustomerA)) ' the clean turned the date filter off
                    q.Close()
                End Sub)
     End Sub
@@ -215,6 +217,25 @@ Public Class TransactionReportTests
         Dim p = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("pdftotext", """" & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
         Dim text = p.StandardOutput.ReadToEnd()
         Assert.Contains(l.Name("CustA"), text)
+        Assert.Contains("note " & l.Tag & " 200", text)
+        Assert.DoesNotContain(l.Name("CustB"), text)
+        ' Searched without a customer, then the customer chosen: the statement holds only that customer's rows.
+        q = OpenQuery()
+        Dim shown = Ui.Messages.Count
+        Ui.Run(Sub()
+                   q.BTN_SEARCH.PerformClick()
+                   q.COMBO_CUSTOMER.SelectedValue = l.CustomerA
+                   q.BTN_SEND_WHATSAPP.PerformClick()
+                   For i = 1 To 300
+                       If Ui.Messages.Count > shown Then Exit For
+                       Ui.Pump(100)
+                   Next
+                   q.Close()
+               End Sub)
+        Assert.Equal("تم ارسال الملف بنجاح", Ui.LastMessage())
+        file = DirectCast(DirectCast(driver.GetValue(Nothing), OpenQA.Selenium.IJavaScriptExecutor).ExecuteScript("return WPP.sent()"), IEnumerable(Of Object)).Cast(Of IDictionary(Of String, Object)).Last()
+        p = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("pdftotext", """" & Path.Combine(Application.StartupPath, "pdf", CStr(file("fileName"))) & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        text = p.StandardOutput.ReadToEnd()
         Assert.Contains("note " & l.Tag & " 200", text)
         Assert.DoesNotContain(l.Name("CustB"), text)
     End Sub
