@@ -612,8 +612,41 @@ Public Class CashTransactionTests
                    lite.TXT_AMOUNT_OUT.Text = "300"
                    lite.BTN_SAVE_TRANSACTION_BOTH.PerformClick()
                    Dim saved = DirectCast(lite.DataGridResult.DataSource, DataTable).Select("CUSTOMER_CODE = " & customer, "ID")
+                   lite.BTN_REST.PerformClick()
+                   Settings.ActiveAutoSearchTransactionCustomer = True ' opening a row for editing doesn't search again
+                   Invoke(lite, "DataGridResult_CellDoubleClick", New DataGridViewCellEventArgs(0, lite.DataGridResult.Rows.Cast(Of DataGridViewRow)().First(Function(r) CInt(r.Cells("CUSTOMER_CODE").Value) = customer).Index))
+                   Assert.True(lite.BTN_UPDATE.Visible)
                    lite.Close()
                    Assert.Equal($"/{wallet}/300.00/5.00,{cash}//300.00/0.00", String.Join(",", saved.Select(Function(r) $"{r("ACCOUNT_IN_CODE")}/{r("ACCOUNT_OUT_CODE")}/{r("AMOUNT")}/{r("ACCOUNT_OUT_FEE")}")))
                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub LiteScreenReceiptsCarryEachEntrysAmountAndPrintWithBanknotes()
+        Dim cash = NewAccount(True), wallet = NewAccount(False), customer = NewCustomer()
+        Dim shown = Ui.Messages.Count, sent As String = Nothing
+        Settings.AutoSendReceiptToWhatsApp = True
+        Settings.WhatsAppReceiptSendType = 0
+        Settings.AutoPrintTransaction = True
+        Settings.PrinterReceiptName = "PDF"
+        Settings.CHK_TRANSACTION_DENOMINATIONS_VISIBLE = True
+        Ui.Run(Sub()
+                   Dim before = WhatsAppSent(0).Split({"""chatId"""}, StringSplitOptions.None).Length - 1
+                   Ui.LogInAsAdmin()
+                   Dim lite As New frmTransactionLite()
+                   lite.Show()
+                   lite.COMBO_CUSTOMER.SelectedValue = customer
+                   lite.COMBO_ACCOUNT.SelectedValue = cash
+                   lite.COMBO_ACCOUNT_FROM_OUT.SelectedValue = wallet
+                   lite.TXT_AMOUNT_IN.Text = "1000"
+                   lite.TXT_AMOUNT_OUT.Text = "950"
+                   lite.BTN_SAVE_TRANSACTION_BOTH.PerformClick()
+                   lite.Close()
+                   sent = WhatsAppSent(before)
+               End Sub)
+        Assert.DoesNotContain(Ui.Messages.Skip(shown), Function(m) m.StartsWith("حدث خطأ أثناء الطباعة"))
+        Assert.Contains("المبلغ: 950 ج.م", sent)
+        ' The transfer's cash profit of 50 would count in every cash account's balance later on.
+        Assert.True(New CustomerViewModel().DeleteCustomer(customer))
     End Sub
 End Class
