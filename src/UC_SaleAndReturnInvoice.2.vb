@@ -220,8 +220,10 @@ Partial Public Class UC_SaleAndReturnInvoice
             Dim remaining = stockQty - usedQty
             If remaining >= requiredQty Then
                 ' The name comes from a reverse lookup on the store code. A code missing from
-                ' storeDataDict yields Nothing as the name.
-                name = storeDataDict.FirstOrDefault(Function(sd) sd.Value.StoreCode = stockStoreCode).Key
+                ' storeDataDict is skipped.
+                Dim foundName As String = storeDataDict.FirstOrDefault(Function(sd) sd.Value.StoreCode = stockStoreCode).Key
+                If foundName Is Nothing Then Continue For
+                name = foundName
                 code = stockStoreCode
                 Return True
             End If
@@ -287,6 +289,7 @@ Partial Public Class UC_SaleAndReturnInvoice
     Private Sub RecalculateTotals()
         If isUpdating Then Exit Sub
         isUpdating = True
+        Try
 
         ' Calculate the total before discount
         Dim totalBeforeDiscount As Decimal = DataGridResult.Rows.Cast(Of DataGridViewRow)().
@@ -324,7 +327,9 @@ Partial Public Class UC_SaleAndReturnInvoice
         ' Calculate the remaining amount
         TXT_REMAINING_AMOUNT.Text = (totalAfterDiscount - paid).ToString("F2")
 
-        isUpdating = False
+        Finally
+            isUpdating = False
+        End Try
     End Sub
     Private Sub TXT_DISCOUNT_PERCENTAGE_TextChanged(sender As Object, e As EventArgs) Handles TXT_DISCOUNT_PERCENTAGE.TextChanged
         RecalculateTotals()
