@@ -197,9 +197,10 @@ Partial Public Class frmSalesInvoice
             Dim remaining = availableQty - usedQty
             If remaining >= requiredQty Then
 
-                ' Looks the store name up by code. If the store is missing from storeDataDict, the
-                ' name is Nothing.
-                name = storeDataDict.FirstOrDefault(Function(x) x.Value.StoreCode = storeCode).Key
+                ' Looks the store name up by code. A store missing from storeDataDict is skipped.
+                Dim foundName As String = storeDataDict.FirstOrDefault(Function(x) x.Value.StoreCode = storeCode).Key
+                If foundName Is Nothing Then Continue For
+                name = foundName
                 code = storeCode
                 Return True
             End If
@@ -269,6 +270,7 @@ Partial Public Class frmSalesInvoice
         ' stops that re-entry.
         If isUpdating Then Return
         isUpdating = True
+        Try
 
         Dim total As Decimal = (From r As DataGridViewRow In DataGridResult.Rows
                                 Where Not r.IsNewRow
@@ -302,7 +304,9 @@ Partial Public Class frmSalesInvoice
 
         TXT_REMAINING_AMOUNT.Text = (totalAfterDiscount - paidAmount).ToString("F2")
 
-        isUpdating = False
+        Finally
+            isUpdating = False
+        End Try
     End Sub
 
     Private Sub TXT_DISCOUNT_PERCENTAGE_TextChanged(sender As Object, e As EventArgs) Handles TXT_DISCOUNT_PERCENTAGE.TextChanged
