@@ -209,6 +209,7 @@ Public Class UC_PurchaseAndReturnInvoice
         ' here.
         If isUpdating Then Return
         isUpdating = True
+        Try
 
         ' Calculate total before discount
         Dim totalBeforeDiscount As Decimal = DataGridResult.Rows.Cast(Of DataGridViewRow)() _
@@ -244,7 +245,9 @@ Public Class UC_PurchaseAndReturnInvoice
         ' Calculate remaining amount
         TXT_REMAINING_AMOUNT.Text = (totalAfterDiscount - paid).ToString("F2")
 
-        isUpdating = False
+        Finally
+            isUpdating = False
+        End Try
     End Sub
 
     Private Sub TXT_DISCOUNT_PERCENTAGE_TextChanged(sender As Object, e As EventArgs) Handles TXT_DISCOUNT_PERCENTAGE.TextChanged
@@ -325,10 +328,10 @@ Public Class UC_PurchaseAndReturnInvoice
                 Dim qty As Double = Val(row.Cells("QUANTITY").Value)
                 Dim price As Double = Val(row.Cells("BUY_PRICE").Value)
                 Dim discount As Double = Val(row.Cells("DISCOUNT").Value)
-                ' A row whose unit or store cell is empty throws here, and the empty Catch leaves
-                ' that row's totals as they were.
-                Dim unitName = row.Cells("UNIT_NAME").Value.ToString()
-                Dim storeName = row.Cells("STORE_NAME").Value.ToString()
+                ' An empty unit or store cell reads as an empty name, so the unit counts as base
+                ' quantity 1.
+                Dim unitName = Convert.ToString(row.Cells("UNIT_NAME").Value)
+                Dim storeName = Convert.ToString(row.Cells("STORE_NAME").Value)
                 Dim baseQty As Decimal = If(unitDataDict.ContainsKey(unitName), unitDataDict(unitName).BaseQuantity, 1D)
                 ' Line discount is per unit. Price 10, discount 1, quantity 3 and base quantity 12
                 ' give a final unit price of 9 and a total of 324.
@@ -339,7 +342,8 @@ Public Class UC_PurchaseAndReturnInvoice
                 row.Cells("TOTAL").Value = total
 
                 RecalculateTotals()
-            Catch
+            Catch ex As Exception
+                MessageHelper.ShowError("خطأ أثناء حساب الصف: " & ex.Message, "خطأ")
             End Try
         End If
     End Sub
@@ -533,13 +537,13 @@ Public Class UC_PurchaseAndReturnInvoice
     Private Sub BTN_NEXT_Click(sender As Object, e As EventArgs) Handles BTN_NEXT.Click
         ' Navigation is relative to the id in the search box, which ResetNewInvoiceId and
         ' LoadInvoice keep in step.
-        Dim nextId As Integer? = viewModel.GetNextInvoiceIdAfter(TXT_SEARCH_INVOICE_ID.Text)
+        Dim nextId As Integer? = viewModel.GetNextInvoiceIdAfter(CInt(Val(TXT_SEARCH_INVOICE_ID.Text)))
         If nextId.HasValue Then
             TryLoadInvoiceById(nextId.Value)
         End If
     End Sub
     Private Sub BTN_PREV_Click(sender As Object, e As EventArgs) Handles BTN_PREV.Click
-        Dim prevId As Integer? = viewModel.GetPreviousInvoiceIdBefore(TXT_SEARCH_INVOICE_ID.Text)
+        Dim prevId As Integer? = viewModel.GetPreviousInvoiceIdBefore(CInt(Val(TXT_SEARCH_INVOICE_ID.Text)))
         If prevId.HasValue Then
             TryLoadInvoiceById(prevId.Value)
         End If
@@ -596,6 +600,7 @@ Public Class UC_PurchaseAndReturnInvoice
         TXT_INVOICE_ID.Text = header.INVOICE_ID.ToString()
         DATE_CREATED_AT.Value = header.CREATED_AT
         COMBO_SUPPLIER_CODE.SelectedValue = header.PARTY_CODE
+        RefreshSupplierBalance()
         COMBO_ACCOUNT.SelectedValue = header.ACCOUNT_CODE
         COMBO_PAYMENT_TYPE_CODE.SelectedValue = header.PAYMENT_TYPE_CODE
         TXT_NOTES.Text = header.NOTES
@@ -633,6 +638,7 @@ Public Class UC_PurchaseAndReturnInvoice
     Private Sub RefreshSupplierBalance()
         If isCustomerBalanceLoading Then Return
         isCustomerBalanceLoading = True
+        Try
 
         ' With no selection, a zero balance is shown and the payment type is unlocked.
         If COMBO_SUPPLIER_CODE.SelectedIndex = -1 OrElse COMBO_SUPPLIER_CODE.SelectedValue Is Nothing Then
@@ -661,6 +667,9 @@ Public Class UC_PurchaseAndReturnInvoice
             ApplyCustomerPaymentLock(isExternal)
             isCustomerBalanceLoading = False
         End If
+        Finally
+            isCustomerBalanceLoading = False
+        End Try
     End Sub
 
     Private Sub SetBalanceDisplay(balance As Decimal)
@@ -734,12 +743,13 @@ Public Class UC_PurchaseAndReturnInvoice
 
         Dim productCode As Integer = Convert.ToInt32(selectedRow.Cells("PRODUCT_CODE").Value)
 
-        Dim frm As New frmPreviousPrices()
+        Using frm As New frmPreviousPrices()
 
-        frm.LoadData(productCode)
+            frm.LoadData(productCode)
 
-        ' Show the form
-        frm.ShowDialog()
+            ' Show the form
+            frm.ShowDialog()
+        End Using
     End Sub
 
     Private Sub BTN_GET_PRODUCT_Click(sender As Object, e As EventArgs) Handles BTN_GET_PRODUCT.Click
