@@ -157,6 +157,8 @@ Public Class InvoiceTests
         Dim plan = New InstallmentViewModel().GetPlan(planId)
         Assert.Equal(20D, plan.Field(Of Decimal)("PAID_AMOUNT"))
         Assert.True(CBool(New InstallmentViewModel().GetInstallments(planId).Rows(0)("IS_PAID")))
+        ' The instalment is credited to the plan's customer, not the walk-in one.
+        Assert.Equal(10D, New CustomerTransactionViewModel().GetCustomerBalance(customer))
     End Sub
 
     <Fact>
@@ -283,6 +285,8 @@ Public Class InvoiceTests
                    Dim uc = OpenTab(Of UC_SaleAndReturnInvoice)(0)
                    uc.TXT_SEARCH_BARCODE.Text = a.BARCODE
                    Press(uc, "TXT_SEARCH_BARCODE_KeyDown", Keys.Enter)
+                   ' A plain P is a letter for the focused box; the picker opens only on Ctrl+P or F1.
+                   Assert.False(CBool(GetType(UC_SaleAndReturnInvoice).GetMethod("ProcessCmdKey", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(uc, {New Message(), Keys.P})))
                    Raise(uc, "BTN_GET_PRODUCT_Click", EventArgs.Empty)
                    Assert.Equal({a.PRODUCT_NAME, b.PRODUCT_NAME}, uc.DataGridResult.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("PRODUCT_NAME").Value)).ToArray())
                    uc.DataGridResult.Rows(0).Cells("QUANTITY").Value = 5D
