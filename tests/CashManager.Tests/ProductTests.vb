@@ -31,7 +31,7 @@ Public Class ProductTests
 
     <Fact>
     Public Sub RefusesADuplicateBarcodeAndAProductWithoutAName()
-        Dim taken = Screens.NewProduct(0)
+        Dim taken = Screens.NewProduct(0), other = Screens.NewProduct(0), updated As String = Nothing
         Dim messages As New List(Of String)
         Screens.FromProductsMain(Function(m) m.BTN_PRODUCTS,
                                  Sub(f)
@@ -44,8 +44,13 @@ Public Class ProductTests
                                      p.TXT_PRODUCT_NAME.Text = " "
                                      p.BTN_SAVE.PerformClick()
                                      messages.Add(Ui.LastMessage())
+                                     Screens.DoubleClick(p.DataGridResult, "PRODUCT_NAME", other.PRODUCT_NAME)
+                                     p.TXT_BARCODE.Text = taken.BARCODE
+                                     p.BTN_UPDATE.PerformClick()
+                                     updated = Ui.LastMessage()
                                  End Sub)
         Assert.Equal({"الباركود موجود بالفعل، من فضلك أدخل باركود مختلف.", "خطأ أثناء الإضافة: اسم المنتج مطلوب"}, messages)
+        Assert.Equal("الباركود موجود بالفعل، من فضلك أدخل باركود مختلف.", updated)
     End Sub
 
     <Fact>
@@ -155,7 +160,8 @@ Public Class ProductTests
     Public Sub TransfersStockBetweenStoresOnlyWhenTheSourceHoldsEnough()
         Dim product = Screens.NewProduct(5)
         Dim target = Screens.NewStore()
-        Dim messages As New List(Of String)
+        Dim messages As New List(Of String), dozen = Screens.Unique("دستة")
+        DatabaseManager.ExecuteNonQuery("INSERT INTO PRODUCT_UNITS (UNIT_NAME, BASE_QUANTITY) VALUES (@n, 12)", DatabaseManager.CreateParam("@n", dozen))
         Screens.FromProductsMain(Function(m) m.BTN_PRODUCT_TRANSACTIONS,
                                  Sub(f)
                                      Dim t = DirectCast(f, frmProductTransactions)
@@ -172,9 +178,18 @@ Public Class ProductTests
                                      messages.Add(Ui.LastMessage())
                                      t.TXT_QUANTITY.Text = "3"
                                      t.BTN_ADD.PerformClick()
+                                     ' One dozen is 12 pieces, more than the 2 left.
+                                     Screens.Choose(t.COMBO_PRODUCT_CODE, product.PRODUCT_CODE)
+                                     Screens.Choose(t.COMBO_STORE_CODE, 1)
+                                     Screens.Choose(t.COMBO_STORE_CODE_TO, target.StoreCode)
+                                     t.COMBO_UNIT_CODE.SelectedIndex = t.COMBO_UNIT_CODE.FindStringExact(dozen)
+                                     t.TXT_QUANTITY.Text = "1"
+                                     t.BTN_ADD.PerformClick()
+                                     messages.Add(Ui.LastMessage())
                                  End Sub)
         Assert.Equal("لا يمكن تحويل المنتج إلى نفس المخزن.", messages(0))
         Assert.Equal($"رصيد المنتج في المخزن غير كافٍ.{vbCrLf}الكمية المتاحة: 5.000", messages(1))
+        Assert.Equal($"رصيد المنتج في المخزن غير كافٍ.{vbCrLf}الكمية المتاحة: 2.000", messages(2))
         Dim stock = New ProductViewModel().GetAvailableStockByStores(product.PRODUCT_CODE)
         Assert.Equal(2D, stock(1))
         Assert.Equal(3D, stock(target.StoreCode))
