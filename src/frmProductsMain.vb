@@ -54,7 +54,11 @@ Public Class frmProductsMain
             Return
         End Try
 
+        Dim oldCards = FlowLayoutPanel1.Controls.Cast(Of Control)().ToList()
         FlowLayoutPanel1.Controls.Clear()
+        For Each oldCard In oldCards
+            oldCard.Dispose()
+        Next
         currentCards.Clear()
         currentCards("TotalProfit") = New StatisticCard(AppIcons.Profits, "إجمالي الربح", stats.TotalProfit, AppColors.GreenLight)
         currentCards("TotalLoss") = New StatisticCard(AppIcons.Decrease, "إجمالي الخسارة", stats.TotalLoss, AppColors.RedLight)
