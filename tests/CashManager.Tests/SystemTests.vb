@@ -382,7 +382,7 @@ Public Class SystemTests
 
     <Fact>
     Public Sub J10a_EachDashboardCardOpensItsScreen()
-        Dim opened As New List(Of String)
+        Dim opened As New List(Of String), editable As Boolean
         Try
             Ui.Run(Sub()
                        ' An account type gets its own card once an account of it holds money.
@@ -396,11 +396,14 @@ Public Class SystemTests
                        main.BTN_VIEW.PerformClick()
                        Ui.OnDialog = Sub(f)
                                          opened.Add(f.GetType().Name)
+                                         If TypeOf f Is frmGetAccount Then editable = DirectCast(f, frmGetAccount).PANAL_ADD.Visible
                                          f.Close()
                                      End Sub
                        For Each key In {"NetBalance", "TotalPositiveCustomerBalance", "TotalNegativeCustomerBalance", "TotalProfit", "TotalExpenses", "TotalGard"}
                            ClickOn(Cards(main)(key).LAB_VALUE)
                        Next
+                       ' As the transaction screen's account picker leaves it.
+                       Mcontrol.TEMP_GET_ACCOUNT = 1
                        ClickOn(main.FlowLayoutPanel1.Controls.OfType(Of StatisticCard)().First(Function(c) c.Title = accountType.AccountTypeName))
                        Ui.OnDialog = Nothing
                        CloseMain(main)
@@ -409,6 +412,7 @@ Public Class SystemTests
             Ui.OnDialog = Nothing
         End Try
         Assert.Equal({"frmGetAccount", "frmGetCustomer", "frmGetCustomer", "frmCustomerProfit", "frmExpenseQuary", "frmAccountTypeQuary", "frmGetAccount"}, opened)
+        Assert.True(editable)
     End Sub
 
     <Fact>
