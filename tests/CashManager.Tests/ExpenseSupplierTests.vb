@@ -119,6 +119,11 @@ Public Class ExpenseSupplierTests
                           q.END_DATE.Value = New Date(2026, 1, 4)
                           q.BTN_SEARCH.PerformClick()
                           Assert.Equal(0, q.DataGridResult.Rows.Count)
+                          ' Clean drops the date range too, so the next search finds the lines of any day.
+                          q.BTN_CLEAN.PerformClick()
+                          q.COMBO_EXPENSE_TYPE.SelectedValue = type
+                          q.BTN_SEARCH.PerformClick()
+                          Assert.Equal(1, q.DataGridResult.Rows.Count)
                       End Sub)
     End Sub
 
