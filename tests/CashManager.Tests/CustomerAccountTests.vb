@@ -188,6 +188,10 @@ Public Class CustomerAccountTests
                           a.TXT_MONTHLY_LIMIT.Text = "150000"
                           a.TXT_NOTES.Text = "edited"
                           a.CHK_IS_CASH_ACCOUNT.Checked = True
+                          ' A refused update keeps the screen in edit mode with the user's edits.
+                          a.TXT_ACCOUNT_NAME.Text = ""
+                          a.BTN_UPDATE.PerformClick()
+                          a.TXT_ACCOUNT_NAME.Text = name
                           a.BTN_UPDATE.PerformClick()
                           row = DirectCast(MainMenu.RowOf(a.DataGridResult, "ACCOUNT_NAME", name).DataBoundItem, DataRowView).Row
                       End Sub)
