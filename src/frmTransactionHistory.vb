@@ -175,6 +175,7 @@ Public Class frmTransactionHistory
         TXT_TRANSACTION_ID.Clear()
         START_DATE.Value = DateTime.Now
         END_DATE.Value = DateTime.Now
+        ToggleSwitch.Checked = False
         ToggleSwitchEnableDate(False)
     End Sub
     Private Sub BTN_CLEAN_Click(sender As Object, e As EventArgs) Handles BTN_CLEAN.Click
