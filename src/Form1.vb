@@ -107,14 +107,14 @@ Public Class Form1
         ' Starts adb from a fixed install path and waits for it to exit. The exit code is not
         ' checked, so a failed command returns normally and the next step runs anyway.
         Using proc As New Process()
-        proc.StartInfo.FileName = "C:\platform-tools\adb.exe"
-        proc.StartInfo.Arguments = command
-        proc.StartInfo.UseShellExecute = False
-        proc.StartInfo.RedirectStandardOutput = True
-        proc.StartInfo.CreateNoWindow = True
-        proc.Start()
-        proc.StandardOutput.ReadToEnd()
-        proc.WaitForExit()
+            proc.StartInfo.FileName = "C:\platform-tools\adb.exe"
+            proc.StartInfo.Arguments = command
+            proc.StartInfo.UseShellExecute = False
+            proc.StartInfo.RedirectStandardOutput = True
+            proc.StartInfo.CreateNoWindow = True
+            proc.Start()
+            proc.StandardOutput.ReadToEnd()
+            proc.WaitForExit()
         End Using
     End Sub
 
@@ -198,24 +198,24 @@ Public Class Form1
         ' حاول تحصل على أبعاد الشاشة من ADB (إختياري)
         Try
             Using proc As New Process()
-            ' This call runs adb from PATH, unlike RunAdbCommand's fixed path. If adb is not
-            ' found, the catch keeps the 1080x1920 defaults.
-            proc.StartInfo.FileName = "adb"
-            proc.StartInfo.Arguments = "shell wm size"
-            proc.StartInfo.RedirectStandardOutput = True
-            proc.StartInfo.UseShellExecute = False
-            proc.StartInfo.CreateNoWindow = True
-            proc.Start()
-            Dim output As String = proc.StandardOutput.ReadToEnd()
-            proc.WaitForExit()
+                ' This call runs adb from PATH, unlike RunAdbCommand's fixed path. If adb is not
+                ' found, the catch keeps the 1080x1920 defaults.
+                proc.StartInfo.FileName = "adb"
+                proc.StartInfo.Arguments = "shell wm size"
+                proc.StartInfo.RedirectStandardOutput = True
+                proc.StartInfo.UseShellExecute = False
+                proc.StartInfo.CreateNoWindow = True
+                proc.Start()
+                Dim output As String = proc.StandardOutput.ReadToEnd()
+                proc.WaitForExit()
 
-            ' Only the Physical size line is read, so an Override size from wm size is ignored.
-            ' Output that does not match keeps the defaults.
-            Dim match As System.Text.RegularExpressions.Match = System.Text.RegularExpressions.Regex.Match(output, "Physical size:\s*(\d+)x(\d+)")
-            If match.Success Then
-                screenWidth = Integer.Parse(match.Groups(1).Value)
-                screenHeight = Integer.Parse(match.Groups(2).Value)
-            End If
+                ' Only the Physical size line is read, so an Override size from wm size is ignored.
+                ' Output that does not match keeps the defaults.
+                Dim match As System.Text.RegularExpressions.Match = System.Text.RegularExpressions.Regex.Match(output, "Physical size:\s*(\d+)x(\d+)")
+                If match.Success Then
+                    screenWidth = Integer.Parse(match.Groups(1).Value)
+                    screenHeight = Integer.Parse(match.Groups(2).Value)
+                End If
             End Using
         Catch ex As Exception
             ' لو فشل، استخدم القيم الافتراضية

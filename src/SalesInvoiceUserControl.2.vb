@@ -309,31 +309,31 @@ Partial Public Class SalesInvoiceUserControl
         If isUpdating Then Exit Sub
         isUpdating = True
         Try
-        Dim totalBeforeDiscount = CDec(DataGridResult.Rows.Cast(Of DataGridViewRow).
-            Where(Function(r) Not r.IsNewRow).
-            Sum(Function(r) Val(r.Cells("TOTAL").Value)))
-        TXT_TOTAL_BEFORE_DISCOUNT.Text = totalBeforeDiscount.ToString("F2")
-        Dim discountPercent As Double = Val(TXT_DISCOUNT_PERCENTAGE.Text)
-        ' For example, a total of 1000 with 10% gives a discount of 100, a total after discount of
-        ' 900, and 0 remaining when paid in full.
-        Dim discountValue As Double = CType(totalBeforeDiscount, Double) * discountPercent / 100.0
-        ' While the user is typing a discount amount, the box is not overwritten. Otherwise the
-        ' caret and the typed value would be replaced on every keystroke.
-        If Not TXT_DISCOUNT_AMOUNT.Focused Then
-            TXT_DISCOUNT_AMOUNT.Text = discountValue.ToString("F2")
-        End If
-        Dim totalAfter As Double = CType(totalBeforeDiscount, Double) - discountValue
-        TXT_TOTAL_AFTER_DISCOUNT.Text = totalAfter.ToString("F2")
-        Dim paidAmount As Decimal
-        ' The first payment type is treated as paid in full: the paid amount follows the total.
-        ' Any other type keeps the amount the user typed.
-        If COMBO_PAYMENT_TYPE_CODE.SelectedIndex = 0 Then
-            paidAmount = CDec(totalAfter)
-            TXT_PAID_AMOUNT.Text = paidAmount.ToString("F2")
-        Else
-            paidAmount = CDec(Val(TXT_PAID_AMOUNT.Text))
-        End If
-        TXT_REMAINING_AMOUNT.Text = (totalAfter - paidAmount).ToString("F2")
+            Dim totalBeforeDiscount = CDec(DataGridResult.Rows.Cast(Of DataGridViewRow).
+                Where(Function(r) Not r.IsNewRow).
+                Sum(Function(r) Val(r.Cells("TOTAL").Value)))
+            TXT_TOTAL_BEFORE_DISCOUNT.Text = totalBeforeDiscount.ToString("F2")
+            Dim discountPercent As Double = Val(TXT_DISCOUNT_PERCENTAGE.Text)
+            ' For example, a total of 1000 with 10% gives a discount of 100, a total after discount of
+            ' 900, and 0 remaining when paid in full.
+            Dim discountValue As Double = CType(totalBeforeDiscount, Double) * discountPercent / 100.0
+            ' While the user is typing a discount amount, the box is not overwritten. Otherwise the
+            ' caret and the typed value would be replaced on every keystroke.
+            If Not TXT_DISCOUNT_AMOUNT.Focused Then
+                TXT_DISCOUNT_AMOUNT.Text = discountValue.ToString("F2")
+            End If
+            Dim totalAfter As Double = CType(totalBeforeDiscount, Double) - discountValue
+            TXT_TOTAL_AFTER_DISCOUNT.Text = totalAfter.ToString("F2")
+            Dim paidAmount As Decimal
+            ' The first payment type is treated as paid in full: the paid amount follows the total.
+            ' Any other type keeps the amount the user typed.
+            If COMBO_PAYMENT_TYPE_CODE.SelectedIndex = 0 Then
+                paidAmount = CDec(totalAfter)
+                TXT_PAID_AMOUNT.Text = paidAmount.ToString("F2")
+            Else
+                paidAmount = CDec(Val(TXT_PAID_AMOUNT.Text))
+            End If
+            TXT_REMAINING_AMOUNT.Text = (totalAfter - paidAmount).ToString("F2")
         Finally
             isUpdating = False
         End Try

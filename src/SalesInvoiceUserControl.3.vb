@@ -338,32 +338,32 @@ Partial Public Class SalesInvoiceUserControl
         isCustomerBalanceLoading = True
         Try
 
-        ' With no customer, the balance shows 0 and payment is unlocked.
-        If COMBO_CUSTOMER_CODE.SelectedIndex = -1 OrElse COMBO_CUSTOMER_CODE.SelectedValue Is Nothing Then
-            SetBalanceDisplay(0)
-            ApplyCustomerPaymentLock(False)
-            isCustomerBalanceLoading = False
-            Return
-        End If
+            ' With no customer, the balance shows 0 and payment is unlocked.
+            If COMBO_CUSTOMER_CODE.SelectedIndex = -1 OrElse COMBO_CUSTOMER_CODE.SelectedValue Is Nothing Then
+                SetBalanceDisplay(0)
+                ApplyCustomerPaymentLock(False)
+                isCustomerBalanceLoading = False
+                Return
+            End If
 
-        Dim selectedRowView As DataRowView = TryCast(COMBO_CUSTOMER_CODE.SelectedItem, DataRowView)
-        Dim isExternal As Boolean = False
+            Dim selectedRowView As DataRowView = TryCast(COMBO_CUSTOMER_CODE.SelectedItem, DataRowView)
+            Dim isExternal As Boolean = False
 
-        If selectedRowView IsNot Nothing Then
-            ' افترض أن عمود IS_EXTERNAL له نوع بيانات Boolean أو يمكن تحويله
-            isExternal = Convert.ToBoolean(selectedRowView("IS_EXTERNAL"))
-        End If
+            If selectedRowView IsNot Nothing Then
+                ' افترض أن عمود IS_EXTERNAL له نوع بيانات Boolean أو يمكن تحويله
+                isExternal = Convert.ToBoolean(selectedRowView("IS_EXTERNAL"))
+            End If
 
-        ' ✅ تحقق مما إذا كان العملاء خارجي
-        If isExternal Then
-            SetBalanceDisplay(0)
-        Else
-            ' ✅ جلب الرصيد إذا كان العميل داخلي
-            Dim customerCode As Integer = Convert.ToInt32(COMBO_CUSTOMER_CODE.SelectedValue)
-            Dim dataBalance As Decimal = customerTransactionViewModel.GetCustomerBalance(customerCode)
-            SetBalanceDisplay(dataBalance)
-        End If
-        ApplyCustomerPaymentLock(isExternal)
+            ' ✅ تحقق مما إذا كان العملاء خارجي
+            If isExternal Then
+                SetBalanceDisplay(0)
+            Else
+                ' ✅ جلب الرصيد إذا كان العميل داخلي
+                Dim customerCode As Integer = Convert.ToInt32(COMBO_CUSTOMER_CODE.SelectedValue)
+                Dim dataBalance As Decimal = customerTransactionViewModel.GetCustomerBalance(customerCode)
+                SetBalanceDisplay(dataBalance)
+            End If
+            ApplyCustomerPaymentLock(isExternal)
         Finally
             isCustomerBalanceLoading = False
         End Try

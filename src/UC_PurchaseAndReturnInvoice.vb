@@ -211,39 +211,39 @@ Public Class UC_PurchaseAndReturnInvoice
         isUpdating = True
         Try
 
-        ' Calculate total before discount
-        Dim totalBeforeDiscount As Decimal = DataGridResult.Rows.Cast(Of DataGridViewRow)() _
-        .Where(Function(r) Not r.IsNewRow) _
-        .Sum(Function(r) Val(r.Cells("TOTAL").Value))
-        TXT_TOTAL_BEFORE_DISCOUNT.Text = totalBeforeDiscount.ToString("F2")
+            ' Calculate total before discount
+            Dim totalBeforeDiscount As Decimal = DataGridResult.Rows.Cast(Of DataGridViewRow)() _
+            .Where(Function(r) Not r.IsNewRow) _
+            .Sum(Function(r) Val(r.Cells("TOTAL").Value))
+            TXT_TOTAL_BEFORE_DISCOUNT.Text = totalBeforeDiscount.ToString("F2")
 
-        ' Calculate discount amount from percentage
-        Dim discountPercent As Double = Val(TXT_DISCOUNT_PERCENTAGE.Text)
-        ' Example: 1000 before discount at 5 percent gives a discount of 50 and 950 after it. With
-        ' 600 paid on credit, 350 remains.
-        Dim discountAmount As Double = Convert.ToDouble(totalBeforeDiscount) * discountPercent / 100
-        ' While the user is typing a discount amount, the box is left alone. Otherwise every
-        ' keystroke would be replaced by the value derived from the percent.
-        If Not TXT_DISCOUNT_AMOUNT.Focused Then
-            TXT_DISCOUNT_AMOUNT.Text = discountAmount.ToString("F2")
-        End If
-        ' Update total after discount
-        Dim totalAfterDiscount As Double = Convert.ToDouble(totalBeforeDiscount) - discountAmount
-        TXT_TOTAL_AFTER_DISCOUNT.Text = totalAfterDiscount.ToString("F2")
+            ' Calculate discount amount from percentage
+            Dim discountPercent As Double = Val(TXT_DISCOUNT_PERCENTAGE.Text)
+            ' Example: 1000 before discount at 5 percent gives a discount of 50 and 950 after it. With
+            ' 600 paid on credit, 350 remains.
+            Dim discountAmount As Double = Convert.ToDouble(totalBeforeDiscount) * discountPercent / 100
+            ' While the user is typing a discount amount, the box is left alone. Otherwise every
+            ' keystroke would be replaced by the value derived from the percent.
+            If Not TXT_DISCOUNT_AMOUNT.Focused Then
+                TXT_DISCOUNT_AMOUNT.Text = discountAmount.ToString("F2")
+            End If
+            ' Update total after discount
+            Dim totalAfterDiscount As Double = Convert.ToDouble(totalBeforeDiscount) - discountAmount
+            TXT_TOTAL_AFTER_DISCOUNT.Text = totalAfterDiscount.ToString("F2")
 
-        ' Consider cash payment
-        Dim paid As Decimal
-        ' Index 0 of the payment type list is treated as cash, so the paid amount is forced to the
-        ' total after discount. ResetForm and ApplyCustomerPaymentLock both rely on that index.
-        If COMBO_PAYMENT_TYPE_CODE.SelectedIndex = 0 Then
-            paid = totalAfterDiscount
-            TXT_PAID_AMOUNT.Text = paid.ToString("F2")
-        Else
-            paid = Val(TXT_PAID_AMOUNT.Text)
-        End If
+            ' Consider cash payment
+            Dim paid As Decimal
+            ' Index 0 of the payment type list is treated as cash, so the paid amount is forced to the
+            ' total after discount. ResetForm and ApplyCustomerPaymentLock both rely on that index.
+            If COMBO_PAYMENT_TYPE_CODE.SelectedIndex = 0 Then
+                paid = totalAfterDiscount
+                TXT_PAID_AMOUNT.Text = paid.ToString("F2")
+            Else
+                paid = Val(TXT_PAID_AMOUNT.Text)
+            End If
 
-        ' Calculate remaining amount
-        TXT_REMAINING_AMOUNT.Text = (totalAfterDiscount - paid).ToString("F2")
+            ' Calculate remaining amount
+            TXT_REMAINING_AMOUNT.Text = (totalAfterDiscount - paid).ToString("F2")
 
         Finally
             isUpdating = False
@@ -640,33 +640,33 @@ Public Class UC_PurchaseAndReturnInvoice
         isCustomerBalanceLoading = True
         Try
 
-        ' With no selection, a zero balance is shown and the payment type is unlocked.
-        If COMBO_SUPPLIER_CODE.SelectedIndex = -1 OrElse COMBO_SUPPLIER_CODE.SelectedValue Is Nothing Then
-            SetBalanceDisplay(0D)
-            ApplyCustomerPaymentLock(False)
-            isCustomerBalanceLoading = False
-        Else
-            ' ** Verify if the selected supplier is an external one
-            Dim rowView As DataRowView = TryCast(COMBO_SUPPLIER_CODE.SelectedItem, DataRowView)
-            Dim isExternal As Boolean = False
-            If rowView IsNot Nothing Then
-                ' When the items are DataRowViews, the supplier data source must carry an
-                ' IS_EXTERNAL column.
-                isExternal = Convert.ToBoolean(rowView("IS_EXTERNAL"))
-            End If
-
-            ' ** Verify if supplier is External
-            If isExternal Then
+            ' With no selection, a zero balance is shown and the payment type is unlocked.
+            If COMBO_SUPPLIER_CODE.SelectedIndex = -1 OrElse COMBO_SUPPLIER_CODE.SelectedValue Is Nothing Then
                 SetBalanceDisplay(0D)
+                ApplyCustomerPaymentLock(False)
+                isCustomerBalanceLoading = False
             Else
-                ' ** Retriving the selected supplier balance
-                Dim selectedSupplierCode As Integer = Convert.ToInt32(COMBO_SUPPLIER_CODE.SelectedValue)
-                Dim balance As Decimal = supplierTransactionViewModel.GetSupplierBalance(selectedSupplierCode)
-                SetBalanceDisplay(balance)
+                ' ** Verify if the selected supplier is an external one
+                Dim rowView As DataRowView = TryCast(COMBO_SUPPLIER_CODE.SelectedItem, DataRowView)
+                Dim isExternal As Boolean = False
+                If rowView IsNot Nothing Then
+                    ' When the items are DataRowViews, the supplier data source must carry an
+                    ' IS_EXTERNAL column.
+                    isExternal = Convert.ToBoolean(rowView("IS_EXTERNAL"))
+                End If
+
+                ' ** Verify if supplier is External
+                If isExternal Then
+                    SetBalanceDisplay(0D)
+                Else
+                    ' ** Retriving the selected supplier balance
+                    Dim selectedSupplierCode As Integer = Convert.ToInt32(COMBO_SUPPLIER_CODE.SelectedValue)
+                    Dim balance As Decimal = supplierTransactionViewModel.GetSupplierBalance(selectedSupplierCode)
+                    SetBalanceDisplay(balance)
+                End If
+                ApplyCustomerPaymentLock(isExternal)
+                isCustomerBalanceLoading = False
             End If
-            ApplyCustomerPaymentLock(isExternal)
-            isCustomerBalanceLoading = False
-        End If
         Finally
             isCustomerBalanceLoading = False
         End Try

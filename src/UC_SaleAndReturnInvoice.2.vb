@@ -291,41 +291,41 @@ Partial Public Class UC_SaleAndReturnInvoice
         isUpdating = True
         Try
 
-        ' Calculate the total before discount
-        Dim totalBeforeDiscount As Decimal = DataGridResult.Rows.Cast(Of DataGridViewRow)().
-        Where(Function(r) Not r.IsNewRow).
-        Sum(Function(r) Val(r.Cells("TOTAL").Value))
+            ' Calculate the total before discount
+            Dim totalBeforeDiscount As Decimal = DataGridResult.Rows.Cast(Of DataGridViewRow)().
+            Where(Function(r) Not r.IsNewRow).
+            Sum(Function(r) Val(r.Cells("TOTAL").Value))
 
-        TXT_TOTAL_BEFORE_DISCOUNT.Text = totalBeforeDiscount.ToString("F2")
+            TXT_TOTAL_BEFORE_DISCOUNT.Text = totalBeforeDiscount.ToString("F2")
 
-        ' Calculate the discount amount
-        Dim discountPercent = Val(TXT_DISCOUNT_PERCENTAGE.Text)
-        Dim discountAmount = (totalBeforeDiscount * discountPercent) / 100
-        ' This does not overwrite the amount while the user is typing it. Otherwise each keystroke
-        ' would be replaced by the value derived from the rounded percentage.
-        If Not TXT_DISCOUNT_AMOUNT.Focused Then
-            TXT_DISCOUNT_AMOUNT.Text = discountAmount.ToString("F2")
-        End If
+            ' Calculate the discount amount
+            Dim discountPercent = Val(TXT_DISCOUNT_PERCENTAGE.Text)
+            Dim discountAmount = (totalBeforeDiscount * discountPercent) / 100
+            ' This does not overwrite the amount while the user is typing it. Otherwise each keystroke
+            ' would be replaced by the value derived from the rounded percentage.
+            If Not TXT_DISCOUNT_AMOUNT.Focused Then
+                TXT_DISCOUNT_AMOUNT.Text = discountAmount.ToString("F2")
+            End If
 
-        ' Calculate the total after discount
-        Dim totalAfterDiscount = totalBeforeDiscount - discountAmount
-        TXT_TOTAL_AFTER_DISCOUNT.Text = totalAfterDiscount.ToString("F2")
+            ' Calculate the total after discount
+            Dim totalAfterDiscount = totalBeforeDiscount - discountAmount
+            TXT_TOTAL_AFTER_DISCOUNT.Text = totalAfterDiscount.ToString("F2")
 
-        ' Calculate the paid amount
-        Dim paid As Decimal
-        ' Index 0 is handled as cash. Paid is forced to the net total, so the remaining amount is
-        ' 0. For example, 500 with 10% off gives a discount of 50, paid 450 and remaining 0.
-        If COMBO_PAYMENT_TYPE_CODE.SelectedIndex = 0 Then
-            ' If payment type is cash, set paid amount to total after discount
-            paid = totalAfterDiscount
-            TXT_PAID_AMOUNT.Text = paid.ToString("F2")
-        Else
-            ' If payment type is not cash, use the existing paid amount
-            paid = Val(TXT_PAID_AMOUNT.Text)
-        End If
+            ' Calculate the paid amount
+            Dim paid As Decimal
+            ' Index 0 is handled as cash. Paid is forced to the net total, so the remaining amount is
+            ' 0. For example, 500 with 10% off gives a discount of 50, paid 450 and remaining 0.
+            If COMBO_PAYMENT_TYPE_CODE.SelectedIndex = 0 Then
+                ' If payment type is cash, set paid amount to total after discount
+                paid = totalAfterDiscount
+                TXT_PAID_AMOUNT.Text = paid.ToString("F2")
+            Else
+                ' If payment type is not cash, use the existing paid amount
+                paid = Val(TXT_PAID_AMOUNT.Text)
+            End If
 
-        ' Calculate the remaining amount
-        TXT_REMAINING_AMOUNT.Text = (totalAfterDiscount - paid).ToString("F2")
+            ' Calculate the remaining amount
+            TXT_REMAINING_AMOUNT.Text = (totalAfterDiscount - paid).ToString("F2")
 
         Finally
             isUpdating = False

@@ -517,38 +517,38 @@ Partial Public Class UC_SaleAndReturnInvoice
         If isCustomerBalanceLoading Then Exit Sub
         isCustomerBalanceLoading = True
         Try
-        If COMBO_CUSTOMER_CODE.SelectedIndex = -1 OrElse
-           COMBO_CUSTOMER_CODE.SelectedValue Is Nothing Then
-            SetBalanceDisplay(0)
-            ' إعادة طريقة الدفع للوضع الطبيعي
-            ApplyCustomerPaymentLock(False)
-            isCustomerBalanceLoading = False
-            Return
-        End If
+            If COMBO_CUSTOMER_CODE.SelectedIndex = -1 OrElse
+               COMBO_CUSTOMER_CODE.SelectedValue Is Nothing Then
+                SetBalanceDisplay(0)
+                ' إعادة طريقة الدفع للوضع الطبيعي
+                ApplyCustomerPaymentLock(False)
+                isCustomerBalanceLoading = False
+                Return
+            End If
 
-        ' check if seleted customre is external
+            ' check if seleted customre is external
 
-        Dim selectedRow = TryCast(COMBO_CUSTOMER_CODE.SelectedItem, DataRowView)
-        Dim isExternal As Boolean = False
-        If selectedRow IsNot Nothing Then
-            ' Convert.ToBoolean gives True for any nonzero number.
-            isExternal = Convert.ToBoolean(selectedRow("IS_EXTERNAL")) ' assuming convert zero for false!
-        End If
-        ' External customers get no balance lookup: 0 is shown and payment is locked.
-        If isExternal Then
-            SetBalanceDisplay(0)
+            Dim selectedRow = TryCast(COMBO_CUSTOMER_CODE.SelectedItem, DataRowView)
+            Dim isExternal As Boolean = False
+            If selectedRow IsNot Nothing Then
+                ' Convert.ToBoolean gives True for any nonzero number.
+                isExternal = Convert.ToBoolean(selectedRow("IS_EXTERNAL")) ' assuming convert zero for false!
+            End If
+            ' External customers get no balance lookup: 0 is shown and payment is locked.
+            If isExternal Then
+                SetBalanceDisplay(0)
+                ApplyCustomerPaymentLock(isExternal)
+                isCustomerBalanceLoading = False
+                Exit Sub
+            End If
+
+            Dim customerCode As Integer = Convert.ToInt32(COMBO_CUSTOMER_CODE.SelectedValue)
+            Dim balance As Decimal = productFinancialTransactionViewModel.GetCustomerBalance(customerCode)
+
+            SetBalanceDisplay(balance)
+
+            ' قفل طرق الدفع لو العميل خارجي
             ApplyCustomerPaymentLock(isExternal)
-            isCustomerBalanceLoading = False
-            Exit Sub
-        End If
-
-        Dim customerCode As Integer = Convert.ToInt32(COMBO_CUSTOMER_CODE.SelectedValue)
-        Dim balance As Decimal = productFinancialTransactionViewModel.GetCustomerBalance(customerCode)
-
-        SetBalanceDisplay(balance)
-
-        ' قفل طرق الدفع لو العميل خارجي
-        ApplyCustomerPaymentLock(isExternal)
 
         Finally
             isCustomerBalanceLoading = False

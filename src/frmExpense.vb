@@ -382,26 +382,26 @@ Public Class frmExpense
             ' Show the form only when there is an amount that requires cash out
             Using frm As New frmChange()
 
-            ' Set remaining amount in the form
-            frm.SetRemainingAmount(expectedCashOut)
+                ' Set remaining amount in the form
+                frm.SetRemainingAmount(expectedCashOut)
 
-            ' If there are already selected out-denominations, set them in the form
-            If outDenoms IsNot Nothing AndAlso outDenoms.Any() Then
-                frm.SetOutDenominations(outDenoms)
-            End If
-            ' Display the form
-            Dim result As DialogResult = frm.ShowDialog()
-            ' Any result other than OK, including closing the window, counts as a cancel.
-            If result = DialogResult.OK Then
-                ' Retrieve the out-denominations after the form is closed
-                outDenoms = frm.GetOutDenominations()
+                ' If there are already selected out-denominations, set them in the form
+                If outDenoms IsNot Nothing AndAlso outDenoms.Any() Then
+                    frm.SetOutDenominations(outDenoms)
+                End If
+                ' Display the form
+                Dim result As DialogResult = frm.ShowDialog()
+                ' Any result other than OK, including closing the window, counts as a cancel.
+                If result = DialogResult.OK Then
+                    ' Retrieve the out-denominations after the form is closed
+                    outDenoms = frm.GetOutDenominations()
 
-                ' Return True to indicate that denominations were successfully selected
-                Return True
-            Else
-                ' If the form was cancelled, exit the function completely
-                Return False
-            End If
+                    ' Return True to indicate that denominations were successfully selected
+                    Return True
+                Else
+                    ' If the form was cancelled, exit the function completely
+                    Return False
+                End If
             End Using
         Else
             ' A zero or negative amount opens no dialog and clears earlier picks, so no stale

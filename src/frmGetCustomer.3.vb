@@ -75,52 +75,52 @@ Partial Public Class frmGetCustomer
         Dim rand As New Random()
 
         Try
-        For index As Integer = 0 To selectedCustomers.Count - 1
-            Dim customer = selectedCustomers(index)
+            For index As Integer = 0 To selectedCustomers.Count - 1
+                Dim customer = selectedCustomers(index)
 
-            Dim Criteria As New TransactionSearchCriteria(
-                "= " & customer.CustomerCode,
-                "", "",
-                startDateFilter,
-                endDateFilter,
-                "",
-                "",
-                "",
-                "",
-                "",
-                False,
-                ""
-            )
-
-            ' This reloads the shared TransactionTable for this customer, so it must finish before
-            ' the send that reads it.
-            transactionViewModel.LoadFilteredTransactions(Criteria)
-
-            Dim personalizedMessage = BuildMessage(templateText, customer)
-
-            Await WhatsAppReportExecutor.SendReportViaWhatsAppAsync(
-                LOADER, LOADER,
-                "rptTransactions",
-                customer.Name,
-                customer.Phone,
-                New Dictionary(Of String, String) From {
-                    {"HideAmountColumn", "True"}
-                },
-                transactionViewModel.TransactionTable,
-                "DataSetTransaction",
-                personalizedMessage
+                Dim Criteria As New TransactionSearchCriteria(
+                    "= " & customer.CustomerCode,
+                    "", "",
+                    startDateFilter,
+                    endDateFilter,
+                    "",
+                    "",
+                    "",
+                    "",
+                    "",
+                    False,
+                    ""
                 )
 
-            ProgressBarSending.Value = index + 1
-            lab_ProgressBarSending.Text = $"{index + 1} / {selectedCustomers.Count}"
+                ' This reloads the shared TransactionTable for this customer, so it must finish before
+                ' the send that reads it.
+                transactionViewModel.LoadFilteredTransactions(Criteria)
 
-            ' Random.Next excludes its upper bound, so the pause is 1200–2199 ms. The pause also
-            ' runs after the last customer.
-            Await Task.Delay(rand.Next(1200, 2200))
-        Next
+                Dim personalizedMessage = BuildMessage(templateText, customer)
 
-        lab_ProgressBarSending.Text = "تم الإرسال"
-        MessageHelper.ShowSuccess("تم ارسال الملف بنجاح", "عملية ناجحه")
+                Await WhatsAppReportExecutor.SendReportViaWhatsAppAsync(
+                    LOADER, LOADER,
+                    "rptTransactions",
+                    customer.Name,
+                    customer.Phone,
+                    New Dictionary(Of String, String) From {
+                        {"HideAmountColumn", "True"}
+                    },
+                    transactionViewModel.TransactionTable,
+                    "DataSetTransaction",
+                    personalizedMessage
+                    )
+
+                ProgressBarSending.Value = index + 1
+                lab_ProgressBarSending.Text = $"{index + 1} / {selectedCustomers.Count}"
+
+                ' Random.Next excludes its upper bound, so the pause is 1200–2199 ms. The pause also
+                ' runs after the last customer.
+                Await Task.Delay(rand.Next(1200, 2200))
+            Next
+
+            lab_ProgressBarSending.Text = "تم الإرسال"
+            MessageHelper.ShowSuccess("تم ارسال الملف بنجاح", "عملية ناجحه")
         Catch ex As Exception
             MessageHelper.ShowWarning(ex.Message, "تنبيه")
         Finally

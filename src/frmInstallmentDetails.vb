@@ -124,43 +124,43 @@ Public Class frmInstallmentDetails
             End If
 
             Using dlg As New frmPayInstallmentDialog()
-            dlg.ShowDialog()
+                dlg.ShowDialog()
 
-            ' If the dialog is cancelled, nothing is recorded.
-            If dlg.IsConfirmed Then ' ✅ تأكيد العملية قبل الدفع
-                ' ✅ تنفيذ الدفع
-                ' تعديل تاريخ الدفع فى الدفعة معا تسجيل حركة جديدة
-                viewModel.PayInstallment(installmentId, _planId, dlg.Notes)
-                ' The amount comes from the clicked row, read before LoadInstallments rebinds the
-                ' grid.
-                Dim transModel As TransactionModel = transViewModel.BuildTransactionModel(
-                ExternalCustomerCode,
-                amount,
-                TXT_INVOICE_ID.Text,
-                "تحصيل قسط من " &
-                TXT_CUSTOMER_NAME.Text, TransactionTypeEnum.IN_COMING,
-                TransactionSourceEnum.TA7SEEL_AKSAT,
-                dlg.SelectedAccountCode
-                )
-                ' ✅ سجل حساب العميل
-                Dim customerTransModel As CustomerTransactionModel = New CustomerTransactionModel With {
-                    .RefId = _planInfo.InvoiceId,
-                    .AccountCode = dlg.SelectedAccountCode,
-                    .Amount = 0.0,
-                    .CustomerCode = customerName,
-                    .PaymentTypeCode = 1, '  نقدي
-                    .PaidAmount = amount,
-                    .Notes = dlg.Notes,
-                    .CREATED_BY = Mcontrol.currentUser.UserId,
-                    .CREATED_AT = DateTime.Now
-                }
-                transViewModel.AddNewTransaction(transModel)
-                customerTransactionViewModel.AddTransaction(customerTransModel)
+                ' If the dialog is cancelled, nothing is recorded.
+                If dlg.IsConfirmed Then ' ✅ تأكيد العملية قبل الدفع
+                    ' ✅ تنفيذ الدفع
+                    ' تعديل تاريخ الدفع فى الدفعة معا تسجيل حركة جديدة
+                    viewModel.PayInstallment(installmentId, _planId, dlg.Notes)
+                    ' The amount comes from the clicked row, read before LoadInstallments rebinds the
+                    ' grid.
+                    Dim transModel As TransactionModel = transViewModel.BuildTransactionModel(
+                    ExternalCustomerCode,
+                    amount,
+                    TXT_INVOICE_ID.Text,
+                    "تحصيل قسط من " &
+                    TXT_CUSTOMER_NAME.Text, TransactionTypeEnum.IN_COMING,
+                    TransactionSourceEnum.TA7SEEL_AKSAT,
+                    dlg.SelectedAccountCode
+                    )
+                    ' ✅ سجل حساب العميل
+                    Dim customerTransModel As CustomerTransactionModel = New CustomerTransactionModel With {
+                        .RefId = _planInfo.InvoiceId,
+                        .AccountCode = dlg.SelectedAccountCode,
+                        .Amount = 0.0,
+                        .CustomerCode = customerName,
+                        .PaymentTypeCode = 1, '  نقدي
+                        .PaidAmount = amount,
+                        .Notes = dlg.Notes,
+                        .CREATED_BY = Mcontrol.currentUser.UserId,
+                        .CREATED_AT = DateTime.Now
+                    }
+                    transViewModel.AddNewTransaction(transModel)
+                    customerTransactionViewModel.AddTransaction(customerTransModel)
 
-                LoadInstallments()
+                    LoadInstallments()
 
-                MessageBox.Show("تم تسجيل دفع القسط بنجاح.")
-            End If
+                    MessageBox.Show("تم تسجيل دفع القسط بنجاح.")
+                End If
             End Using
         End If
     End Sub

@@ -187,43 +187,43 @@ Public Class frmPurchaseInvoice
         isUpdating = True
         Try
 
-        ' 1. حساب الإجمالي
-        Dim total As Decimal = DataGridResult.Rows.Cast(Of DataGridViewRow)().
-        Where(Function(r) Not r.IsNewRow).
-        Sum(Function(r) Val(r.Cells("TOTAL").Value))
+            ' 1. حساب الإجمالي
+            Dim total As Decimal = DataGridResult.Rows.Cast(Of DataGridViewRow)().
+            Where(Function(r) Not r.IsNewRow).
+            Sum(Function(r) Val(r.Cells("TOTAL").Value))
 
-        TXT_TOTAL_BEFORE_DISCOUNT.Text = total.ToString("F2")
+            TXT_TOTAL_BEFORE_DISCOUNT.Text = total.ToString("F2")
 
-        ' 2. نسبة الخصم
-        Dim discountPercentage = Val(TXT_DISCOUNT_PERCENTAGE.Text)
+            ' 2. نسبة الخصم
+            Dim discountPercentage = Val(TXT_DISCOUNT_PERCENTAGE.Text)
 
-        ' 3. حساب الخصم
-        Dim discountAmount = total * discountPercentage / 100
-        ' While the user is typing an amount, the figure derived from the rounded percentage does
-        ' not overwrite it.
-        If Not TXT_DISCOUNT_AMOUNT.Focused Then
-            TXT_DISCOUNT_AMOUNT.Text = discountAmount.ToString("F2")
-        End If
+            ' 3. حساب الخصم
+            Dim discountAmount = total * discountPercentage / 100
+            ' While the user is typing an amount, the figure derived from the rounded percentage does
+            ' not overwrite it.
+            If Not TXT_DISCOUNT_AMOUNT.Focused Then
+                TXT_DISCOUNT_AMOUNT.Text = discountAmount.ToString("F2")
+            End If
 
-        ' 4. الإجمالي بعد الخصم
-        Dim finalTotal = total - discountAmount
-        TXT_TOTAL_AFTER_DISCOUNT.Text = finalTotal.ToString("F2")
+            ' 4. الإجمالي بعد الخصم
+            Dim finalTotal = total - discountAmount
+            TXT_TOTAL_AFTER_DISCOUNT.Text = finalTotal.ToString("F2")
 
-        ' 5. المدفوع
-        Dim paidAmount As Decimal
-        ' Index 0 is the cash type that ResetForm selects. For it the paid amount always equals
-        ' the total after discount; otherwise it is read from the box. Example: 500 with 10% gives
-        ' 450, and a non-cash payment of 200 leaves 250.
-        If COMBO_PAYMENT_TYPE_CODE.SelectedIndex = 0 Then
-            paidAmount = finalTotal
-            TXT_PAID_AMOUNT.Text = paidAmount.ToString("F2")
-        Else
-            paidAmount = Val(TXT_PAID_AMOUNT.Text)
-        End If
+            ' 5. المدفوع
+            Dim paidAmount As Decimal
+            ' Index 0 is the cash type that ResetForm selects. For it the paid amount always equals
+            ' the total after discount; otherwise it is read from the box. Example: 500 with 10% gives
+            ' 450, and a non-cash payment of 200 leaves 250.
+            If COMBO_PAYMENT_TYPE_CODE.SelectedIndex = 0 Then
+                paidAmount = finalTotal
+                TXT_PAID_AMOUNT.Text = paidAmount.ToString("F2")
+            Else
+                paidAmount = Val(TXT_PAID_AMOUNT.Text)
+            End If
 
-        ' 6. المتبقي
-        Dim remaining = finalTotal - paidAmount
-        TXT_REMAINING_AMOUNT.Text = remaining.ToString("F2")
+            ' 6. المتبقي
+            Dim remaining = finalTotal - paidAmount
+            TXT_REMAINING_AMOUNT.Text = remaining.ToString("F2")
 
         Finally
             isUpdating = False
@@ -544,41 +544,41 @@ Public Class frmPurchaseInvoice
         isCustomerBalanceLoading = True
         Try
 
-        ' تحميل الأرصدة فقط لو تم اختيار مورد
-        If COMBO_SUPPLIER_CODE.SelectedIndex = -1 OrElse COMBO_SUPPLIER_CODE.SelectedValue Is Nothing Then
-            SetBalanceDisplay(0)
-            ApplyCustomerPaymentLock(False) ' تأكيد أن العملاء الحقيقيين يبقوا مفتوحين
-            isCustomerBalanceLoading = False
-            Exit Sub
-        End If
+            ' تحميل الأرصدة فقط لو تم اختيار مورد
+            If COMBO_SUPPLIER_CODE.SelectedIndex = -1 OrElse COMBO_SUPPLIER_CODE.SelectedValue Is Nothing Then
+                SetBalanceDisplay(0)
+                ApplyCustomerPaymentLock(False) ' تأكيد أن العملاء الحقيقيين يبقوا مفتوحين
+                isCustomerBalanceLoading = False
+                Exit Sub
+            End If
 
-        ' تحديد إذا كان العميل افتراضي أو لا
-        Dim selectedRow = TryCast(COMBO_SUPPLIER_CODE.SelectedItem, DataRowView)
+            ' تحديد إذا كان العميل افتراضي أو لا
+            Dim selectedRow = TryCast(COMBO_SUPPLIER_CODE.SelectedItem, DataRowView)
 
-        Dim isExternalCustomer As Boolean = False
-        If selectedRow IsNot Nothing Then
-
-
-            ' Supplier items must carry an IS_EXTERNAL column; a DBNull value there throws.
-            isExternalCustomer = Convert.ToBoolean(selectedRow("IS_EXTERNAL"))
-
-        End If
+            Dim isExternalCustomer As Boolean = False
+            If selectedRow IsNot Nothing Then
 
 
-        ' لو العميل افتراضي، الأرصدة = 0
-        If isExternalCustomer Then
-            SetBalanceDisplay(0)
-        Else
-            Dim supplierCode As Integer = Convert.ToInt32(COMBO_SUPPLIER_CODE.SelectedValue)
-            ' لو المورد حقيقي، نحسب الرصيد من قاعدة البيانات
-            Dim supplierBalance = supplierTransactionViewModel.
-                                  GetSupplierBalance(supplierCode)
+                ' Supplier items must carry an IS_EXTERNAL column; a DBNull value there throws.
+                isExternalCustomer = Convert.ToBoolean(selectedRow("IS_EXTERNAL"))
 
-            SetBalanceDisplay(supplierBalance)
-        End If
-        ' An external supplier gets the first cash account, payment index 0 and a locked payment
-        ' type; any other supplier gets the combo back.
-        ApplyCustomerPaymentLock(isExternalCustomer) ' تعطيل أو تفعيل نوع الدفع
+            End If
+
+
+            ' لو العميل افتراضي، الأرصدة = 0
+            If isExternalCustomer Then
+                SetBalanceDisplay(0)
+            Else
+                Dim supplierCode As Integer = Convert.ToInt32(COMBO_SUPPLIER_CODE.SelectedValue)
+                ' لو المورد حقيقي، نحسب الرصيد من قاعدة البيانات
+                Dim supplierBalance = supplierTransactionViewModel.
+                                      GetSupplierBalance(supplierCode)
+
+                SetBalanceDisplay(supplierBalance)
+            End If
+            ' An external supplier gets the first cash account, payment index 0 and a locked payment
+            ' type; any other supplier gets the combo back.
+            ApplyCustomerPaymentLock(isExternalCustomer) ' تعطيل أو تفعيل نوع الدفع
         Finally
             isCustomerBalanceLoading = False
         End Try

@@ -272,37 +272,37 @@ Partial Public Class frmSalesInvoice
         isUpdating = True
         Try
 
-        Dim total As Decimal = (From r As DataGridViewRow In DataGridResult.Rows
-                                Where Not r.IsNewRow
-                                Select Val(r.Cells("TOTAL").Value)).Sum
+            Dim total As Decimal = (From r As DataGridViewRow In DataGridResult.Rows
+                                    Where Not r.IsNewRow
+                                    Select Val(r.Cells("TOTAL").Value)).Sum
 
-        TXT_TOTAL_BEFORE_DISCOUNT.Text = total.ToString("F2")
+            TXT_TOTAL_BEFORE_DISCOUNT.Text = total.ToString("F2")
 
-        Dim discountPercent As Double = Val(TXT_DISCOUNT_PERCENTAGE.Text)
-        Dim discountValue As Double = total * discountPercent / 100
+            Dim discountPercent As Double = Val(TXT_DISCOUNT_PERCENTAGE.Text)
+            Dim discountValue As Double = total * discountPercent / 100
 
-        ' Leaves the amount alone while the user is typing in it, so their input is not replaced
-        ' mid-edit.
-        If Not TXT_DISCOUNT_AMOUNT.Focused Then
-            TXT_DISCOUNT_AMOUNT.Text = discountValue.ToString("F2")
-        End If
+            ' Leaves the amount alone while the user is typing in it, so their input is not replaced
+            ' mid-edit.
+            If Not TXT_DISCOUNT_AMOUNT.Focused Then
+                TXT_DISCOUNT_AMOUNT.Text = discountValue.ToString("F2")
+            End If
 
-        Dim totalAfterDiscount As Double = total - discountValue
-        TXT_TOTAL_AFTER_DISCOUNT.Text = totalAfterDiscount.ToString("F2")
+            Dim totalAfterDiscount As Double = total - discountValue
+            TXT_TOTAL_AFTER_DISCOUNT.Text = totalAfterDiscount.ToString("F2")
 
-        Dim paidAmount As Decimal
+            Dim paidAmount As Decimal
 
-        ' Payment type at index 0 is treated as fully paid, so paid equals the total after
-        ' discount and nothing remains. Example: total 1000 with 5% gives discount 50, paid 950,
-        ' remaining 0.
-        If COMBO_PAYMENT_TYPE_CODE.SelectedIndex = 0 Then
-            paidAmount = totalAfterDiscount
-            TXT_PAID_AMOUNT.Text = paidAmount.ToString("F2")
-        Else
-            paidAmount = Val(TXT_PAID_AMOUNT.Text)
-        End If
+            ' Payment type at index 0 is treated as fully paid, so paid equals the total after
+            ' discount and nothing remains. Example: total 1000 with 5% gives discount 50, paid 950,
+            ' remaining 0.
+            If COMBO_PAYMENT_TYPE_CODE.SelectedIndex = 0 Then
+                paidAmount = totalAfterDiscount
+                TXT_PAID_AMOUNT.Text = paidAmount.ToString("F2")
+            Else
+                paidAmount = Val(TXT_PAID_AMOUNT.Text)
+            End If
 
-        TXT_REMAINING_AMOUNT.Text = (totalAfterDiscount - paidAmount).ToString("F2")
+            TXT_REMAINING_AMOUNT.Text = (totalAfterDiscount - paidAmount).ToString("F2")
 
         Finally
             isUpdating = False

@@ -395,29 +395,29 @@ Partial Public Class frmSalesInvoice
         isCustomerBalanceLoading = True
         Try
 
-        If COMBO_CUSTOMER_CODE.SelectedIndex = -1 OrElse COMBO_CUSTOMER_CODE.SelectedValue Is Nothing Then
-            SetBalanceDisplay(0D)
-            ApplyCustomerPaymentLock(False)
-            isCustomerBalanceLoading = False
-            Exit Sub
-        End If
+            If COMBO_CUSTOMER_CODE.SelectedIndex = -1 OrElse COMBO_CUSTOMER_CODE.SelectedValue Is Nothing Then
+                SetBalanceDisplay(0D)
+                ApplyCustomerPaymentLock(False)
+                isCustomerBalanceLoading = False
+                Exit Sub
+            End If
 
-        Dim selectedRow = TryCast(COMBO_CUSTOMER_CODE.SelectedItem, DataRowView)
-        Dim isExternal = False
-        If selectedRow IsNot Nothing Then
-            isExternal = Convert.ToBoolean(selectedRow("IS_EXTERNAL"))
-        End If
+            Dim selectedRow = TryCast(COMBO_CUSTOMER_CODE.SelectedItem, DataRowView)
+            Dim isExternal = False
+            If selectedRow IsNot Nothing Then
+                isExternal = Convert.ToBoolean(selectedRow("IS_EXTERNAL"))
+            End If
 
-        ' External customers show a zero balance without a lookup and are locked to cash.
-        If isExternal Then
-            SetBalanceDisplay(0D)
-        Else
-            Dim customerCode As Integer = Convert.ToInt32(COMBO_CUSTOMER_CODE.SelectedValue)
-            Dim balance As Decimal = customerTransactionViewModel.GetCustomerBalance(customerCode)
-            SetBalanceDisplay(balance)
-        End If
+            ' External customers show a zero balance without a lookup and are locked to cash.
+            If isExternal Then
+                SetBalanceDisplay(0D)
+            Else
+                Dim customerCode As Integer = Convert.ToInt32(COMBO_CUSTOMER_CODE.SelectedValue)
+                Dim balance As Decimal = customerTransactionViewModel.GetCustomerBalance(customerCode)
+                SetBalanceDisplay(balance)
+            End If
 
-        ApplyCustomerPaymentLock(isExternal)
+            ApplyCustomerPaymentLock(isExternal)
         Finally
             isCustomerBalanceLoading = False
         End Try

@@ -310,10 +310,10 @@ Public Class frmWhatesapp
 
             Catch ex As Exception
                 Try
-                Me.Invoke(
-                New Action(Sub()
-                               MessageBox.Show("❌ خطأ عام أثناء الإرسال: " & ex.Message)
-                           End Sub))
+                    Me.Invoke(
+                    New Action(Sub()
+                                   MessageBox.Show("❌ خطأ عام أثناء الإرسال: " & ex.Message)
+                               End Sub))
                 Catch invokeEx As InvalidOperationException
                 End Try
             Finally
