@@ -4,15 +4,11 @@ Public Class WhatsAppMessenger
 
     ' Inject JavaScript to use WAPI in the WhatsApp Web session
     Public Shared Sub InjectWapi(driver As IWebDriver)
-        Try
-            Dim js As String = IO.File.ReadAllText("chatTemplate.csv")
-            Dim jsExecutor As IJavaScriptExecutor = CType(driver, IJavaScriptExecutor)
-            jsExecutor.ExecuteScript(js)
-            ' Pause for 0.5 seconds to allow injection to complete
-            Thread.Sleep(500)
-        Catch ex As Exception
-            Throw
-        End Try
+        Dim js As String = IO.File.ReadAllText("chatTemplate.csv")
+        Dim jsExecutor As IJavaScriptExecutor = CType(driver, IJavaScriptExecutor)
+        jsExecutor.ExecuteScript(js)
+        ' Pause for 0.5 seconds to allow injection to complete
+        Thread.Sleep(500)
     End Sub
 
     ' Send a message to a specific number (individual or group)
@@ -29,12 +25,8 @@ Public Class WhatsAppMessenger
         ' Use Javascript to send a media attachment
         Dim script As String =
             "await WAPI.sendImage(arguments[0],arguments[1] + '@c.us',arguments[2],arguments[3],'')"
-        Try
-            Dim jsExecutor As IJavaScriptExecutor = CType(driver, IJavaScriptExecutor)
-            jsExecutor.ExecuteScript(script, base64, number, fileName, caption)
-        Catch ex As Exception
-            Throw
-        End Try
+        Dim jsExecutor As IJavaScriptExecutor = CType(driver, IJavaScriptExecutor)
+        jsExecutor.ExecuteScript(script, base64, number, fileName, caption)
     End Sub
 
 End Class

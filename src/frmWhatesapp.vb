@@ -78,11 +78,7 @@ Public Class frmWhatesapp
         ' literal, and the other values sit in single quotes. WAPI must already be injected by
         ' InjectWapi.
         Dim strscript As String = String.Format("await WAPI.sendImage('{0}','{1}@c.us','{2}',`{3}`,'{4}')", ImageBase64, number, FileName, caption, buttons1)
-        Try
-            Exejs.ExecuteScript(strscript)
-        Catch ex As Exception
-            Throw
-        End Try
+        Exejs.ExecuteScript(strscript)
     End Sub
 
     ' Injects the WhatssApp API into the current page
