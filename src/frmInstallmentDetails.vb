@@ -12,7 +12,7 @@ Public Class frmInstallmentDetails
     Dim viewModel As New InstallmentViewModel
     Dim customerTransactionViewModel As New CustomerTransactionViewModel
     Dim ExternalCustomerCode = 0
-    Dim customerName As String = ""
+    Dim customerCode As String = ""
 
     ' 🔹 متغيرات لحفظ بيانات الخطة
     Private ReadOnly _planId As Integer
@@ -57,7 +57,7 @@ Public Class frmInstallmentDetails
                 Me.Close()
                 Exit Sub
             End If
-            customerName = plan("CUSTOMER_CODE").ToString
+            customerCode = plan("CUSTOMER_CODE").ToString
 
             Dim table As DataTable = viewModel.GetInstallments(_planId)
             DataGridResult.DataSource = table
@@ -147,7 +147,7 @@ Public Class frmInstallmentDetails
                         .RefId = _planInfo.InvoiceId,
                         .AccountCode = dlg.SelectedAccountCode,
                         .Amount = 0.0,
-                        .CustomerCode = customerName,
+                        .CustomerCode = customerCode,
                         .PaymentTypeCode = 1, '  نقدي
                         .PaidAmount = amount,
                         .Notes = dlg.Notes,
