@@ -1,4 +1,4 @@
-''' <summary>Cash transactions on frmTransaction (jobs J11-J28), as a user runs them.</summary>
+''' <summary>Cash transactions on frmTransaction, as a user runs them.</summary>
 <Collection("App")>
 Public Class CashTransactionTests
     Implements IClassFixture(Of WhatsAppSession)

@@ -1,4 +1,4 @@
-''' <summary>Start, login, system and dashboard jobs (J01-J10a) and the program's database access.</summary>
+''' <summary>Start, login, system and dashboard jobs and the program's database access.</summary>
 <Collection("App")>
 Public Class SystemTests
 
@@ -55,7 +55,7 @@ Public Class SystemTests
     End Function
 
     <Fact>
-    Public Sub J01_LoginChecksTheUserThenTheLicenceRefusesEverySerial()
+    Public Sub LoginChecksTheUserThenTheLicenceRefusesEverySerial()
         Dim savedSerial = Settings.SavedSerial
         Dim messages As New List(Of String)
         Try
@@ -83,7 +83,7 @@ Public Class SystemTests
     End Sub
 
     <Fact>
-    Public Sub J02_LoginScreenAppliesTheMigrationPackagesAndEnablesTheFields()
+    Public Sub LoginScreenAppliesTheMigrationPackagesAndEnablesTheFields()
         Dim stateFile = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "state", "db_schema_state.json")
         If File.Exists(stateFile) Then File.Delete(stateFile)
         Dim enabled As Boolean(), status As String = Nothing
@@ -100,7 +100,7 @@ Public Class SystemTests
     End Sub
 
     <Fact>
-    Public Sub J03_ServerNameSetAtTheLoginScreenIsTheOneTheProgramReaches()
+    Public Sub ServerNameSetAtTheLoginScreenIsTheOneTheProgramReaches()
         Dim standIn = Settings.ServerName
         Dim failed As String = Nothing, loginEnabled As Boolean, settingEnabled As Boolean, status As String = Nothing
         Dim typeServer = Sub(name As String)
@@ -145,7 +145,7 @@ Public Class SystemTests
     End Sub
 
     <Fact>
-    Public Sub J04_SqlConsoleBehindItsPasswordRunsEveryBatch()
+    Public Sub SqlConsoleBehindItsPasswordRunsEveryBatch()
         Dim name = "جهاز " & Guid.NewGuid().ToString("N").Substring(0, 8)
         Dim results As New List(Of String)
         Try
@@ -193,7 +193,7 @@ Public Class SystemTests
     End Sub
 
     <Fact>
-    Public Sub J05_J06_MainOpensASessionAndLogoutClosesItAndShowsTheLogin()
+    Public Sub MainOpensASessionAndLogoutClosesItAndShowsTheLogin()
         Dim sessionId As Integer, userId As Object = Nothing, loginShown As Boolean
         Ui.Run(Sub()
                    Dim main = ShowMain()
@@ -211,7 +211,7 @@ Public Class SystemTests
     End Sub
 
     <Fact>
-    Public Sub J06_CrashHandlerClosesTheOpenSession()
+    Public Sub CrashHandlerClosesTheOpenSession()
         Dim sessionId As Integer, message As String = Nothing
         Ui.Run(Sub()
                    Dim main = ShowMain()
@@ -225,7 +225,7 @@ Public Class SystemTests
     End Sub
 
     <Fact>
-    Public Sub J06_HourlyTickLogsOutAfter48Hours()
+    Public Sub HourlyTickLogsOutAfter48Hours()
         Dim loginTime = Settings.LoginTime
         Dim before As Boolean, after As Boolean, sessionId As Integer, message As String = Nothing
         Try
@@ -257,7 +257,7 @@ Public Class SystemTests
     End Sub
 
     <Fact>
-    Public Sub J07_HourlyTickMakesTheDailyBackupOnce()
+    Public Sub HourlyTickMakesTheDailyBackupOnce()
         Dim folder = Path.Combine(Path.GetTempPath(), "cm-backup-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(folder)
         Dim saved = {Settings.BACKUP_AUTO_ENABLED, Settings.BACKUP_TYPE, Settings.BACKUP_PATH, Settings.BACKUP_LAST_DATE, Settings.LoginTime}
@@ -299,7 +299,7 @@ Public Class SystemTests
     End Sub
 
     <Fact>
-    Public Sub J08_UpdateCheckFindsNoUpdate()
+    Public Sub UpdateCheckFindsNoUpdate()
         Dim indicator As Boolean = True, stillOpen As Boolean
         Ui.Run(Sub()
                    Dim main = ShowMain()
@@ -316,7 +316,7 @@ Public Class SystemTests
     End Sub
 
     <Fact>
-    Public Sub J09_MainShowsAZikrToastThatAClickDismisses()
+    Public Sub MainShowsAZikrToastThatAClickDismisses()
         Dim shown As String = Nothing, opacity As Double, hidden As Boolean
         Ui.Run(Sub()
                    Dim main = ShowMain()
@@ -335,13 +335,13 @@ Public Class SystemTests
     End Sub
 
     <Fact>
-    Public Sub J10_DashboardShowsTheTotalsOfTheChosenRange()
+    Public Sub DashboardShowsTheTotalsOfTheChosenRange()
         ' Two expenses on a day long past that no other test uses.
         Dim day = New DateTime(1950, 1, 1).AddDays(New Random().Next(18000))
         Dim expenses As New ExpenseViewModel()
         expenses.LoadExpenses()
         For Each amount In {125.5D, 74.25D}
-            Assert.True(expenses.AddNewExpense(New ExpenseModel With {.ExpenseTypeCode = 1, .Amount = amount, .Notes = "J10", .CreatedDate = day.AddHours(amount / 10), .UpdatedDate = day}).IsSuccess)
+            Assert.True(expenses.AddNewExpense(New ExpenseModel With {.ExpenseTypeCode = 1, .Amount = amount, .Notes = "Dashboard", .CreatedDate = day.AddHours(amount / 10), .UpdatedDate = day}).IsSuccess)
         Next
         Dim inRange As String = Nothing, allTime As String = Nothing, datesEnabled As Boolean, datesDisabled As Boolean
         Ui.Run(Sub()
@@ -367,12 +367,12 @@ Public Class SystemTests
     End Sub
 
     <Fact>
-    Public Sub J10_DashboardWithoutRangeCountsTheLastDayOfTheMonth()
+    Public Sub DashboardWithoutRangeCountsTheLastDayOfTheMonth()
         Dim lastDay = New DateTime(Date.Today.Year, Date.Today.Month, Date.DaysInMonth(Date.Today.Year, Date.Today.Month))
         Dim expenses As New ExpenseViewModel()
         expenses.LoadExpenses()
         Dim before = New StatisticsViewModel().LoadStatistics().TotalExpenses
-        Assert.True(expenses.AddNewExpense(New ExpenseModel With {.ExpenseTypeCode = 1, .Amount = 33.5D, .Notes = "J10", .CreatedDate = lastDay.AddHours(12), .UpdatedDate = lastDay}).IsSuccess)
+        Assert.True(expenses.AddNewExpense(New ExpenseModel With {.ExpenseTypeCode = 1, .Amount = 33.5D, .Notes = "Dashboard", .CreatedDate = lastDay.AddHours(12), .UpdatedDate = lastDay}).IsSuccess)
         Assert.Equal(before + 33.5D, New StatisticsViewModel().LoadStatistics().TotalExpenses)
     End Sub
 
@@ -381,7 +381,7 @@ Public Class SystemTests
     End Function
 
     <Fact>
-    Public Sub J10a_EachDashboardCardOpensItsScreen()
+    Public Sub EachDashboardCardOpensItsScreen()
         Dim opened As New List(Of String), editable As Boolean
         Try
             Ui.Run(Sub()
@@ -391,7 +391,7 @@ Public Class SystemTests
                        Assert.True(New AccountTypeViewModel().AddNewAccountType(accountType).IsSuccess)
                        Dim account = New AccountViewModel().AddAccount(New Account With {.accountName = accountType.AccountTypeName, .accountTypeCode = accountType.AccountTypeCode, .isActive = True})
                        Assert.True(New TransactionViewModel().AddNewTransaction(New TransactionModel With {.AccountInCode = account, .Amount = 1000000D, .TransactionType = TransactionTypeEnum.IN_COMING,
-                                                                                                           .CreatedBy = 1, .CreatedAt = New DateTime(1949, 1, 1), .Notes = "J10a"}).IsSuccess)
+                                                                                                           .CreatedBy = 1, .CreatedAt = New DateTime(1949, 1, 1), .Notes = "Dashboard"}).IsSuccess)
                        Dim main = ShowMain()
                        main.BTN_VIEW.PerformClick()
                        Ui.OnDialog = Sub(f)
