@@ -260,9 +260,10 @@ ORDER BY ac.IS_ACTIVE DESC, ac.ACCOUNT_NAME ASC;
     End Function
 
     ''' <summary>
-    ''' This formula differs from CURRENT_BALANCE in getQueryStringAccount. Cash accounts add cash
-    ''' profit from all stores, the PROFIT_ACCOUNT_IN/OUT columns are left out, and non-cash profit
-    ''' counts both in and out rows. The two results can therefore disagree.
+    ''' This formula differs from CURRENT_BALANCE in getQueryStringAccount. Cash accounts add the
+    ''' cash profit of their own store only, as there, but the PROFIT_ACCOUNT_IN/OUT columns are
+    ''' left out, and non-cash profit counts both in and out rows. The two results can therefore
+    ''' disagree.
     ''' </summary>
     Public Function GetAccountBalance(accountCode As String) As Decimal
         Dim query As String = "
@@ -286,13 +287,13 @@ ORDER BY ac.IS_ACTIVE DESC, ac.ACCOUNT_NAME ASC;
                 (
                     SELECT SUM(PROFIT) 
                     FROM TRANSACTIONS 
-                    WHERE IS_CASH_PROFIT = 1
+                    WHERE IS_CASH_PROFIT = 1 AND COALESCE(STORE_CODE, 0) = COALESCE(ac.STORE_CODE, 0)
                 ) AS TotalCashProfit
 
             FROM ACCOUNT_CODE ac
             LEFT JOIN TRANSACTIONS t ON t.ACCOUNT_IN_CODE = ac.ACCOUNT_CODE OR t.ACCOUNT_OUT_CODE = ac.ACCOUNT_CODE
             WHERE ac.ACCOUNT_CODE = @AccountCode
-            GROUP BY ac.ACCOUNT_CODE, ac.IS_CASH_ACCOUNT
+            GROUP BY ac.ACCOUNT_CODE, ac.IS_CASH_ACCOUNT, ac.STORE_CODE
         )
 
         SELECT 

@@ -437,6 +437,23 @@ Public Class InvoiceTests
         Assert.Equal(50D, ledger.GetCustomerBalance(customer))
         Assert.Equal(-500D, ledger.GetSupplierBalance(supplier.SupplierCode))
         Assert.Equal(-455D, New AccountViewModel().GetAccountBalance(CStr(account)))
+        ' Cash profit booked in two stores: the cash account (no store, so store 0) counts only its own store's, as the account list does.
+        Dim insert = "INSERT INTO TRANSACTIONS (AMOUNT, PROFIT, IS_CASH_PROFIT, TRANSACTION_TYPE, NOTES, CREATED_AT, STORE_CODE) VALUES (0, @P, 1, 1, @N, GETDATE(), @S); SELECT SCOPE_IDENTITY();"
+        Dim profits As New List(Of Integer)
+        Try
+            For Each booked In {(0, 7D), (1, 11D)}
+                profits.Add(Convert.ToInt32(DatabaseManager.ExecuteScalar(insert, New List(Of SqlParameter) From {
+                    DatabaseManager.CreateParam("@P", booked.Item2), DatabaseManager.CreateParam("@N", "cash profit " & tag), DatabaseManager.CreateParam("@S", booked.Item1)})))
+            Next
+            Dim listed = Convert.ToDecimal(New AccountRepository().GetAccounts("WHERE ac.ACCOUNT_CODE = " & account).Rows(0)("CURRENT_BALANCE"))
+            Assert.Equal(-448D, New AccountViewModel().GetAccountBalance(CStr(account)))
+            Assert.Equal(listed, New AccountViewModel().GetAccountBalance(CStr(account)))
+        Finally
+            ' Cash profit left behind would change every cash account's balance in the other tests.
+            For Each id In profits
+                DatabaseManager.ExecuteNonQuery("DELETE FROM TRANSACTIONS WHERE ID = @Id", DatabaseManager.CreateParam("@Id", id))
+            Next
+        End Try
     End Sub
 
 End Class
