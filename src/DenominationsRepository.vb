@@ -196,12 +196,13 @@ Public Class DenominationsRepository
             JOIN TRANSACTIONS t ON td.TRANSACTION_ID = t.ID
             WHERE 
                 (@StartDate IS NULL OR t.CREATED_AT >= @StartDate) AND 
-                (@EndDate IS NULL OR t.CREATED_AT <= @EndDate)
+                (@EndDate IS NULL OR CAST(t.CREATED_AT AS DATE) <= CAST(@EndDate AS DATE))
             GROUP BY td.DENOMINATION_VALUE
             ORDER BY td.DENOMINATION_VALUE DESC"
 
         ' An empty string leaves that bound open. Otherwise DateTime.Parse reads it in the current
-        ' culture and throws on text it cannot parse. Both bounds are inclusive.
+        ' culture and throws on text it cannot parse. Both bounds are inclusive; the end bound
+        ' counts the whole of its day, whatever time it carries.
         Dim prms As New List(Of SqlParameter) From {
         DatabaseManager.CreateParam("@StartDate", If(Not String.IsNullOrEmpty(startDate), DateTime.Parse(startDate), DBNull.Value)),
         DatabaseManager.CreateParam("@EndDate", If(Not String.IsNullOrEmpty(endDate), DateTime.Parse(endDate), DBNull.Value))

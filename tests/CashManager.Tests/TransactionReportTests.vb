@@ -283,6 +283,10 @@ Public Class TransactionReportTests
                          d.BTN_SEARCH.PerformClick()
                          Assert.Equal(count + 3, hundreds())
                          Assert.Equal(total + 300, CDec(d.TXT_TOTAL_BALANCE.Text))
+                         d.END_DATE.Value = DateTime.Now ' a range ending today holds today's later hours too
+                         d.BTN_SEARCH.PerformClick()
+                         Assert.Equal(count + 3, hundreds())
+                         Assert.Equal(total + 300, CDec(d.TXT_TOTAL_BALANCE.Text))
                          d.START_DATE.Value = DateTime.Now.AddDays(-3)
                          d.END_DATE.Value = DateTime.Now.AddDays(-2)
                          d.BTN_SEARCH.PerformClick()
