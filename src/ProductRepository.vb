@@ -59,6 +59,10 @@ Public Class ProductRepository
         End Using
         Return dt
     End Function
+    ''' <summary>
+    ''' The insert and SCOPE_IDENTITY run as one batch, and the code the identity gave is written
+    ''' back to product.PRODUCT_CODE, so the caller reads the new product's own code from it.
+    ''' </summary>
     Public Sub InsertProduct(product As ProductModel)
         Dim cmdText As String = "
         INSERT INTO PRODUCTS (
@@ -73,7 +77,8 @@ Public Class ProductRepository
             @MIN_QTY, @MAX_QTY, @BRAND_CODE, @COUNTRY_CODE, @COLOR_CODE,
             @MODEL, @MATERIAL_CODE, @SIZE_CODE, @YEAR, @PROFIT_MARGIN,
             @DESCRIPTION, @IS_ACTIVE , @STORE_CODE
-        )"
+        );
+        SELECT SCOPE_IDENTITY();"
 
         Using cmd As New SqlClient.SqlCommand(cmdText, conn)
             cmd.Parameters.AddWithValue("@BARCODE", product.BARCODE)
@@ -101,7 +106,7 @@ Public Class ProductRepository
             cmd.Parameters.AddWithValue("@DESCRIPTION", product.DESCRIPTION)
             cmd.Parameters.AddWithValue("@IS_ACTIVE", product.IS_ACTIVE)
             cmd.Parameters.AddWithValue("@STORE_CODE", product.STORE_CODE)
-            cmd.ExecuteNonQuery()
+            product.PRODUCT_CODE = Convert.ToInt32(cmd.ExecuteScalar())
         End Using
     End Sub
     Public Sub UpdateProduct(product As ProductModel)

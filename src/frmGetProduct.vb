@@ -144,7 +144,7 @@ Public Class frmGetProduct
             viewModel.AddNewProduct(sw)
 
             ' جلب PRODUCT_CODE بعد الإضافة
-            Dim productCode As Integer = viewModel.GetNextProductCode() - 1
+            Dim productCode As Integer = sw.PRODUCT_CODE
 
             ' ✅ إضافة الحركة المالية إن وُجدت كمية
             If quantity > 0 Then

@@ -123,9 +123,9 @@ Partial Public Class frmProducts
             Dim result As ProductModel = ReadModelFromUI()
             ' Add new product
             viewModel.AddNewProduct(result)
-            ' The identity gives the new product the highest code; the shown code is stale once the
+            ' The insert writes the identity's code back to result; the shown code is stale once the
             ' last product was deleted, as the identity does not reuse codes.
-            Dim prdcode As String = viewModel.GetNextProductCode() - 1
+            Dim prdcode As String = result.PRODUCT_CODE
             Dim selectUnitCode = COMBO_UNIT_CODE.SelectedValue
             ' If the unit row is not found, or its BASE_QUANTITY is null, baseQty stays 1. For
             ' example, a unit with BASE_QUANTITY 12 writes 12 into every opening transaction.
