@@ -163,7 +163,8 @@ Public Class InvoiceRepository
     ''' <summary>
     ''' Precondition: invoice.INVOICE_ID must already hold the id the header was stored under. The
     ''' header insert does not read an id back. Each detail row also writes one stock transaction
-    ''' whose REF_ID is that id.
+    ''' whose REF_ID is that id. Both go through the shared connection, so UpdateInvoice's
+    ''' transaction covers them.
     ''' </summary>
     Public Sub InsertInvoiceDetails(invoice As ProductInvoiceModel, details As List(Of ProductInvoiceDetailModel))
         For Each item In details
@@ -173,7 +174,7 @@ Public Class InvoiceRepository
                 VALUES
                 (@INVOICE_ID, @INVOICE_TYPE_CODE, @PRODUCT_CODE, @UNIT_CODE, @STORE_CODE, @BASE_QTY, @QUANTITY, @UNIT_PRICE, @DISCOUNT, @BUY_PRICE)"
 
-            DatabaseManager.ExecuteNonQuery(detailQuery, GetDetailParams(invoice.INVOICE_ID, invoice.INVOICE_TYPE_CODE, item))
+            DatabaseHelper.ExecuteNonQuery(detailQuery, GetDetailParams(invoice.INVOICE_ID, invoice.INVOICE_TYPE_CODE, item))
 
             'تحديث جدول PRODUCT_TRANSACTIONS
             Dim reason As ProductTransactionReasonEnum = GetTransactionReason(invoice.INVOICE_TYPE_CODE)
@@ -196,7 +197,8 @@ Public Class InvoiceRepository
 
     ''' <summary>
     ''' INVOICE_TYPE_CODE and CREATED_BY are not in the SET list, so an update keeps the stored type
-    ''' and creator.
+    ''' and creator. Every statement runs on the shared connection, the one the stock movements use,
+    ''' in one transaction, so a failing statement leaves the invoice as it was.
     ''' </summary>
     Public Sub UpdateInvoice(invoice As ProductInvoiceModel, details As List(Of ProductInvoiceDetailModel))
         ' Update header
@@ -209,17 +211,24 @@ Public Class InvoiceRepository
                 UPDATED_AT = @UPDATED_AT, UPDATED_BY = @UPDATED_BY
             WHERE INVOICE_ID = @ID"
 
-        DatabaseManager.ExecuteNonQuery(updateQuery, GetInvoiceParams(invoice, True))
+        DatabaseHelper.ExecuteNonQuery("BEGIN TRANSACTION", New SqlClient.SqlParameter() {})
+        Try
+            DatabaseHelper.ExecuteNonQuery(updateQuery, GetInvoiceParams(invoice, True))
 
 
-        ' Delete old details and transactions
-        DatabaseManager.ExecuteNonQuery("DELETE FROM PRODUCT_INVOICE_DETAILS WHERE INVOICE_ID = @ID", DatabaseManager.CreateParam("@ID", invoice.INVOICE_ID))
-        ' This removes every transaction with this REF_ID, whatever its reason. The details and
-        ' transactions are then rebuilt from the list passed in.
-        DatabaseManager.ExecuteNonQuery("DELETE FROM PRODUCT_TRANSACTIONS WHERE REF_ID = @ID", DatabaseManager.CreateParam("@ID", invoice.INVOICE_ID))
+            ' Delete old details and transactions
+            DatabaseHelper.ExecuteNonQuery("DELETE FROM PRODUCT_INVOICE_DETAILS WHERE INVOICE_ID = @ID", DatabaseManager.CreateParam("@ID", invoice.INVOICE_ID))
+            ' This removes every transaction with this REF_ID, whatever its reason. The details and
+            ' transactions are then rebuilt from the list passed in.
+            DatabaseHelper.ExecuteNonQuery("DELETE FROM PRODUCT_TRANSACTIONS WHERE REF_ID = @ID", DatabaseManager.CreateParam("@ID", invoice.INVOICE_ID))
 
-        ' Insert details and transactions again
-        InsertInvoiceDetails(invoice, details)
+            ' Insert details and transactions again
+            InsertInvoiceDetails(invoice, details)
+            DatabaseHelper.ExecuteNonQuery("COMMIT TRANSACTION", New SqlClient.SqlParameter() {})
+        Catch
+            DatabaseHelper.ExecuteNonQuery("IF @@TRANCOUNT > 0 ROLLBACK TRANSACTION", New SqlClient.SqlParameter() {})
+            Throw
+        End Try
     End Sub
 
     ''' <summary>

@@ -352,6 +352,19 @@ Public Class InvoiceTests
         Assert.Equal(-10D, New FinancialTransactionViewModel().GetCustomerBalance(customer))
         ' The edit rewrites the invoice's stock movements; they keep the invoice's date.
         Assert.Equal(Date.Today.AddDays(-3), CDate(Scalar("SELECT MAX(CREATED_AT) FROM PRODUCT_TRANSACTIONS WHERE REF_ID = " & id & " AND PRODUCT_CODE = " & p.PRODUCT_CODE)).Date)
+
+        ' An edit that fails part-way, on a second line whose quantity the column cannot hold,
+        ' leaves the invoice with its old header, line and stock.
+        Dim vm As New InvoiceViewModel()
+        Dim header = vm.LoadInvoiceHeader(id)
+        Dim total = Scalar("SELECT TOTAL_AMOUNT FROM PRODUCT_INVOICES WHERE INVOICE_ID = " & id)
+        header.TOTAL_AMOUNT += 20D
+        Dim line = Function(qty As Decimal) New ProductInvoiceDetailModel With {.PRODUCT_CODE = p.PRODUCT_CODE, .UNIT_CODE = 1, .STORE_CODE = 1, .BASE_QUANTITY = 1D, .QUANTITY = qty, .UNIT_PRICE = 10D}
+        Assert.ThrowsAny(Of Exception)(Sub() vm.UpdateInvoice(header, New List(Of ProductInvoiceDetailModel) From {line(3D), line(1000000000000000D)}))
+        Assert.Equal(total, Scalar("SELECT TOTAL_AMOUNT FROM PRODUCT_INVOICES WHERE INVOICE_ID = " & id))
+        Assert.Equal(1D, Convert.ToDecimal(Scalar("SELECT SUM(QUANTITY) FROM PRODUCT_INVOICE_DETAILS WHERE INVOICE_ID = " & id)))
+        Assert.Equal(4D, New ProductViewModel().GetStockQuantity(CStr(p.PRODUCT_CODE), 1))
+
     End Sub
 
     <Fact>
