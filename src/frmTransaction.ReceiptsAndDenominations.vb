@@ -422,7 +422,9 @@ Partial Public Class frmTransaction
 
                 Dim remainingCashIn As Decimal = inTotal - expectedCashIn
 
-                If needBalance Then
+                ' A transfer to a cash out-account carries the excess into the out-side dialog
+                ' below, so one list holds both the change and the notes paid out.
+                If transactionType = 3 AndAlso IS_CASH_ACCOUNT_2 Then
                     newTotalProfitCashBalance = remainingCashIn
                 Else
                     If remainingCashIn > 0 Then

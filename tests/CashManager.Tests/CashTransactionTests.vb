@@ -175,8 +175,9 @@ Public Class CashTransactionTests
 
     <Fact>
     Public Sub CountedBanknotesAndChangeAreSavedAndShownInTheBreakdown()
-        Dim cash = NewAccount(True), customer = NewCustomer()
-        Dim remaining As String = Nothing, breakdown As DataTable = Nothing
+        Dim cash = NewAccount(True), otherCash = NewAccount(True), customer = NewCustomer()
+        Dim remaining As String = Nothing, breakdown As DataTable = Nothing, transferBreakdown As DataTable = Nothing
+        Dim asked As New List(Of String)
         Ui.Run(Sub()
                    ' frmMain's load makes frmTransaction's default instance, which the change dialog's phone box writes through.
                    Ui.LogInAsAdmin()
@@ -216,8 +217,37 @@ Public Class CashTransactionTests
                                      f.Close()
                                  End Sub
                    screen.MENU_VIEW_TRANSACTION.PerformClick()
+
+                   ' A transfer between two cash accounts, 600 in notes for 500: the 100 change and
+                   ' the 500 paid from the second account go out in one count.
+                   screen.ToggleSwitchToAccount.Checked = True
+                   screen.chkIgnoreDenominations.Checked = True
+                   screen.COMBO_CUSTOMER.SelectedValue = customer
+                   PickAccount(screen.COMBO_ACCOUNT, cash)
+                   PickAccount(screen.COMBO_ACCOUNT_FROM_OUT, otherCash)
+                   screen.TXT_AMOUNT.Text = "500"
+                   screen.TXT_IN_200.Text = "3"
+                   Ui.OnDialog = Sub(f)
+                                     Dim change = DirectCast(f, frmChange)
+                                     change.TXT_OUT_100.Text = "" ' pays whatever it asks for in 100s
+                                     asked.Add(change.lblRemaining.Text)
+                                     change.TXT_OUT_100.Text = CStr(CInt(Decimal.Parse(change.lblRemaining.Text) / 100))
+                                     change.btnOK.PerformClick()
+                                 End Sub
+                   Save(screen.BTN_SAVE_TRANSACTION_BOTH)
+                   Dim transferId = CInt(Rows(screen, customer).Last()("ID"))
+                   RightClick(screen, transferId)
+                   Ui.OnDialog = Sub(f)
+                                     transferBreakdown = DirectCast(DirectCast(f, frmViewTransaction).DataGridResult.DataSource, DataTable)
+                                     f.Close()
+                                 End Sub
+                   screen.MENU_VIEW_TRANSACTION.PerformClick()
+                   Call New DenominationsViewModel().DeleteDenominations(transferId)
+                   Assert.True(New TransactionViewModel().DeleteTransaction(transferId).IsSuccess)
                End Sub)
         Assert.Equal({"200,3,0", "50,0,2"}, breakdown.Rows.Cast(Of DataRow).Select(Function(r) String.Join(",", r.ItemArray)))
+        Assert.Equal({"600.00"}, asked)
+        Assert.Equal({"200,3,0", "100,0,6"}, transferBreakdown.Rows.Cast(Of DataRow).Select(Function(r) String.Join(",", r.ItemArray)))
     End Sub
 
     <Fact>
