@@ -259,6 +259,14 @@ Partial Public Class frmTransaction
             Dim notes = selectedRow.Cells("NOTES").Value.ToString()
             Dim IS_CASH_PROFIT = Convert.ToBoolean(selectedRow.Cells("IS_CASH_PROFIT").Value)
 
+            ' The drawer total this transaction moved when saved, by the signs of
+            ' AddOrUpdatedTransaction. A transfer's cash flags are read here, as the combos load
+            ' theirs in the background.
+            Dim typeCode = CInt(selectedRow.Cells("TRANSACTION_TYPE").Value)
+            Dim isCash = Function(code As Object) CBool(_viewModelTransaction.FetchAccountData(CInt(code)).Rows(0)("IS_CASH_ACCOUNT"))
+            Dim addsToDrawer = typeCode = TransactionTypeEnum.IN_COMING OrElse (typeCode = TransactionTypeEnum.TA7WEEL_FAWRY AndAlso Not isCash(accountInCode) AndAlso isCash(accountOutCode))
+            editedDrawerEffect = If(addsToDrawer, 1D, -1D) * CDec(Val(amountStr)) - CDec(Val(profitStr))
+
 
             ' Both combos are cleared first, so an account missing from the row does not keep the
             ' previous record's selection.

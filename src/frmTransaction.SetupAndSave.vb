@@ -22,6 +22,11 @@ Partial Public Class frmTransaction
 
     Private outDenoms As New List(Of DenominationModel)
     Private inDenoms As New List(Of DenominationModel)
+    ''' <summary>
+    ''' What the transaction loaded for editing added to the drawer total (TXT_AMOUNT_GET) when it
+    ''' was saved. Saving the edit takes it back first, so the total moves only by the difference.
+    ''' </summary>
+    Private editedDrawerEffect As Decimal
 
     Private isComboCustomerInitialized As Boolean = False
 
@@ -307,6 +312,7 @@ Partial Public Class frmTransaction
             ' Val reads the leading number of the text and gives 0 for empty text, so a blank box
             ' starts the running amount at zero.
             Dim newGetAmont As Decimal = Val(TXT_AMOUNT_GET.Text)
+            If isUpdate Then newGetAmont -= editedDrawerEffect
 
             ' Incoming adds and outgoing subtracts. A transfer adds only when the second account
             ' is cash and the first is not; otherwise it subtracts. Example: 1000 with an incoming

@@ -255,6 +255,13 @@ Partial Public Class frmTransactionLite
             End If
         End If
 
+        ' The drawer total this transaction moved when saved, by the signs of
+        ' AddOrUpdatedTransaction. A transfer's cash flags are read here, as the combos load theirs
+        ' in the background.
+        Dim isCash = Function(code As Object) CBool(_viewModelTransaction.FetchAccountData(CInt(code)).Rows(0)("IS_CASH_ACCOUNT"))
+        Dim addsToDrawer = isIncoming OrElse (Not isOutgoing AndAlso hasIn AndAlso hasOut AndAlso Not isCash(codeIn) AndAlso isCash(codeOut))
+        editedDrawerEffect = If(addsToDrawer, amount, -amount) - Convert.ToDecimal(selectedRow.Cells("PROFIT").Value)
+
         ' A zero profit leaves the box empty rather than showing 0.00.
         TXT_PROFIT.Text = If(profit = 0, "", profit.ToString("0.00"))
 

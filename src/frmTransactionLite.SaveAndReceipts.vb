@@ -11,8 +11,9 @@ Partial Public Class frmTransactionLite
 
     ''' <summary>
     ''' Saves the model, then moves the drawer total in TXT_AMOUNT_GET and logs the change. Example:
-    ''' drawer 1000.00, deposit 500, cash profit 20 gives 1480.00. On failure the error is shown and
-    ''' the drawer total and log stay untouched.
+    ''' drawer 1000.00, deposit 500, cash profit 20 gives 1480.00. An update first takes back what
+    ''' the edited transaction moved. On failure the error is shown and the drawer total and log
+    ''' stay untouched.
     ''' </summary>
     Private Sub AddOrUpdatedTransaction(accountIn As Integer?, accountOut As Integer?, Optional isUpdate As Boolean = False)
         Dim transaction = CreateTransactionModel(accountIn, accountOut)
@@ -29,6 +30,7 @@ Partial Public Class frmTransactionLite
             ' The drawer total is written back below in "0.00" form, which Val reads in full. Text
             ' that does not start with a number reads as 0.
             Dim currentAmount = CDec(Val(TXT_AMOUNT_GET.Text))
+            If isUpdate Then currentAmount -= editedDrawerEffect
 
             Select Case transaction.TransactionType
                 Case TransactionTypeEnum.IN_COMING

@@ -24,6 +24,11 @@ Partial Public Class frmTransactionLite
 
     Private outDenoms As New List(Of DenominationModel)
     Private inDenoms As New List(Of DenominationModel)
+    ''' <summary>
+    ''' What the transaction loaded for editing added to the drawer total (TXT_AMOUNT_GET) when it
+    ''' was saved. Saving the edit takes it back first, so the total moves only by the difference.
+    ''' </summary>
+    Private editedDrawerEffect As Decimal
 
     Private isComboCustomerInitialized As Boolean = False
     Private dtDenoms As New DataTable

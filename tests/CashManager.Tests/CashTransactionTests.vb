@@ -344,6 +344,7 @@ Public Class CashTransactionTests
                    screen.TXT_AMOUNT.Text = "400"
                    screen.TXT_NOTE.Text = "first"
                    Save(screen.BTN_IN_COME)
+                   Dim drawer = Decimal.Parse(screen.TXT_AMOUNT_GET.Text)
                    Dim id = CInt(Rows(screen, customer).Single()("ID"))
                    Dim row = screen.DataGridResult.Rows.Cast(Of DataGridViewRow)().First(Function(r) CInt(r.Cells("ID").Value) = id)
                    Invoke(screen, "DataGridResult_CellDoubleClick", New DataGridViewCellEventArgs(0, row.Index))
@@ -353,6 +354,7 @@ Public Class CashTransactionTests
                    Save(screen.BTN_UPDATE)
                    Assert.Equal("تم تعديل المعاملة بنجاح.", Ui.LastMessage())
                    Assert.Equal(450D, CDec(Rows(screen, customer).Single()("AMOUNT")))
+                   Assert.Equal((drawer + 50).ToString("0.00"), screen.TXT_AMOUNT_GET.Text) ' only the 50 more came in
                    Assert.True(screen.BTN_IN_COME.Visible)
 
                    RightClick(screen, id)
@@ -646,6 +648,12 @@ Public Class CashTransactionTests
                    Settings.ActiveAutoSearchTransactionCustomer = True ' opening a row for editing doesn't search again
                    Invoke(lite, "DataGridResult_CellDoubleClick", New DataGridViewCellEventArgs(0, lite.DataGridResult.Rows.Cast(Of DataGridViewRow)().First(Function(r) CInt(r.Cells("CUSTOMER_CODE").Value) = customer).Index))
                    Assert.True(lite.BTN_UPDATE.Visible)
+                   Assert.Equal("300.00", lite.TXT_AMOUNT_IN.Text)
+                   Dim drawer = Decimal.Parse(lite.TXT_AMOUNT_GET.Text)
+                   lite.TXT_AMOUNT_IN.Text = "350"
+                   lite.TXT_PROFIT.Text = "0" ' the in box alone would make all of it profit
+                   lite.BTN_UPDATE.PerformClick()
+                   Assert.Equal((drawer + 50).ToString("0.00"), lite.TXT_AMOUNT_GET.Text) ' only the 50 more came in
                    lite.Close()
                    Assert.Equal($"/{wallet}/300.00/5.00,{cash}//300.00/0.00", String.Join(",", saved.Select(Function(r) $"{r("ACCOUNT_IN_CODE")}/{r("ACCOUNT_OUT_CODE")}/{r("AMOUNT")}/{r("ACCOUNT_OUT_FEE")}")))
                End Sub)
