@@ -281,9 +281,10 @@ Public Class SalesRepository
     End Sub
 
     ''' <summary>
-    ''' The header is updated in place, then the details and movements are replaced wholesale.
-    ''' CREATED_AT is rewritten from the model, so the caller must pass the original value to keep
-    ''' it.
+    ''' The header is updated in place, then the details and movements are replaced wholesale, all
+    ''' in one transaction on the shared connection, so a failing statement leaves the invoice as
+    ''' it was. CREATED_AT is rewritten from the model, so the caller must pass the original value
+    ''' to keep it.
     ''' </summary>
     Public Sub UpdateInvoice(invoice As SalesInvoiceModel, details As List(Of SalesDetailModel))
         Dim query As String = "
@@ -302,16 +303,23 @@ Public Class SalesRepository
             UPDATED_BY = @UPDATED_BY           -- جديد
         WHERE INVOICE_ID = @ID"
 
-        DatabaseHelper.ExecuteNonQuery(query, GetInvoiceParams(invoice, True))
-        DatabaseHelper.ExecuteNonQuery("DELETE FROM PRODUCT_SALES_DETAILS WHERE INVOICE_ID = @ID",
-            New SqlParameter("@ID", invoice.INVOICE_ID))
+        DatabaseHelper.ExecuteNonQuery("BEGIN TRANSACTION", New SqlParameter() {})
+        Try
+            DatabaseHelper.ExecuteNonQuery(query, GetInvoiceParams(invoice, True))
+            DatabaseHelper.ExecuteNonQuery("DELETE FROM PRODUCT_SALES_DETAILS WHERE INVOICE_ID = @ID",
+                New SqlParameter("@ID", invoice.INVOICE_ID))
 
-        ' The reason filter keeps movements of other kinds that share the same REF_ID.
-        DatabaseHelper.ExecuteNonQuery("DELETE FROM PRODUCT_TRANSACTIONS WHERE REF_ID = @ID AND REASON_CODE = " & 2, New SqlParameter("@ID", invoice.INVOICE_ID))
+            ' The reason filter keeps movements of other kinds that share the same REF_ID.
+            DatabaseHelper.ExecuteNonQuery("DELETE FROM PRODUCT_TRANSACTIONS WHERE REF_ID = @ID AND REASON_CODE = " & 2, New SqlParameter("@ID", invoice.INVOICE_ID))
 
-        ' Line order on the form drives insert order, and this re-creates every movement with the
-        ' invoice's CREATED_AT.
-        InsertInvoiceDetails(invoice.INVOICE_ID, details, invoice.CREATED_AT)
+            ' Line order on the form drives insert order, and this re-creates every movement with the
+            ' invoice's CREATED_AT.
+            InsertInvoiceDetails(invoice.INVOICE_ID, details, invoice.CREATED_AT)
+            DatabaseHelper.ExecuteNonQuery("COMMIT TRANSACTION", New SqlParameter() {})
+        Catch
+            DatabaseHelper.ExecuteNonQuery("IF @@TRANCOUNT > 0 ROLLBACK TRANSACTION", New SqlParameter() {})
+            Throw
+        End Try
     End Sub
 
 

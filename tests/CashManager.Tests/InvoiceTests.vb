@@ -365,6 +365,19 @@ Public Class InvoiceTests
         Assert.Equal(1D, Convert.ToDecimal(Scalar("SELECT SUM(QUANTITY) FROM PRODUCT_INVOICE_DETAILS WHERE INVOICE_ID = " & id)))
         Assert.Equal(4D, New ProductViewModel().GetStockQuantity(CStr(p.PRODUCT_CODE), 1))
 
+        ' The same for an invoice kept by SalesRepository in its own tables.
+        Dim sales As New SalesRepository()
+        Dim salesHeader As New SalesInvoiceModel With {.CUSTOMER_CODE = customer, .ACCOUNT_CODE = account, .TOTAL_AMOUNT = 10D, .NOTES = "", .CREATED_AT = Date.Now}
+        sales.InsertInvoiceHeader(salesHeader)
+        salesHeader.INVOICE_ID = CInt(Scalar("SELECT MAX(INVOICE_ID) FROM PRODUCT_SALES_INVOICES"))
+        Dim saleLine = Function(qty As Decimal) New SalesDetailModel With {.PRODUCT_CODE = p.PRODUCT_CODE, .UNIT_CODE = 1, .STORE_CODE = 1, .BASE_QUANTITY = 1D, .QUANTITY = qty, .SELL_PRICE = 10D}
+        sales.InsertInvoiceDetails(salesHeader.INVOICE_ID, New List(Of SalesDetailModel) From {saleLine(1D)})
+        Dim stock = New ProductViewModel().GetStockQuantity(CStr(p.PRODUCT_CODE), 1)
+        salesHeader.TOTAL_AMOUNT = 30D
+        Assert.ThrowsAny(Of Exception)(Sub() sales.UpdateInvoice(salesHeader, New List(Of SalesDetailModel) From {saleLine(3D), saleLine(1000000000000000D)}))
+        Assert.Equal(10D, Convert.ToDecimal(Scalar("SELECT TOTAL_AMOUNT FROM PRODUCT_SALES_INVOICES WHERE INVOICE_ID = " & salesHeader.INVOICE_ID)))
+        Assert.Equal(1D, Convert.ToDecimal(Scalar("SELECT SUM(QUANTITY) FROM PRODUCT_SALES_DETAILS WHERE INVOICE_ID = " & salesHeader.INVOICE_ID)))
+        Assert.Equal(stock, New ProductViewModel().GetStockQuantity(CStr(p.PRODUCT_CODE), 1))
     End Sub
 
     <Fact>
