@@ -101,10 +101,9 @@ Public Class ProductViewModel
 
 
 
-    Public Function GetStockQuantity(productCode As String, Optional ByVal storeCode As Nullable(Of Integer) = Nothing) As Decimal
-        ' storeCode must be supplied, because reading .Value of an empty Nullable throws
-        ' InvalidOperationException. productCode must be numeric text, or CInt throws.
-        Return repo.GetStockQuantity(CInt(productCode), storeCode.Value)
+    Public Function GetStockQuantity(productCode As String, storeCode As Integer) As Decimal
+        ' productCode must be numeric text, or CInt throws.
+        Return repo.GetStockQuantity(CInt(productCode), storeCode)
     End Function
 
     Public Function GetInvoiceQuantityOfProduct(invoiceId As Integer, productCode As Integer, storeCode As Integer) As Decimal
