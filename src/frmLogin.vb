@@ -1,5 +1,4 @@
 Public Class frmLogin
-    Private Const CorrectPassword As String = "CHANGE_ME_ADMIN_PASSWORD"
     Private authService As New AuthService()
     ''' <summary>
     ''' End stops the whole program at once. It does not only close this form.
@@ -130,7 +129,7 @@ Public Class frmLogin
         Dim enteredPassword As String = InputBox("من فضلك أدخل كلمة المرور:", "التحقق من كلمة المرور")
 
         ' التحقق من كلمة المرور المدخلة
-        If enteredPassword = CorrectPassword Then
+        If enteredPassword = My.Settings.LoginDatabaseManagerPassword Then
             ' كلمة المرور صحيحة
             MessageBox.Show("تم التحقق من كلمة المرور بنجاح.", "نجاح", MessageBoxButtons.OK, MessageBoxIcon.Information)
             frmDatabaseManager.Show()

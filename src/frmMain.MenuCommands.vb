@@ -6,8 +6,8 @@ Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Opens the database manager only when the entered text matches CorrectPassword; any other
-    ''' input shows an error and opens nothing.
+    ''' Opens the database manager only when the entered text matches the MainDatabaseManagerPassword
+    ''' setting; any other input shows an error and opens nothing.
     ''' </summary>
     Private Sub LAB_APP_NAME_Click(sender As Object, e As EventArgs) Handles LAB_APP_NAME.Click
 
@@ -15,7 +15,7 @@ Partial Public Class frmMain
         Dim enteredPassword As String = InputBox("من فضلك أدخل كلمة المرور:", "التحقق من كلمة المرور")
 
         ' التحقق مما إذا كانت كلمة المرور المدخلة صحيحة
-        If enteredPassword = CorrectPassword Then
+        If enteredPassword = My.Settings.MainDatabaseManagerPassword Then
             MessageBox.Show("تم التحقق من كلمة المرور بنجاح.", "نجاح", MessageBoxButtons.OK, MessageBoxIcon.Information)
             ' افتح النموذج أو قم بأي عملية ترغب بها بعد التحقق
             frmDatabaseManager.Show()

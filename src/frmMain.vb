@@ -25,8 +25,6 @@ Partial Public Class frmMain
     Friend WithEvents BTN_CUSTOMER_PROFIT As Guna.UI2.WinForms.Guna2Button
     Friend WithEvents BTN_STORES As Bunifu.Framework.UI.BunifuImageButton
 
-    Private Const CorrectPassword As String = "CHANGE_ME_PASSWORD"
-
     Private clickedButton As Guna2Button
     Private statisticsModel As StatisticsModel
     ''' <summary>

@@ -103,6 +103,24 @@ Namespace My
             End Set
         End Property
         
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("CHANGE_ME_ADMIN_PASSWORD")>  _
+        Public ReadOnly Property LoginDatabaseManagerPassword() As String
+            Get
+                Return CType(Me("LoginDatabaseManagerPassword"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("CHANGE_ME_PASSWORD")>  _
+        Public ReadOnly Property MainDatabaseManagerPassword() As String
+            Get
+                Return CType(Me("MainDatabaseManagerPassword"),String)
+            End Get
+        End Property
+        
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("0.99")>  _

@@ -148,6 +148,7 @@ Public Class SystemTests
     Public Sub SqlConsoleBehindItsPasswordRunsEveryBatch()
         Dim name = "جهاز " & Guid.NewGuid().ToString("N").Substring(0, 8)
         Dim results As New List(Of String)
+        Dim consolePassword = Settings("LoginDatabaseManagerPassword")
         Try
             Ui.Run(Sub()
                        Dim login = ShowLogin()
@@ -178,10 +179,20 @@ Public Class SystemTests
                        console.btnExecuteQuery.PerformClick()
                        results.Add(console.lblStatus.Text)
                        console.Close()
+                       ' The password is the LoginDatabaseManagerPassword setting, so a changed setting decides.
+                       Settings("LoginDatabaseManagerPassword") = "console-2"
+                       password = "CHANGE_ME_ADMIN_PASSWORD"
+                       ClickOn(login.Label1)
+                       results.Add(Ui.LastMessage())
+                       password = "console-2"
+                       ClickOn(login.Label1)
+                       results.Add(Ui.LastMessage())
+                       App.Forms.frmDatabaseManager.Close()
                        login.Close()
                    End Sub)
         Finally
             Ui.OnDialog = Nothing
+            Settings("LoginDatabaseManagerPassword") = consolePassword
         End Try
         Assert.Equal("كلمة المرور غير صحيحة. حاول مرة أخرى.", results(0))
         Assert.Equal("تم التحقق من كلمة المرور بنجاح.", results(1))
@@ -190,6 +201,8 @@ Public Class SystemTests
         Assert.Equal(name, results(4))
         Assert.StartsWith("خطأ: ", results(5))
         Assert.Equal("تم تنفيذ الاستعلام بنجاح. عدد النتائج: 3", results(6))
+        Assert.Equal("كلمة المرور غير صحيحة. حاول مرة أخرى.", results(7))
+        Assert.Equal("تم التحقق من كلمة المرور بنجاح.", results(8))
     End Sub
 
     <Fact>
