@@ -6,7 +6,7 @@ Public Class DatabaseManager
     ''' Every helper in this class opens its own connection from this string and closes it before
     ''' returning, except ExecuteReader.
     ''' </summary>
-    Private Shared ReadOnly ConnectionString As String = "Server=" & My.Settings.ServerName & ";Database=CashManagerDB;User Id=sa;Password=YOUR_DB_PASSWORD;TrustServerCertificate=True;"
+    Private Shared ReadOnly ConnectionString As String = "Server=" & My.Settings.ServerName & ";Database=CashManagerDB;User Id=" & My.Settings.DatabaseUserId & ";Password=" & My.Settings.DatabasePassword & ";TrustServerCertificate=True;"
 
     ''' <summary>
     ''' Returns the first column of the first row, or Nothing when the query yields no rows.

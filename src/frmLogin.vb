@@ -184,7 +184,7 @@ Public Class frmLogin
 
             Dim currentVersion As String = AppHelper.GetCurrentVersion()
 
-            Dim connStr As String = "Server=" & My.Settings.ServerName & ";Database=CashManagerDB;User Id=sa;Password=YOUR_DB_PASSWORD;TrustServerCertificate=True;"
+            Dim connStr As String = "Server=" & My.Settings.ServerName & ";Database=CashManagerDB;User Id=" & My.Settings.DatabaseUserId & ";Password=" & My.Settings.DatabasePassword & ";TrustServerCertificate=True;"
             ' The version runner works on a pool thread so the form keeps painting while the
             ' loader spins. The code after Await resumes on the UI thread, so it can touch
             ' controls.

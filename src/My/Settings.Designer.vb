@@ -105,6 +105,24 @@ Namespace My
         
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("sa")>  _
+        Public ReadOnly Property DatabaseUserId() As String
+            Get
+                Return CType(Me("DatabaseUserId"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("YOUR_DB_PASSWORD")>  _
+        Public ReadOnly Property DatabasePassword() As String
+            Get
+                Return CType(Me("DatabasePassword"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("CHANGE_ME_ADMIN_PASSWORD")>  _
         Public ReadOnly Property LoginDatabaseManagerPassword() As String
             Get
